@@ -1,0 +1,466 @@
+Partial Public Class DatiIStitutoScuoleDataSet
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class ElencoCompletoItemDataTable
+        Inherits Global.System.Data.TypedTableBase(Of ElencoCompletoItemRow)
+        
+        Private columnID As Global.System.Data.DataColumn
+        
+        Private columnNumProg As Global.System.Data.DataColumn
+        
+        Private columnAmbito As Global.System.Data.DataColumn
+        
+        Private columnCriterio As Global.System.Data.DataColumn
+        
+        Private columnIndicatoreQualitaID As Global.System.Data.DataColumn
+        
+        Private columnFattoreQualita As Global.System.Data.DataColumn
+        
+        Private columnIndicatore As Global.System.Data.DataColumn
+        
+        Private columnVariabileOperativa As Global.System.Data.DataColumn
+        
+        Private columnStrumento As Global.System.Data.DataColumn
+        
+        Private columnOrdineSubitem As Global.System.Data.DataColumn
+        
+        Private columnPunteggioDomanda As Global.System.Data.DataColumn
+        
+        Private columnPunteggioMassimo As Global.System.Data.DataColumn
+        
+        Private columnIDRisposte As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As ElencoCompletoItemRow
+            Get
+                Return CType(Me.Rows(index),ElencoCompletoItemRow)
+            End Get
+        End Property
+        
+        Public Event ElencoCompletoItemRowChanging As ElencoCompletoItemRowChangeEventHandler
+        
+        Public Event ElencoCompletoItemRowChanged As ElencoCompletoItemRowChangeEventHandler
+        
+        Public Event ElencoCompletoItemRowDeleting As ElencoCompletoItemRowChangeEventHandler
+        
+        Public Event ElencoCompletoItemRowDeleted As ElencoCompletoItemRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Public Overloads Sub AddElencoCompletoItemRow(ByVal row As ElencoCompletoItemRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Public Overloads Function AddElencoCompletoItemRow(ByVal NumProg As Short, ByVal Ambito As String, ByVal Criterio As String, ByVal IndicatoreQualitaID As Integer, ByVal FattoreQualita As Short, ByVal Indicatore As Short, ByVal VariabileOperativa As String, ByVal parentStrumentiPerDatiElaboratiRowByStrumentiPerDatiElaborati_ElencoCompletoItem As StrumentiPerDatiElaboratiRow, ByVal OrdineSubitem As Short, ByVal PunteggioDomanda As Short, ByVal PunteggioMassimo As Short, ByVal IDRisposte As Integer) As ElencoCompletoItemRow
+            Dim rowElencoCompletoItemRow As ElencoCompletoItemRow = CType(Me.NewRow,ElencoCompletoItemRow)
+            Dim columnValuesArray() As Object = New Object() {Nothing, NumProg, Ambito, Criterio, IndicatoreQualitaID, FattoreQualita, Indicatore, VariabileOperativa, Nothing, OrdineSubitem, PunteggioDomanda, PunteggioMassimo, IDRisposte}
+            If (Not (parentStrumentiPerDatiElaboratiRowByStrumentiPerDatiElaborati_ElencoCompletoItem) Is Nothing) Then
+                columnValuesArray(8) = parentStrumentiPerDatiElaboratiRowByStrumentiPerDatiElaborati_ElencoCompletoItem(1)
+            End If
+            rowElencoCompletoItemRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowElencoCompletoItemRow)
+            Return rowElencoCompletoItemRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Public Function FindByID(ByVal ID As Integer) As ElencoCompletoItemRow
+            Return CType(Me.Rows.Find(New Object() {ID}),ElencoCompletoItemRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As ElencoCompletoItemDataTable = CType(MyBase.Clone,ElencoCompletoItemDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New ElencoCompletoItemDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Friend Sub InitVars()
+            Me.columnID = MyBase.Columns("ID")
+            Me.columnNumProg = MyBase.Columns("NumProg")
+            Me.columnAmbito = MyBase.Columns("Ambito")
+            Me.columnCriterio = MyBase.Columns("Criterio")
+            Me.columnIndicatoreQualitaID = MyBase.Columns("IndicatoreQualitaID")
+            Me.columnFattoreQualita = MyBase.Columns("FattoreQualita")
+            Me.columnIndicatore = MyBase.Columns("Indicatore")
+            Me.columnVariabileOperativa = MyBase.Columns("VariabileOperativa")
+            Me.columnStrumento = MyBase.Columns("Strumento")
+            Me.columnOrdineSubitem = MyBase.Columns("OrdineSubitem")
+            Me.columnPunteggioDomanda = MyBase.Columns("PunteggioDomanda")
+            Me.columnPunteggioMassimo = MyBase.Columns("PunteggioMassimo")
+            Me.columnIDRisposte = MyBase.Columns("IDRisposte")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Private Sub InitClass()
+            Me.columnID = New Global.System.Data.DataColumn("ID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnID)
+            Me.columnNumProg = New Global.System.Data.DataColumn("NumProg", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNumProg)
+            Me.columnAmbito = New Global.System.Data.DataColumn("Ambito", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnAmbito)
+            Me.columnCriterio = New Global.System.Data.DataColumn("Criterio", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCriterio)
+            Me.columnIndicatoreQualitaID = New Global.System.Data.DataColumn("IndicatoreQualitaID", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIndicatoreQualitaID)
+            Me.columnFattoreQualita = New Global.System.Data.DataColumn("FattoreQualita", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnFattoreQualita)
+            Me.columnIndicatore = New Global.System.Data.DataColumn("Indicatore", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIndicatore)
+            Me.columnVariabileOperativa = New Global.System.Data.DataColumn("VariabileOperativa", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnVariabileOperativa)
+            Me.columnStrumento = New Global.System.Data.DataColumn("Strumento", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStrumento)
+            Me.columnOrdineSubitem = New Global.System.Data.DataColumn("OrdineSubitem", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnOrdineSubitem)
+            Me.columnPunteggioDomanda = New Global.System.Data.DataColumn("PunteggioDomanda", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPunteggioDomanda)
+            Me.columnPunteggioMassimo = New Global.System.Data.DataColumn("PunteggioMassimo", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnPunteggioMassimo)
+            Me.columnIDRisposte = New Global.System.Data.DataColumn("IDRisposte", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnIDRisposte)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnID}, true))
+            Me.columnID.AutoIncrement = true
+            Me.columnID.AutoIncrementSeed = -1
+            Me.columnID.AutoIncrementStep = -1
+            Me.columnID.AllowDBNull = false
+            Me.columnID.Unique = true
+            Me.columnAmbito.MaxLength = 1
+            Me.columnCriterio.MaxLength = 2
+            Me.columnVariabileOperativa.MaxLength = 536870910
+            Me.columnStrumento.MaxLength = 6
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Public Function NewElencoCompletoItemRow() As ElencoCompletoItemRow
+            Return CType(Me.NewRow,ElencoCompletoItemRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New ElencoCompletoItemRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(ElencoCompletoItemRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.ElencoCompletoItemRowChangedEvent) Is Nothing) Then
+                RaiseEvent ElencoCompletoItemRowChanged(Me, New ElencoCompletoItemRowChangeEvent(CType(e.Row,ElencoCompletoItemRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.ElencoCompletoItemRowChangingEvent) Is Nothing) Then
+                RaiseEvent ElencoCompletoItemRowChanging(Me, New ElencoCompletoItemRowChangeEvent(CType(e.Row,ElencoCompletoItemRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.ElencoCompletoItemRowDeletedEvent) Is Nothing) Then
+                RaiseEvent ElencoCompletoItemRowDeleted(Me, New ElencoCompletoItemRowChangeEvent(CType(e.Row,ElencoCompletoItemRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.ElencoCompletoItemRowDeletingEvent) Is Nothing) Then
+                RaiseEvent ElencoCompletoItemRowDeleting(Me, New ElencoCompletoItemRowChangeEvent(CType(e.Row,ElencoCompletoItemRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Public Sub RemoveElencoCompletoItemRow(ByVal row As ElencoCompletoItemRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As DatiIStitutoScuoleDataSet = New DatiIStitutoScuoleDataSet()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "ElencoCompletoItemDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
+     Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class StrumentiPerDatiElaboratiDataTable
+        Inherits Global.System.Data.TypedTableBase(Of StrumentiPerDatiElaboratiRow)
+        
+        Private columnId As Global.System.Data.DataColumn
+        
+        Private columnCodiceStrumento As Global.System.Data.DataColumn
+        
+        Private columnStrumento As Global.System.Data.DataColumn
+        
+        Private columnNomeDocumento As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "StrumentiPerDatiElaborati"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property IdColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnId
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property CodiceStrumentoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnCodiceStrumento
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property StrumentoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnStrumento
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property NomeDocumentoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnNomeDocumento
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As StrumentiPerDatiElaboratiRow
+            Get
+                Return CType(Me.Rows(index),StrumentiPerDatiElaboratiRow)
+            End Get
+        End Property
+        
+        Public Event StrumentiPerDatiElaboratiRowChanging As StrumentiPerDatiElaboratiRowChangeEventHandler
+        
+        Public Event StrumentiPerDatiElaboratiRowChanged As StrumentiPerDatiElaboratiRowChangeEventHandler
+        
+        Public Event StrumentiPerDatiElaboratiRowDeleting As StrumentiPerDatiElaboratiRowChangeEventHandler
+        
+        Public Event StrumentiPerDatiElaboratiRowDeleted As StrumentiPerDatiElaboratiRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddStrumentiPerDatiElaboratiRow(ByVal row As StrumentiPerDatiElaboratiRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddStrumentiPerDatiElaboratiRow(ByVal CodiceStrumento As String, ByVal Strumento As String, ByVal NomeDocumento As String) As StrumentiPerDatiElaboratiRow
+            Dim rowStrumentiPerDatiElaboratiRow As StrumentiPerDatiElaboratiRow = CType(Me.NewRow,StrumentiPerDatiElaboratiRow)
+            Dim columnValuesArray() As Object = New Object() {Nothing, CodiceStrumento, Strumento, NomeDocumento}
+            rowStrumentiPerDatiElaboratiRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowStrumentiPerDatiElaboratiRow)
+            Return rowStrumentiPerDatiElaboratiRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function FindById(ByVal Id As Integer) As StrumentiPerDatiElaboratiRow
+            Return CType(Me.Rows.Find(New Object() {Id}),StrumentiPerDatiElaboratiRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As StrumentiPerDatiElaboratiDataTable = CType(MyBase.Clone,StrumentiPerDatiElaboratiDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New StrumentiPerDatiElaboratiDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnId = MyBase.Columns("Id")
+            Me.columnCodiceStrumento = MyBase.Columns("CodiceStrumento")
+            Me.columnStrumento = MyBase.Columns("Strumento")
+            Me.columnNomeDocumento = MyBase.Columns("NomeDocumento")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnId = New Global.System.Data.DataColumn("Id", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnId)
+            Me.columnCodiceStrumento = New Global.System.Data.DataColumn("CodiceStrumento", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnCodiceStrumento)
+            Me.columnStrumento = New Global.System.Data.DataColumn("Strumento", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnStrumento)
+            Me.columnNomeDocumento = New Global.System.Data.DataColumn("NomeDocumento", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnNomeDocumento)
+            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnId}, true))
+            Me.columnId.AutoIncrement = true
+            Me.columnId.AutoIncrementSeed = -1
+            Me.columnId.AutoIncrementStep = -1
+            Me.columnId.AllowDBNull = false
+            Me.columnId.Unique = true
+            Me.columnCodiceStrumento.MaxLength = 6
+            Me.columnStrumento.MaxLength = 50
+            Me.columnNomeDocumento.MaxLength = 40
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewStrumentiPerDatiElaboratiRow() As StrumentiPerDatiElaboratiRow
+            Return CType(Me.NewRow,StrumentiPerDatiElaboratiRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New StrumentiPerDatiElaboratiRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(StrumentiPerDatiElaboratiRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.StrumentiPerDatiElaboratiRowChangedEvent) Is Nothing) Then
+                RaiseEvent StrumentiPerDatiElaboratiRowChanged(Me, New StrumentiPerDatiElaboratiRowChangeEvent(CType(e.Row,StrumentiPerDatiElaboratiRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.StrumentiPerDatiElaboratiRowChangingEvent) Is Nothing) Then
+                RaiseEvent StrumentiPerDatiElaboratiRowChanging(Me, New StrumentiPerDatiElaboratiRowChangeEvent(CType(e.Row,StrumentiPerDatiElaboratiRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.StrumentiPerDatiElaboratiRowDeletedEvent) Is Nothing) Then
+                RaiseEvent StrumentiPerDatiElaboratiRowDeleted(Me, New StrumentiPerDatiElaboratiRowChangeEvent(CType(e.Row,StrumentiPerDatiElaboratiRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.StrumentiPerDatiElaboratiRowDeletingEvent) Is Nothing) Then
+                RaiseEvent StrumentiPerDatiElaboratiRowDeleting(Me, New StrumentiPerDatiElaboratiRowChangeEvent(CType(e.Row,StrumentiPerDatiElaboratiRow), e.Action))
+            End If
+        End Sub
+        
+    End Class
+    
+End Class
