@@ -915,7 +915,7 @@ Partial Class FormDatiIstituto
         '
         Me.LabelCAPScuola.BackColor = System.Drawing.Color.White
         Me.LabelCAPScuola.BorderStyle = System.Windows.Forms.BorderStyle.Fixed3D
-        Me.LabelCAPScuola.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ComuniPerScuoleBindingSource, "CAP", True))
+        Me.LabelCAPScuola.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.ProvincePerScuolaComuniPerScuoleBindingSource, "CAP", True))
         Me.LabelCAPScuola.Location = New System.Drawing.Point(777, 142)
         Me.LabelCAPScuola.Name = "LabelCAPScuola"
         Me.LabelCAPScuola.Size = New System.Drawing.Size(107, 23)

@@ -161,6 +161,9 @@ Public Class FormDatiIstituto
         For cont5 = 0 To ElencoCompletoItemBindingSource.Count - 1
             ' Inserisce i dati relativi ad una riga nel relativo bindingsorce
             DatiElaboratiBindingSource.AddNew()
+            ' Mono's AddNew leaves Position where it was (.NET moves it to the new row), and the
+            ' lines below write to the row at Position.
+            DatiElaboratiBindingSource.Position = DatiElaboratiBindingSource.Count - 1
             ' Compila i campi con i valori relativi alla query
             DatiElaboratiBindingSource(DatiElaboratiBindingSource.Position)("CodiceScuola") = CodiceScuolaInUso
             ' Source and target names differ: NumProg goes to NumProgItem, Strumento to
@@ -182,6 +185,15 @@ Public Class FormDatiIstituto
     End Sub
     Private Sub FormDatiIstituto_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Evento: In fase di caricamento del form
+        ' Under Mono, InitializeComponent drops the relation DataMember of a BindingSource whose
+        ' DataSource is another BindingSource: it is set again here, before the tables are filled.
+        ComuniBindingSource.DataMember = "Province_Comuni"
+        ProvincePerScuolaComuniPerScuoleBindingSource.DataMember = "ProvincePerScuola_ComuniPerScuole"
+        ElencoCompletoItemBindingSource.DataMember = "StrumentiPerDatiElaborati_ElencoCompletoItem"
+        ' Mono keeps the designer's ReadOnly on the referents' columns when the grid is made
+        ' ReadOnly (.NET clears it there), so the grid could never be edited.
+        DataGridViewTextBoxColumn11.ReadOnly = False
+        DataGridViewTextBoxColumn12.ReadOnly = False
         ' Carica i dati nel DataSet dal database
         ElencoCompletoItemTableAdapter.Fill(DatiIStitutoScuoleDataSet.ElencoCompletoItem)
         StrumentiPerDatiElaboratiTableAdapter.Fill(DatiIStitutoScuoleDataSet.StrumentiPerDatiElaborati)
@@ -208,6 +220,9 @@ Public Class FormDatiIstituto
             ' IstitutoBindingSource.Position. A blank row is added when the table is empty.
             IstitutoBindingSource.AddNew()
         End If
+        ' Under Mono the institute's type combo, filled after the institute, shows no value (and
+        ' so would save none) until the bindings are set again.
+        IstitutoBindingSource.ResetBindings(False)
     End Sub
     Private Sub InserisciDatiIstituto()
         ' -1- Result conta i valori nel bindingsource oggetto
@@ -237,6 +252,7 @@ Public Class FormDatiIstituto
     Private Sub CompilaRecordIstituto(NumeroTmp As Integer)
         ' Compila il BindingSource "DestinatariBindingSource" partendo dal BindingSource "StrumentiBindingSource"
         DestinatariBindingSource.AddNew()
+        DestinatariBindingSource.Position = DestinatariBindingSource.Count - 1
         DestinatariBindingSource(DestinatariBindingSource.Position)("CodiceScuola") = 0
         DestinatariBindingSource(DestinatariBindingSource.Position)("CodiceStrumento") = StrumentiBindingSource(NumeroTmp)("CodiceStrumento")
         DestinatariBindingSource(DestinatariBindingSource.Position)("Strumento") = StrumentiBindingSource(NumeroTmp)("Strumento")
@@ -270,6 +286,7 @@ Public Class FormDatiIstituto
     End Sub
     Private Sub ButtonNuovaScuola_Click(sender As Object, e As EventArgs) Handles ButtonNuovaScuola.Click
         ScuoleBindingSource.AddNew()
+        ScuoleBindingSource.Position = ScuoleBindingSource.Count - 1
         ' A new school starts with the institute's province, comune and CAP.
         ScuoleBindingSource(ScuoleBindingSource.Position)("Provincia") = IstitutoBindingSource(IstitutoBindingSource.Position)("Provincia")
         ScuoleBindingSource(ScuoleBindingSource.Position)("Comune") = IstitutoBindingSource(IstitutoBindingSource.Position)("Comune")
@@ -292,6 +309,9 @@ Public Class FormDatiIstituto
         ' Refilling discards both a new unsaved school and unsaved edits to an existing one.
         ScuoleTableAdapter.Fill(DatiIStitutoScuoleDataSet.Scuole)
         PanelEditIstituto.Enabled = True
+        ' The focus leaves the page first: Mono's TabControl throws when the page holding the
+        ' focus is removed as its last one.
+        TabControl1.Focus()
         If TabControl1.TabPages.Contains(TabPageNuovaScuola) Then
             TabControl1.TabPages.Remove(TabPageNuovaScuola)
         End If
@@ -320,6 +340,7 @@ Public Class FormDatiIstituto
         ' The Destinatari rows take the school's ID as it stands before the Update below.
         InserisciDatiScuole()
         ScuoleTableAdapter.Update(DatiIStitutoScuoleDataSet.Scuole)
+        TabControl1.Focus()
         If TabControl1.TabPages.Contains(TabPageNuovaScuola) Then
             TabControl1.TabPages.Remove(TabPageNuovaScuola)
         End If
@@ -332,6 +353,9 @@ Public Class FormDatiIstituto
         If (ScuoleBindingSource.Count < 1) Then
             Exit Sub
         End If
+        ' Under Mono the school's Comune combo is set before its province's list: set it again.
+        ScuoleBindingSource.ResetBindings(False)
+        TabControl1.Focus()
         If TabControl1.TabPages.Contains(TabPageReferenti) Then
             TabControl1.TabPages.Remove(TabPageReferenti)
         End If
@@ -353,10 +377,13 @@ Public Class FormDatiIstituto
         ScuoleBindingSource(ScuoleBindingSource.Position)("Fax") = IstitutoBindingSource(IstitutoBindingSource.Position)("Fax")
         ScuoleBindingSource(ScuoleBindingSource.Position)("e-mail") = IstitutoBindingSource(IstitutoBindingSource.Position)("e-mail")
         ScuoleBindingSource.EndEdit()
+        ' Mono's bound controls miss this change of the current row until the bindings are reset.
+        ScuoleBindingSource.ResetBindings(False)
     End Sub
     Private Sub ButtonNuovoReferente_Click(sender As Object, e As EventArgs) Handles ButtonNuovoReferente.Click
         ' Inserisce un nuovo referente
         ReferentiBindingSource.AddNew()
+        ReferentiBindingSource.Position = ReferentiBindingSource.Count - 1
         ImpostaPulsantiReferenti(True)
     End Sub
     Private Sub ImpostaPulsantiReferenti(ByVal Stato As Boolean)
@@ -382,6 +409,8 @@ Public Class FormDatiIstituto
         Validate()
         ReferentiBindingSource.EndEdit()
         ReferentiTableAdapter.Update(DatiIStitutoScuoleDataSet.Referenti)
+        ' Mono's grid keeps a stray row after the Update: its rows are rebuilt from the list.
+        ReferentiBindingSource.ResetBindings(False)
         ImpostaPulsantiReferenti(False)
         ReferentiDataGridView.AllowUserToDeleteRows = False
     End Sub
@@ -398,6 +427,18 @@ Public Class FormDatiIstituto
             e.Cancel = True
         End If
     End Sub
+    ''' <summary>
+    ''' Mono's grid deletes on the Delete key without raising UserDeletingRow: the key is caught
+    ''' here first and handed to that handler, which may cancel it.
+    ''' </summary>
+    Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean
+        If keyData = Keys.Delete AndAlso ReferentiDataGridView.Focused AndAlso ReferentiDataGridView.AllowUserToDeleteRows AndAlso ReferentiDataGridView.SelectedRows.Count > 0 Then
+            Dim e As New DataGridViewRowCancelEventArgs(ReferentiDataGridView.SelectedRows(0))
+            ReferentiDataGridView_UserDeletingRow(ReferentiDataGridView, e)
+            If e.Cancel Then Return True
+        End If
+        Return MyBase.ProcessCmdKey(msg, keyData)
+    End Function
     Private Sub InserisciDatiScuole()
         ' La query DestinatariScuola è legata a DestinatariBindingSource
         DestinatariBindingSource.RemoveFilter()
@@ -415,6 +456,7 @@ Public Class FormDatiIstituto
     Private Sub CompilaRecordScuole(NumeroTmp As Integer)
         ' Compila il BindingSource "DestinatariBindingSource" partendo dal BindingSource "StrumentiBindingSource"
         DestinatariBindingSource.AddNew()
+        DestinatariBindingSource.Position = DestinatariBindingSource.Count - 1
         ' CodiceScuola equals the filter set in InserisciDatiScuoles caller, so the committed row
         ' stays in the filtered view.
         DestinatariBindingSource(DestinatariBindingSource.Position)("CodiceScuola") = ScuoleBindingSource(ScuoleBindingSource.Position)("ID")

@@ -36,6 +36,15 @@ Public Class FormStrutturaVelrotia
 
         Me.ElencoCompletoItemTableAdapter.Fill(Me.StrutturaVelrotiaDataSet.ElencoCompletoItem)
 
+        ' Under Mono, InitializeComponent drops the relation DataMember of a BindingSource whose
+        ' DataSource is another BindingSource: they are set again, parents first, once the tables
+        ' are filled (a grandchild's relation is found only through its parent's rows).
+        Me.IndicatoriQualitaPerElencoCompletoBindingSource.DataMember = "ElencoCompletoItem_IndicatoriQualitaPerElencoCompleto"
+        Me.ElencoCompletoItemPerAmbitiBindingSource.DataMember = "Ambiti_ElencoCompletoItemPerAmbiti"
+        Me.ElencoCompletoItemPerCriteriBindingSource.DataMember = "Criteri_ElencoCompletoItemPerCriteri"
+        Me.IndicatoriQualitaBindingSource.DataMember = "FattoriQualita_IndicatoriQualita"
+        Me.ElencoCompletoItemPerFattoriQualitaBindingSource.DataMember = "IndicatoriQualita_ElencoCompletoItemPerFattoriQualita"
+
     End Sub
 
     Private Sub ChiudiToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles ChiudiToolStripMenuItem.Click

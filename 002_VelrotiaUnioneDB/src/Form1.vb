@@ -77,6 +77,7 @@ Public Class Form1
             ' Writing by index riga assumes the master Scuole table starts empty. Any existing
             ' rows would be overwritten and the new ones left partly blank.
             Me.ScuoleBindingSource.AddNew()
+            Me.ScuoleBindingSource.Position = Me.ScuoleBindingSource.Count - 1 ' Mono's AddNew leaves Position where it was
             For colonna = 0 To 9
                 Me.ScuoleBindingSource(riga)(colonna) = ds.Tables("Scuole").Rows(riga)(colonna)
             Next
@@ -86,7 +87,7 @@ Public Class Form1
         For riga = 0 To ds.Tables("Destinatari").Rows.Count - 1
             ' A row is added only when the master has fewer rows, so existing rows are overwritten
             ' in place.
-            If Me.DestinatariBindingSource.Count - 1 < riga Then Me.DestinatariBindingSource.AddNew()
+            If Me.DestinatariBindingSource.Count - 1 < riga Then Me.DestinatariBindingSource.AddNew() : Me.DestinatariBindingSource.Position = Me.DestinatariBindingSource.Count - 1 ' Mono's AddNew leaves Position where it was
             For colonna = 0 To 6
                 Me.DestinatariBindingSource(riga)(colonna) = ds.Tables("Destinatari").Rows(riga)(colonna)
             Next
@@ -96,6 +97,7 @@ Public Class Form1
         'ID, 	CodiceScuola, 	CodiceStrumento, 	Data
         For riga = 0 To ds.Tables("CompilazioniGenerale").Rows.Count - 1
             Me.CompilazioniGeneraleBindingSource.AddNew()
+            Me.CompilazioniGeneraleBindingSource.Position = Me.CompilazioniGeneraleBindingSource.Count - 1 ' Mono's AddNew leaves Position where it was
             For colonna = 0 To 3
                 Me.CompilazioniGeneraleBindingSource(riga)(colonna) = ds.Tables("CompilazioniGenerale").Rows(riga)(colonna)
             Next
@@ -106,6 +108,7 @@ Public Class Form1
         'ID, 	IDGenerale, 	CodiceScuola, 	CodiceStrumento, 	NumProgItem, OrdineSubitem,	 Punteggio
         For riga = 0 To ds.Tables("CompilazioniDati").Rows.Count - 1
             Me.CompilazioniDatiBindingSource.AddNew()
+            Me.CompilazioniDatiBindingSource.Position = Me.CompilazioniDatiBindingSource.Count - 1 ' Mono's AddNew leaves Position where it was
             For colonna = 0 To 6
                 Me.CompilazioniDatiBindingSource(riga)(colonna) = ds.Tables("CompilazioniDati").Rows(riga)(colonna)
             Next
@@ -114,7 +117,7 @@ Public Class Form1
 
 
         For riga = 0 To ds.Tables("DatiElaborati").Rows.Count - 1
-            If Me.DatiElaboratiBindingSource.Count - 1 < riga Then Me.DatiElaboratiBindingSource.AddNew()
+            If Me.DatiElaboratiBindingSource.Count - 1 < riga Then Me.DatiElaboratiBindingSource.AddNew() : Me.DatiElaboratiBindingSource.Position = Me.DatiElaboratiBindingSource.Count - 1 ' Mono's AddNew leaves Position where it was
             For colonna = 0 To 13
                 Me.DatiElaboratiBindingSource(riga)(colonna) = ds.Tables("DatiElaborati").Rows(riga)(colonna)
             Next
@@ -244,16 +247,29 @@ Public Class Form1
             Return
         End If
 
+        For riga = 0 To ds.Tables("DatiElaborati").Rows.Count - 1
+            ' DatiElaborati rows are paired by position, so both databases must list them in the
+            ' same order. The CodiceScuola check only confirms that pairing.
+            If Me.DatiElaboratiBindingSource(riga)("CodiceScuola") <> ds.Tables("DatiElaborati").Rows(riga)("CodiceScuola") Then
+                MsgBox("Il database dei dati elaborati non corrisponde. I dati non verranno importati.", MsgBoxStyle.Critical, "Azione annullata")
+                Me.Enabled = True
+                Return
+            End If
+        Next
+
         ' The checks above all run before any row is changed, so a rejected file leaves the master
         ' data as loaded. Ordinals 5 and 6 are then added together across files.
         For riga = 0 To ds.Tables("Destinatari").Rows.Count - 1
             Me.DestinatariBindingSource(riga)(5) = Me.DestinatariBindingSource(riga)(5) + ds.Tables("Destinatari").Rows(riga)(5)
             Me.DestinatariBindingSource(riga)(6) = Me.DestinatariBindingSource(riga)(6) + ds.Tables("Destinatari").Rows(riga)(6)
         Next
+        ' Mono's CurrencyManager keeps the current row in edit: EndEdit commits it, as the first import does.
+        Me.DestinatariBindingSource.EndEdit()
 
         'ID, 	CodiceScuola, 	CodiceStrumento, 	Data
         For riga = 0 To ds.Tables("CompilazioniGenerale").Rows.Count - 1
             Me.CompilazioniGeneraleBindingSource.AddNew()
+            Me.CompilazioniGeneraleBindingSource.Position = Me.CompilazioniGeneraleBindingSource.Count - 1 ' Mono's AddNew leaves Position where it was
             For colonna = 1 To 3
                 ' The new master row keeps the ID it got from AddNew. Only columns 1 to 3 are
                 ' copied, so the source ID is never written into the master and cannot collide
@@ -267,6 +283,7 @@ Public Class Form1
             For riga2 = 0 To ds.Tables("CompilazioniDati").Rows.Count - 1
                 If ds.Tables("CompilazioniDati").Rows(riga2)(1) = ds.Tables("CompilazioniGenerale").Rows(riga)(0) Then
                     Me.CompilazioniDatiBindingSource.AddNew()
+                    Me.CompilazioniDatiBindingSource.Position = Me.CompilazioniDatiBindingSource.Count - 1 ' Mono's AddNew leaves Position where it was
                     Me.CompilazioniDatiBindingSource(Me.CompilazioniDatiBindingSource.Position)(1) = Me.CompilazioniGeneraleBindingSource(Me.CompilazioniGeneraleBindingSource.Position)(0)
                     For colonna = 2 To 6
                         Me.CompilazioniDatiBindingSource(Me.CompilazioniDatiBindingSource.Position)(colonna) = ds.Tables("CompilazioniDati").Rows(riga2)(colonna)
@@ -278,13 +295,6 @@ Public Class Form1
         Next
 
         For riga = 0 To ds.Tables("DatiElaborati").Rows.Count - 1
-            ' DatiElaborati rows are paired by position, so both databases must list them in the
-            ' same order. The CodiceScuola check only confirms that pairing.
-            If Me.DatiElaboratiBindingSource(riga)("CodiceScuola") <> ds.Tables("DatiElaborati").Rows(riga)("CodiceScuola") Then
-                MsgBox("Il database dei dati elaborati non corrisponde. I dati non verranno importati.", MsgBoxStyle.Critical, "Azione annullata")
-                Me.Enabled = True
-                Return
-            End If
             ' A NULL in the incoming file leaves the master value unchanged. A NULL in the master
             ' takes the incoming value as is.
             If IsDBNull(ds.Tables("DatiElaborati").Rows(riga)("PunteggioRaggiunto")) = False Then
@@ -321,6 +331,7 @@ Public Class Form1
                 Me.DatiElaboratiBindingSource(riga)("MediaRisposte") = Me.DatiElaboratiBindingSource(riga)("PunteggioRaggiunto") / Me.DatiElaboratiBindingSource(riga)("NumeroRisposte")
             End If
         Next
+        Me.DatiElaboratiBindingSource.EndEdit()
         ds.Clear()
         dc.Close()
 

@@ -52,6 +52,8 @@ Public Class FormDati
         Me.RisposteTableAdapter.Fill(Me.InserimentoDatiDataSet.Risposte)
         Me.ElencoCompletoItemTableAdapter.Fill(Me.InserimentoDatiDataSet.ElencoCompletoItem)
         Me.StrumentiTableAdapter.Fill(Me.InserimentoDatiDataSet.Strumenti)
+        Me.ElencoCompletoItemBindingSource.DataMember = "Strumenti_ElencoCompletoItem" ' Mono drops a relation DataMember set during InitializeComponent
+        Me.RisposteBindingSource.DataMember = "ElencoCompletoItem_Risposte" ' Mono drops a relation DataMember set during InitializeComponent
 
 
     End Sub
@@ -306,6 +308,7 @@ Public Class FormDati
 
 
         CompilazioniGeneraleBindingSource.AddNew()
+        CompilazioniGeneraleBindingSource.Position = CompilazioniGeneraleBindingSource.Count - 1 ' Mono's AddNew leaves Position where it was
         CompilazioniGeneraleBindingSource.Item(CompilazioniGeneraleBindingSource.Position).Item("CodiceScuola") = CodiceScuolaInUso
         CompilazioniGeneraleBindingSource.Item(CompilazioniGeneraleBindingSource.Position).Item("CodiceStrumento") = StrumentoInUso
         ' Stored as text day/month/year without leading zeros, e.g. day 5 and month 3 give "5/3/"
@@ -330,6 +333,7 @@ Public Class FormDati
 
 
             CompilazioniDatiBindingSource.AddNew()
+            CompilazioniDatiBindingSource.Position = CompilazioniDatiBindingSource.Count - 1 ' Mono's AddNew leaves Position where it was
             CompilazioniDatiBindingSource.Item(CompilazioniDatiBindingSource.Position).Item("IDGenerale") = l_IDGenerale
             CompilazioniDatiBindingSource.Item(CompilazioniDatiBindingSource.Position).Item("CodiceScuola") = CodiceScuolaInUso
             CompilazioniDatiBindingSource.Item(CompilazioniDatiBindingSource.Position).Item("CodiceStrumento") = StrumentoInUso

@@ -50,6 +50,8 @@ Public Class FormDatiSoloNumerici
         Me.RisposteTableAdapter.Fill(Me.InserimentoDatiDataSet.Risposte)
         Me.ElencoCompletoItemTableAdapter.Fill(Me.InserimentoDatiDataSet.ElencoCompletoItem)
         Me.StrumentiTableAdapter.Fill(Me.InserimentoDatiDataSet.Strumenti)
+        Me.ElencoCompletoItemBindingSource.DataMember = "Strumenti_ElencoCompletoItem" ' Mono drops a relation DataMember set during InitializeComponent
+        Me.RisposteBindingSource.DataMember = "ElencoCompletoItem_Risposte" ' Mono drops a relation DataMember set during InitializeComponent
 
         'carichiamo i radiobutton
         MieiRadioButton(0) = RadioButton13
@@ -251,6 +253,7 @@ Public Class FormDatiSoloNumerici
 
         'inseriamo la compilazione nella tabella di testata
         CompilazioniGeneraleBindingSource.AddNew()
+        CompilazioniGeneraleBindingSource.Position = CompilazioniGeneraleBindingSource.Count - 1 ' Mono's AddNew leaves Position where it was
         CompilazioniGeneraleBindingSource(CompilazioniGeneraleBindingSource.Position)("CodiceScuola") = CodiceScuolaInUso
         CompilazioniGeneraleBindingSource(CompilazioniGeneraleBindingSource.Position)("CodiceStrumento") = StrumentoInUso
         ' Stored as day/month/year without zero padding, for example 5/3/ followed by the year.
@@ -269,6 +272,7 @@ Public Class FormDatiSoloNumerici
 
         For n As Integer = 0 To ElencoCompletoItemBindingSource.Count - 1
             CompilazioniDatiBindingSource.AddNew()
+            CompilazioniDatiBindingSource.Position = CompilazioniDatiBindingSource.Count - 1 ' Mono's AddNew leaves Position where it was
             CompilazioniDatiBindingSource(CompilazioniDatiBindingSource.Position)("IDGenerale") = IDCompilazione
             CompilazioniDatiBindingSource(CompilazioniDatiBindingSource.Position)("CodiceScuola") = CodiceScuolaInUso
             CompilazioniDatiBindingSource(CompilazioniDatiBindingSource.Position)("CodiceStrumento") = StrumentoInUso

@@ -24,6 +24,7 @@ Public Class FormInserimentoDatiScuola
         ' Scuole_Destinatari relation, so filling Scuole moves the current school and refreshes
         ' the buttons. The child rows for that school must already be loaded when that happens.
         Me.DestinatariTableAdapter.Fill(Me.SelezioneScuolaDataSet.Destinatari)
+        Me.DestinatariBindingSource.DataMember = "Scuole_Destinatari" ' Mono drops a relation DataMember set during InitializeComponent
 
         Me.ScuoleTableAdapter.Fill(Me.SelezioneScuolaDataSet.Scuole)
 
@@ -46,6 +47,7 @@ Public Class FormInserimentoDatiScuola
     ''' Enabled state it had before.
     ''' </summary>
     Private Sub RendiVisibiliPulsanti()
+        If Me.ScuoleBindingSource.Position < 0 Then Return ' Mono raises PositionChanged at -1 while the form is built
         Dim idPrg As Integer
         Dim idPrg11 As Integer
         Dim idPrg4 As Integer
@@ -272,6 +274,7 @@ Public Class FormInserimentoDatiScuola
         StrumentoInUso = "QDC"
         FormDati.Text = "VELROTIA - Inserimento Dati - Questionario Docenti Curricolari"
         FormDati.Show()
+        Me.Close()
     End Sub
 
     Private Sub ButtonQuestionarioDocentiSostegno_Click(sender As Object, e As EventArgs) Handles ButtonQuestionarioDocentiSostegno.Click
@@ -281,6 +284,7 @@ Public Class FormInserimentoDatiScuola
         StrumentoInUso = "QDSost"
         FormDati.Text = "VELROTIA - Inserimento Dati - Questionario Docenti Sostegno"
         FormDati.Show()
+        Me.Close()
     End Sub
 
     ''' <summary>
@@ -295,6 +299,7 @@ Public Class FormInserimentoDatiScuola
             StrumentoInUso = "QAPC1"
             FormDati.Text = "VELROTIA - Inserimento Dati - Questionario Alunni Primo Ciclo Scuola Primaria"
             FormDati.Show()
+            Me.Close()
         ElseIf Me.ScuoleBindingSource.Item(Me.ScuoleBindingSource.Position).Item("LivelloScolastico") = "Scuola Secondaria di I^ grado" Then
             HoAvviatoIndagine = True
             CodiceScuolaInUso = Me.ScuoleBindingSource.Item(Me.ScuoleBindingSource.Position).Item("Id")
@@ -302,6 +307,7 @@ Public Class FormInserimentoDatiScuola
             StrumentoInUso = "QAPC2"
             FormDati.Text = "VELROTIA - Inserimento Dati - Questionario Alunni Primo Ciclo Scuola Secondaria"
             FormDati.Show()
+            Me.Close()
         End If
     End Sub
 
@@ -313,6 +319,7 @@ Public Class FormInserimentoDatiScuola
         StrumentoInUso = "TAPC"
         FormDatiSoloNumerici.Text = "VELROTIA - Inserimento Dati - Griglia Valutazione Testo alunni primo ciclo"
         FormDatiSoloNumerici.Show()
+        Me.Close()
     End Sub
 
 End Class

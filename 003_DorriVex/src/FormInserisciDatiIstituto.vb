@@ -237,7 +237,7 @@ Public Class FormInserisciDatiIstituto
         CodiceScuolaInUso = 0
 
 
-        FormDatiSoloNumerici.Text = "VELROTIA - Inserimento Dati - Intervista DSGA"
+        FormDati.Text = "VELROTIA - Inserimento Dati - Intervista DSGA"
 
         FormDati.Show()
         Me.Close()
@@ -255,7 +255,7 @@ Public Class FormInserisciDatiIstituto
         CodiceScuolaInUso = 0
 
 
-        FormDatiSoloNumerici.Text = "VELROTIA - Inserimento Dati - Questionario Personale Segreteria"
+        FormDati.Text = "VELROTIA - Inserimento Dati - Questionario Personale Segreteria"
 
         FormDati.Show()
         Me.Close()

@@ -1,0 +1,58 @@
+Imports System.Data.OleDb
+
+' The work that every generated TableAdapter of the three programs shares: each adapter gives its
+' SELECT, the base fills the DataTable from velrotia.mdb and writes its changes back.
+Public MustInherit Class TableAdapterBase
+    Inherits System.ComponentModel.Component
+
+    Public Const ConnectionString As String = "Provider=Microsoft.Jet.OLEDB.4.0;Data Source=|DataDirectory|\velrotia.mdb"
+
+    Private ReadOnly SelectCommandText As String
+
+    Protected Sub New(ByVal selectCommandText As String)
+        Me.SelectCommandText = selectCommandText
+    End Sub
+
+    Public Property ClearBeforeFill As Boolean = True
+
+    Public Function Fill(ByVal dataTable As DataTable) As Integer
+        If ClearBeforeFill Then dataTable.Clear()
+        Using connection As New OleDbConnection(ConnectionString)
+            Return New OleDbDataAdapter(SelectCommandText, connection).Fill(dataTable)
+        End Using
+    End Function
+
+    Public Function Update(ByVal dataTable As DataTable) As Integer
+        Using connection As New OleDbConnection(ConnectionString)
+            Return New OleDbDataAdapter(SelectCommandText, connection).Update(dataTable)
+        End Using
+    End Function
+
+End Class
+
+' The generated TableAdapterManager: UpdateAll saves, table by table, the DataSet's tables whose
+' adapters are set (an adapter's DataTable is the one named like the adapter).
+Public MustInherit Class TableAdapterManagerBase
+    Inherits System.ComponentModel.Component
+
+    Public Enum UpdateOrderOption
+        InsertUpdateDelete = 0
+        UpdateInsertDelete = 1
+    End Enum
+
+    Public Property BackupDataSetBeforeUpdate As Boolean
+
+    Public Property UpdateOrder As UpdateOrderOption
+
+    Public Function UpdateAll(ByVal dataSet As DataSet) As Integer
+        Dim result As Integer = 0
+        For Each adapterProperty In Me.GetType().GetProperties()
+            Dim adapter As TableAdapterBase = TryCast(adapterProperty.GetValue(Me, Nothing), TableAdapterBase)
+            If adapter IsNot Nothing Then
+                result += adapter.Update(dataSet.Tables(adapterProperty.Name.Replace("TableAdapter", "")))
+            End If
+        Next
+        Return result
+    End Function
+
+End Class
