@@ -54,6 +54,7 @@ Public Class FormDati
         Me.StrumentiTableAdapter.Fill(Me.InserimentoDatiDataSet.Strumenti)
         Me.ElencoCompletoItemBindingSource.DataMember = "Strumenti_ElencoCompletoItem" ' Mono drops a relation DataMember set during InitializeComponent
         Me.RisposteBindingSource.DataMember = "ElencoCompletoItem_Risposte" ' Mono drops a relation DataMember set during InitializeComponent
+        Me.ActiveControl = Me.LabelDomanda ' Mono checks a RadioButton that gets the focus when none is checked
 
 
     End Sub
