@@ -56,3 +56,24 @@ Public MustInherit Class TableAdapterManagerBase
     End Function
 
 End Class
+
+' The column helper of the typed DataSets: the ID column of a table (the key; a table whose new IDs
+' the code reads before saving counts them from 1, as the database does), then the others by name
+' and type.
+Friend Module TypedDataSetColumns
+
+    Friend Sub AddColumns(ByVal table As DataTable, ByVal seed As Integer, ByVal ParamArray columns() As Object)
+        Dim columnID As New DataColumn("ID", GetType(Integer))
+        columnID.AutoIncrement = True
+        columnID.AutoIncrementSeed = seed
+        columnID.AutoIncrementStep = If(seed = 1, 1, -1)
+        columnID.AllowDBNull = False
+        columnID.Unique = True
+        table.Columns.Add(columnID)
+        table.PrimaryKey = New DataColumn() {columnID}
+        For i = 0 To columns.Length - 1 Step 2
+            table.Columns.Add(CStr(columns(i)), CType(columns(i + 1), Type))
+        Next
+    End Sub
+
+End Module

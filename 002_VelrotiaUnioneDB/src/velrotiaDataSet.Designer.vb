@@ -32,22 +32,6 @@ Partial Public Class velrotiaDataSet
         Me.EndInit
     End Sub
 
-    ' The ID column of every table: the key, writable because Form1 copies the incoming IDs.
-    ' A table whose new IDs Form1 reads counts them from 1, as the database does.
-    Private Shared Sub AddColumns(ByVal table As Global.System.Data.DataTable, ByVal seed As Integer, ByVal ParamArray columns() As Object)
-        Dim columnID As New Global.System.Data.DataColumn("ID", GetType(Integer))
-        columnID.AutoIncrement = true
-        columnID.AutoIncrementSeed = seed
-        columnID.AutoIncrementStep = If(seed = 1, 1, -1)
-        columnID.AllowDBNull = false
-        columnID.Unique = true
-        table.Columns.Add(columnID)
-        table.PrimaryKey = New Global.System.Data.DataColumn() {columnID}
-        For i = 0 To columns.Length - 1 Step 2
-            table.Columns.Add(CStr(columns(i)), CType(columns(i + 1), Global.System.Type))
-        Next
-    End Sub
-
     Public Class IstitutoDataTable
         Inherits Global.System.Data.DataTable
         Public Sub New()
