@@ -25,6 +25,8 @@ Public Class FormRealizzaFogliIndagine
         Me.RisposteTableAdapter.Fill(Me.EsportazioneFoglioDataSet.Risposte)
         Me.ElencoCompletoItemPerFogliTableAdapter.Fill(Me.EsportazioneFoglioDataSet.ElencoCompletoItemPerFogli)
         Me.StrumentiTableAdapter.Fill(Me.EsportazioneFoglioDataSet.Strumenti)
+        Me.ElencoCompletoItemPerFogliBindingSource.DataMember = "Strumenti_ElencoCompletoItemPerFogli" ' Mono drops a relation DataMember set during InitializeComponent
+        Me.RisposteBindingSource.DataMember = "ElencoCompletoItemPerFogli_Risposte" ' Mono drops a relation DataMember set during InitializeComponent
     End Sub
 
     Private Sub ButtonStampa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonStampa.Click
@@ -397,6 +399,7 @@ Public Class FormRealizzaFogliIndagine
     End Sub
 
     Private Sub StrumentiBindingSource_PositionChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles StrumentiBindingSource.PositionChanged
+        If StrumentiBindingSource.Position < 0 Then Return ' Mono raises PositionChanged at -1 while the form is built
         '' nascondo il datagridview delle scuole per gli strumenti AD, IDS, IFS, FgS e FgD
         '' in questi strumenti posso essere non di una scuola, quindi non devo sapere il livello scolastico
         Select Case StrumentiBindingSource(StrumentiBindingSource.Position)("CodiceStrumento")
