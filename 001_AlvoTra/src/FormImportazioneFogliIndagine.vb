@@ -875,6 +875,7 @@ Public Class FormImportazioneFogliIndagine
         'Importazione dei dati sulla compilazione generale, prima di passare agli item del questionario
         'Popolare la tabella con i dati generali; in particolare la Scuola, lo strumento e la data
         CompilazioniGeneraleBindingSource.AddNew()
+        CompilazioniGeneraleBindingSource.Position = CompilazioniGeneraleBindingSource.Count - 1 ' Mono's AddNew leaves Position where it was
         ' After AddNew, Position points at the new row, so these lines fill the row just added.
         CompilazioniGeneraleBindingSource.Item(CompilazioniGeneraleBindingSource.Position).Item("CodiceScuola") = CodiceScuolaInUso
         CompilazioniGeneraleBindingSource.Item(CompilazioniGeneraleBindingSource.Position).Item("CodiceStrumento") = CodiceStrumentoInUso
@@ -904,6 +905,7 @@ Public Class FormImportazioneFogliIndagine
             'Inserire una riga vuota
             'Controllo riportato sulla sola tabella dei dati elaborati; qui controllerò solo che il valore di Punteggio > 0
             CompilazioniDatiBindingSource.AddNew()
+            CompilazioniDatiBindingSource.Position = CompilazioniDatiBindingSource.Count - 1 ' Mono's AddNew leaves Position where it was
             CompilazioniDatiBindingSource.Item(CompilazioniDatiBindingSource.Position).Item("IDGenerale") = NumeroQuestionario
             CompilazioniDatiBindingSource.Item(CompilazioniDatiBindingSource.Position).Item("CodiceScuola") = CodiceScuolaInUso
             CompilazioniDatiBindingSource.Item(CompilazioniDatiBindingSource.Position).Item("CodiceStrumento") = CodiceStrumentoInUso
