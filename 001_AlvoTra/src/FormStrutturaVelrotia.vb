@@ -271,6 +271,7 @@ Public Class FormStrutturaVelrotia
                 ' Setting the parent Position is what refills
                 ' ElencoCompletoItemPerAmbitiBindingSource with this area's items. Without it, the
                 ' inner loop would read another area's rows.
+                ElencoCompletoItemPerAmbitiBindingSource.Position = 0 ' Mono's grid throws if the parent moves while this list stands past the next list's end
                 AmbitiBindingSource.Position = counterRiga
 
                 ' predispone la riga per la stampa
@@ -393,6 +394,7 @@ Public Class FormStrutturaVelrotia
 
                 ' Moving Position selects which criterion's items
                 ' ElencoCompletoItemPerCriteriBindingSource exposes.
+                ElencoCompletoItemPerCriteriBindingSource.Position = 0 ' Mono's grid throws if the parent moves while this list stands past the next list's end
                 CriteriBindingSource.Position = counterRiga
 
                 ' predispone la riga per la stampa
@@ -506,6 +508,8 @@ Public Class FormStrutturaVelrotia
 
                 ' This Position drives IndicatoriQualitaBindingSource, which in turn drives the
                 ' item list through its own Position below.
+                IndicatoriQualitaBindingSource.Position = 0 ' Mono's grid throws if the parent moves while this list stands past the next list's end
+                ElencoCompletoItemPerFattoriQualitaBindingSource.Position = 0 ' Mono's grid throws if the parent moves while this list stands past the next list's end
                 FattoriQualitaBindingSource.Position = counterRigaFattori
 
                 ' predispone la riga per la stampa
@@ -532,6 +536,7 @@ Public Class FormStrutturaVelrotia
                     End If
 
                     ' legge dati nel Ds
+                    ElencoCompletoItemPerFattoriQualitaBindingSource.Position = 0 ' Mono's grid throws if the parent moves while this list stands past the next list's end
                     IndicatoriQualitaBindingSource.Position = counterRigaIndicatori
 
                     ' colonna per Num. indicatore + separatore punto
