@@ -27,7 +27,7 @@ Public Class FogliTests
     End Sub
 
     ' The saved sheet's cells by name ("A1"): background and text, as the file shows them.
-    Private Shared Function Celle(ByVal foglio As String) As Dictionary(Of String, String)
+    Private Shared Function LeggiCelle(ByVal foglio As String) As Dictionary(Of String, String)
         Return File.ReadAllLines(foglio).Where(Function(r) Not r.StartsWith("#")).Select(Function(r) r.Split(vbTab)).ToDictionary(Function(c) c(0) & c(1), Function(c) c(2) & " " & c(3))
     End Function
 
@@ -70,7 +70,7 @@ Public Class FogliTests
                 Realizza("QG", 2)
             End Using
 
-            Dim celle = FogliTests.Celle(foglio)
+            Dim celle = LeggiCelle(foglio)
             Assert.Equal({"QG", "scuola#2", "Scuola Secondaria di I^ grado Secondaria Prova"}, {celle("A1"), celle("D1"), celle("B3")}.Select(Function(c) c.Substring(c.IndexOf(" ") + 1)))
             Assert.Equal("- \rDomanda 1 dello strumento QG\r", celle("B4"))
             Assert.Equal({"FFCC00 ", "FFCC00 ", "FFCC00 ", "FFCC00 ", "FFCC00 "}, {celle("A5"), celle("A6"), celle("A7"), celle("A8"), celle("A9")})
@@ -93,17 +93,17 @@ Public Class FogliTests
                 Realizza("TAPC", 1)
             End Using
 
-            Dim ad = Celle(fogli(0))
+            Dim ad = LeggiCelle(fogli(0))
             Assert.Equal({"- 1#1", "FFCC00 ", "- 2#1"}, {ad("D5"), ad("A10"), ad("D10")})
             Assert.EndsWith(" AD", ad("A1"))
             Assert.False(ad.ContainsKey("D1") OrElse ad.ContainsKey("B3"))
-            Dim fgs = Celle(fogli(1))
+            Dim fgs = LeggiCelle(fogli(1))
             Assert.EndsWith(" FgS", fgs("A1"))
             Assert.Equal({"6", "5", "4", "3", "2", "1", "0"}, "BCDEFGH".Select(Function(c) fgs(c & "5").Split(" "c)(1)))
             Assert.All("BCDEFGH".Select(Function(c) fgs(c & "6")), Sub(c) Assert.Equal("FFCC00 ", c))
             Assert.Equal({"- 60", "- 65"}, {fgs("P6"), fgs("P21")})
             Assert.False(fgs.ContainsKey("D1") OrElse fgs.ContainsKey("P1"))
-            Dim tapc = Celle(fogli(2))
+            Dim tapc = LeggiCelle(fogli(2))
             Assert.Equal({"TAPC", "scuola#1", "Scuola Primaria Primaria Prova"}, {tapc("A1"), tapc("P1"), tapc("B3")}.Select(Function(c) c.Substring(c.IndexOf(" ") + 1)))
             Assert.Equal({"9", "8", "7", "6", "5", "4", "3", "2", "1", "0"}, "BCDEFGHIJK".Select(Function(c) tapc(c & "5").Split(" "c)(1)))
             Assert.All("BCDEFGHIJK".Select(Function(c) tapc(c & "9")), Sub(c) Assert.Equal("FFCC00 ", c))
@@ -141,8 +141,8 @@ Public Class FogliTests
             Dim elaborati = db.Rows("SELECT PunteggioRaggiunto, NumeroRisposte, NumeroRisposteVuote, MediaRisposte FROM DatiElaborati WHERE CodiceScuola = 2 AND CodiceStrumento = 'QG' ORDER BY ID").Rows.Cast(Of DataRow).Select(Function(r) String.Join(" ", r.ItemArray))
             Assert.Equal({"2 1  2", "0 0 1 0", "1 1  1"}, elaborati)
             Assert.Equal("0/0/0", db.Scalar("SELECT SUM(PunteggioRaggiunto) || '/' || SUM(NumeroRisposte) || '/' || COUNT(NumeroRisposteVuote) FROM DatiElaborati WHERE NOT (CodiceScuola = 2 AND CodiceStrumento = 'QG')"))
-            Assert.EndsWith(" dati importati", Celle(foglio)("B2"))
-            Assert.Equal("FFCC00 X", Celle(foglio)("A6"))
+            Assert.EndsWith(" dati importati", LeggiCelle(foglio)("B2"))
+            Assert.Equal("FFCC00 X", LeggiCelle(foglio)("A6"))
         End Using
     End Sub
 
@@ -186,7 +186,7 @@ Public Class FogliTests
             End Using
             Assert.Equal(1L, db.Scalar("SELECT NonCompletati FROM Destinatari WHERE CodiceScuola = 2 AND CodiceStrumento = 'QG'"))
             Assert.Equal("0/1|0|0|0/0/0", Scritto(db))
-            Assert.EndsWith(" dati importati", Celle(foglio)("B2"))
+            Assert.EndsWith(" dati importati", LeggiCelle(foglio)("B2"))
         End Using
     End Sub
 
