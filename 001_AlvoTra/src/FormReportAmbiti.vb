@@ -28,6 +28,7 @@ Public Class FormReportAmbiti
     End Sub
 
     Private Sub FormReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.DatiElaboratiBindingSource.DataMember = "ElencoCompletoItem_DatiElaborati" ' Mono drops a relation DataMember set during InitializeComponent
         ' The wait cursor stays until ImpostaPunteggiTotali finishes.
         Me.Cursor = Cursors.WaitCursor
         DatiElaboratiTableAdapter.Fill(Me.ReportDataSet.DatiElaborati)

@@ -13,6 +13,7 @@ Public Class FormReportCriteri
     End Sub
 
     Private Sub FormReport_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        Me.DatiElaboratiBindingSource.DataMember = "ElencoCompletoItem_DatiElaborati" ' Mono drops a relation DataMember set during InitializeComponent
         ' The wait cursor stays until the first totals finish in ImpostaPunteggiTotali, after
         ' Shown.
         Me.Cursor = Cursors.WaitCursor

@@ -10,6 +10,7 @@ Public Class FormReportDatiGenerali
     End Sub
 
     Private Sub FormReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.DatiElaboratiBindingSource.DataMember = "ElencoCompletoItem_DatiElaborati" ' Mono drops a relation DataMember set during InitializeComponent
         'mappo il cursore
         Cursor = Cursors.WaitCursor
 

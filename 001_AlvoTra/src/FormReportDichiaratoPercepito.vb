@@ -26,6 +26,7 @@ Public Class FormReportDichiaratoPercepito
     End Sub
 
     Private Sub FormReport_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.DatiElaboratiBindingSource.DataMember = "ElencoCompletoItem_DatiElaborati" ' Mono drops a relation DataMember set during InitializeComponent
         ' The wait cursor stays on until the end of ImpostaPunteggiTotali, which is where it is
         ' reset.
         Me.Cursor = Cursors.WaitCursor

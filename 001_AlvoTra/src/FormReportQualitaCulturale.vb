@@ -16,6 +16,7 @@ Public Class FormReportQualitaCulturale
     End Sub
 
     Private Sub FormReport_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.DatiElaboratiBindingSource.DataMember = "ElencoCompletoItem_DatiElaborati" ' Mono drops a relation DataMember set during InitializeComponent
 
         ' recupera gli elenchi
         Me.FattoriQualitaTableAdapter.Fill(Me.ReportDataSet.FattoriQualita)

@@ -15,6 +15,7 @@ Public Class FormReportQualitaDidattico
     End Sub
 
     Private Sub FormReport_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.DatiElaboratiBindingSource.DataMember = "ElencoCompletoItem_DatiElaborati" ' Mono drops a relation DataMember set during InitializeComponent
         FattoriQualitaTableAdapter.Fill(Me.ReportDataSet.FattoriQualita)
         Me.Cursor = Cursors.WaitCursor
         DatiElaboratiTableAdapter.Fill(Me.ReportDataSet.DatiElaborati)

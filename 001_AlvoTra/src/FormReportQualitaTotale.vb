@@ -18,6 +18,7 @@ Public Class FormReportQualitaTotale
     End Sub
 
     Private Sub FormReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        Me.DatiElaboratiBindingSource.DataMember = "ElencoCompletoItem_DatiElaborati" ' Mono drops a relation DataMember set during InitializeComponent
         Me.FattoriQualitaTableAdapter.Fill(Me.ReportDataSet.FattoriQualita)
         'carico i dati da elaborare
         Me.Cursor = Cursors.WaitCursor

@@ -1,0 +1,151 @@
+Imports System.IO
+Imports AlvoTra
+
+' 001_AlvoTra: the nine report forms that FormAvvio's Report menu opens, computing their scores
+' from DatiElaborati over the institute or one school.
+Public Class ReportTests
+
+    ' The prepared institute with answered questionnaires (item: maximum, answers, points):
+    ' institute rows (CodiceScuola 0): item 1 (AD, D ef, factor 1: 4, 2, 6) and item 2 (AD, O ez,
+    ' factor 10: 3, 1, 3); school rows: item 16 (QAPC1, D eq, factor 7: 4) with 1 answer of 2 at
+    ' school 1 and 1 of 4 at school 2, item 24 (ISDis, C fz, factor 18: 4) with 2 answers of 4 in
+    ' all at school 1.
+    Private Shared Function Indagine() As Database
+        Dim db As New Database()
+        db.PreparaIstituto()
+        db.Execute("INSERT INTO CompilazioniGenerale (CodiceScuola, CodiceStrumento, Data) VALUES (0, 'AD', @p0)", New Date(2026, 3, 25))
+        db.Execute("UPDATE Destinatari SET Compilati = 2, NonCompletati = 1 WHERE CodiceScuola = 0 AND CodiceStrumento = 'AD'")
+        db.Execute("UPDATE Destinatari SET Compilati = 1 WHERE CodiceStrumento = 'QAPC1'")
+        For Each risposta In {({0, 1, 2, 6}), ({0, 2, 1, 3}), ({1, 16, 1, 2}), ({2, 16, 1, 4}), ({1, 24, 2, 4})}
+            db.Execute("UPDATE DatiElaborati SET NumeroRisposte = @p2, PunteggioRaggiunto = @p3 WHERE CodiceScuola = @p0 AND NumProgItem = @p1", risposta(0), risposta(1), risposta(2), risposta(3))
+        Next
+        Return db
+    End Function
+
+    ' FormAvvio opens the report from its Report menu and closes; the report is then shown.
+    Private Shared Function Apri(ByVal voce As Func(Of FormAvvio, ToolStripMenuItem)) As Form
+        Dim avvio = AlvoTra.My.MyProject.Forms.FormAvvio
+        avvio.Show()
+        Application.DoEvents()
+        voce(avvio).PerformClick()
+        Application.DoEvents()
+        Return Application.OpenForms.Cast(Of Form).Single(Function(f) f.Name.StartsWith("FormReport"))
+    End Function
+
+    ' The cells of a grid row as the screen shows them.
+    Private Shared Function Celle(ByVal griglia As DataGridView, ByVal riga As Integer, ByVal ParamArray colonne() As Integer) As String()
+        Return colonne.Select(Function(c) CStr(griglia.Rows(riga).Cells(c).FormattedValue)).ToArray()
+    End Function
+
+    <Fact>
+    Public Sub DatiCompilazioneCountsEachInstrument()
+        Using db = Indagine()
+            Apri(Function(a) a.DatiCompilazioneToolStripMenuItem)
+            Dim form = AlvoTra.My.MyProject.Forms.FormReportDatiCompilazione
+            ' AD: 3 recipients, 2 filled in, 1 not completed.
+            Assert.Equal({"AD", "3", "2", "1", "67"}, Celle(form.DataGridDatiCompilazione, 0, 0, 1, 2, 3, 4))
+            ' QAPC1 over both schools: 6 recipients, 2 filled in.
+            Assert.Equal({"QAPC1", "6", "2", "0", "33"}, Celle(form.DataGridDatiCompilazione, 7, 0, 1, 2, 3, 4))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DatiGeneraliSumsEachAmbito()
+        Using db = Indagine()
+            Apri(Function(a) a.DatiGeneraliToolStripMenuItem)
+            Dim form = AlvoTra.My.MyProject.Forms.FormReportDatiGenerali
+            Assert.Equal({"8", "6", "75,00"}, Celle(form.DataGridViewAmbiti, 0, 1, 2, 3))
+            Assert.Equal({"15", "11", "73,33"}, Celle(form.DataGridViewAmbiti, 3, 1, 2, 3))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub AmbitiSumsEachCriterionAndGroupByAmbito()
+        Using db = Indagine()
+            Apri(Function(a) a.AmbitiToolStripMenuItem)
+            Dim form = AlvoTra.My.MyProject.Forms.FormReportAmbiti
+            ' Didattico: efficacia-equita 1 and 16 (3 + 3 of 8).
+            Assert.Equal({"8", "6", "75"}, Celle(form.DataGridCriteri, 1, 1, 2, 3))
+            ' Totale ambiti: all four answered items, 11 of 15.
+            Assert.Equal({"15", "11", "73"}, Celle(form.DataGridCriteri, 19, 1, 2, 3))
+            ' Dichiarato / percepito, didattico: AD's item 1 as Dichiarato, QAPC1's item 16 as
+            ' Percezione utenti.
+            Assert.Equal({"4", "3", "75"}, Celle(form.DataGridDichiaratoPercepito, 1, 1, 2, 3))
+            Assert.Equal({"4", "3", "75"}, Celle(form.DataGridDichiaratoPercepito, 2, 1, 2, 3))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub CriteriSumsEachCriterionByAmbito()
+        Using db = Indagine()
+            Apri(Function(a) a.CriteriToolStripMenuItem)
+            Dim form = AlvoTra.My.MyProject.Forms.FormReportCriteri
+            ' Efficacia-equita, didattico: items 1 and 16.
+            Assert.Equal({"8", "6", "75"}, Celle(form.DataGridAmbiti, 1, 1, 2, 3))
+            ' Efficienza-funzionalita: organizzativo item 2, culturale item 24.
+            Assert.Equal({"3", "3", "100"}, Celle(form.DataGridAmbiti, 7, 1, 2, 3))
+            Assert.Equal({"4", "2", "50"}, Celle(form.DataGridAmbiti, 8, 1, 2, 3))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub DichiaratoPercepitoSumsEachGroupByAmbito()
+        Using db = Indagine()
+            Apri(Function(a) a.DichiaratoPercepitoToolStripMenuItem)
+            Dim form = AlvoTra.My.MyProject.Forms.FormReportDichiaratoPercepito
+            ' Dichiarato (AD): didattico item 1, organizzativo item 2, total 6 of 7.
+            Assert.Equal({"4", "3", "75"}, Celle(form.DataGridAmbiti, 1, 1, 2, 3))
+            Assert.Equal({"3", "3", "100"}, Celle(form.DataGridAmbiti, 2, 1, 2, 3))
+            Assert.Equal({"7", "6", "86"}, Celle(form.DataGridAmbiti, 4, 1, 2, 3))
+            ' Percezione utenti (QAPC1, ISDis): didattico item 16.
+            Assert.Equal({"4", "3", "75"}, Celle(form.DataGridAmbiti, 6, 1, 2, 3))
+        End Using
+    End Sub
+
+    ' The didactic factors are 1 to 9: item 1 scores factor 1, item 16 factor 7 (Percezione
+    ' utenti in the Dichiarato / percepito grid).
+    <Fact>
+    Public Sub QualitaDidatticoScoresFactorsOneToNine()
+        Using db = Indagine()
+            Apri(Function(a) a.FattoriDiQualitàAmbitoDidatticoToolStripMenuItem)
+            Dim form = AlvoTra.My.MyProject.Forms.FormReportQualitaDidattico
+            Assert.Equal(9, form.DataGridGenerale.Rows.Count)
+            Assert.Equal({"1", "4", "3", "75"}, Celle(form.DataGridGenerale, 0, 0, 2, 3, 4))
+            Assert.Equal({"7", "4", "3", "75"}, Celle(form.DataGridGenerale, 6, 0, 2, 3, 4))
+            Assert.Equal({"0", "0", "0", "4", "3", "75"}, Celle(form.DataGridDichiaratoPercepito, 6, 2, 3, 4, 5, 6, 7))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub QualitaOrganizzativoScoresFactorsTenToSeventeen()
+        Using db = Indagine()
+            Apri(Function(a) a.FattoriDiQualitàAmbitoOrganizzativoToolStripMenuItem)
+            Dim form = AlvoTra.My.MyProject.Forms.FormReportQualitaOrganizzativo
+            Assert.Equal(8, form.DataGridGenerale.Rows.Count)
+            Assert.Equal({"10", "3", "3", "100"}, Celle(form.DataGridGenerale, 0, 0, 2, 3, 4))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub QualitaCulturaleScoresFactorsFromEighteen()
+        Using db = Indagine()
+            Apri(Function(a) a.FattoriDiQualitàAmbitoCulturaleProfessionaleToolStripMenuItem)
+            Dim form = AlvoTra.My.MyProject.Forms.FormReportQualitaCulturale
+            Assert.Equal(7, form.DataGridGenerale.Rows.Count)
+            Assert.Equal({"18", "4", "2", "50"}, Celle(form.DataGridGenerale, 0, 0, 2, 3, 4))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub QualitaTotaleScoresEveryFactor()
+        Using db = Indagine()
+            Apri(Function(a) a.FattoriDiQualitàToolStripMenuItem)
+            Dim form = AlvoTra.My.MyProject.Forms.FormReportQualitaTotale
+            Assert.Equal(24, form.DataGridGenerale.Rows.Count)
+            Assert.Equal({"1", "4", "3", "75"}, Celle(form.DataGridGenerale, 0, 0, 2, 3, 4))
+            Assert.Equal({"10", "3", "3", "100"}, Celle(form.DataGridGenerale, 9, 0, 2, 3, 4))
+            Assert.Equal({"18", "4", "2", "50"}, Celle(form.DataGridGenerale, 17, 0, 2, 3, 4))
+        End Using
+    End Sub
+
+End Class
