@@ -32,6 +32,18 @@ Public Class ReportTests
         Return Application.OpenForms.Cast(Of Form).Single(Function(f) f.Name.StartsWith("FormReport"))
     End Function
 
+    ' The user clicks the button cell of a grid row.
+    Private Shared Sub Premi(ByVal griglia As DataGridView, ByVal colonna As Integer, ByVal riga As Integer)
+        GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(griglia, {New DataGridViewCellEventArgs(colonna, riga)})
+        Application.DoEvents()
+    End Sub
+
+    ' A column of the sheet that the last export opened, without its header.
+    Private Shared Function Esportati(ByVal colonna As Integer) As String()
+        Dim foglio = CalcDocumento.Aperti.Last().Foglio
+        Return foglio.Posizioni().Where(Function(p) p.X = colonna AndAlso p.Y > 0).Select(Function(p) foglio.Testo(p)).ToArray()
+    End Function
+
     ' The cells of a grid row as the screen shows them.
     Private Shared Function Celle(ByVal griglia As DataGridView, ByVal riga As Integer, ByVal ParamArray colonne() As Integer) As String()
         Return colonne.Select(Function(c) CStr(griglia.Rows(riga).Cells(c).FormattedValue)).ToArray()
@@ -46,6 +58,10 @@ Public Class ReportTests
             Assert.Equal({"AD", "3", "2", "1", "67"}, Celle(form.DataGridDatiCompilazione, 0, 0, 1, 2, 3, 4))
             ' QAPC1 over both schools: 6 recipients, 2 filled in.
             Assert.Equal({"QAPC1", "6", "2", "0", "33"}, Celle(form.DataGridDatiCompilazione, 7, 0, 1, 2, 3, 4))
+            ' The comparison: the institute, then each school (QAPC1: 1 of 3 at each).
+            Dim confronto = form.ZGC_PercentualeConfronto.GraphPane.CurveList
+            Assert.Equal(3, confronto.Count)
+            Assert.Equal({67.0, 33.0, 33.0}, confronto.Select(Function(c) Math.Round(c.Points(If(c Is confronto(0), 0, 7)).Y)).ToArray())
         End Using
     End Sub
 
@@ -145,6 +161,139 @@ Public Class ReportTests
             Assert.Equal({"1", "4", "3", "75"}, Celle(form.DataGridGenerale, 0, 0, 2, 3, 4))
             Assert.Equal({"10", "3", "3", "100"}, Celle(form.DataGridGenerale, 9, 0, 2, 3, 4))
             Assert.Equal({"18", "4", "2", "50"}, Celle(form.DataGridGenerale, 17, 0, 2, 3, 4))
+        End Using
+    End Sub
+
+    ' A school's view counts its own rows and the institute's (CodiceScuola 0): didactic
+    ' efficacia-equita is item 1 (3) plus item 16 (2 at school 1, 4 at school 2).
+    <Fact>
+    Public Sub SchoolViewCountsTheInstituteRows()
+        Using db = Indagine()
+            Apri(Function(a) a.AmbitiToolStripMenuItem)
+            Dim form = AlvoTra.My.MyProject.Forms.FormReportAmbiti
+
+            form.RadioButtonScuole.PerformClick()
+            Assert.True(form.ScuoleDataGridView.Visible)
+            Assert.Equal({"8", "5"}, Celle(form.DataGridCriteri, 1, 1, 2))
+            form.ScuoleDataGridView.CurrentCell = form.ScuoleDataGridView.Rows(1).Cells(1)
+            Assert.Equal({"8", "7"}, Celle(form.DataGridCriteri, 1, 1, 2))
+            form.RadioButtonIstituto.PerformClick()
+            Assert.Equal({"8", "6"}, Celle(form.DataGridCriteri, 1, 1, 2))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ReimpostaLeavesOutUncheckedInstruments()
+        Using db = Indagine()
+            Apri(Function(a) a.AmbitiToolStripMenuItem)
+            Dim form = AlvoTra.My.MyProject.Forms.FormReportAmbiti
+
+            form.CheckedListBoxStrumenti.SetItemChecked(form.CheckedListBoxStrumenti.Items.IndexOf("AD"), False)
+            form.ButtonReimposta.PerformClick()
+
+            Assert.Equal({"4", "3", "75"}, Celle(form.DataGridCriteri, 1, 1, 2, 3))
+            Assert.Equal({"8", "5"}, Celle(form.DataGridCriteri, 19, 1, 2))
+        End Using
+    End Sub
+
+    ' 4.4: the group exports list IDSGA with Dichiarato and QPSegr with Percezione operatori, as
+    ' the totals do; 4.1: after an export the totals still cover every item.
+    <Fact>
+    Public Sub GroupExportsMatchTheTotalsAndLeaveThemWhole()
+        Using db = Indagine()
+            Apri(Function(a) a.AmbitiToolStripMenuItem)
+            Dim form = AlvoTra.My.MyProject.Forms.FormReportAmbiti
+
+            Premi(form.DataGridDichiaratoPercepito, 4, 1)
+            Assert.Equal({"AD", "AD", "IDS", "IFS", "IDSGA"}, Esportati(4))
+            Premi(form.DataGridDichiaratoPercepito, 4, 3)
+            Assert.Contains("QPSegr", Esportati(4))
+            form.ButtonReimposta.PerformClick()
+
+            Assert.Equal({"15", "11", "73"}, Celle(form.DataGridCriteri, 19, 1, 2, 3))
+        End Using
+    End Sub
+
+    ' 4.2: factor 18's button exports factor 18's items; 4.1: the form's range is put back.
+    <Fact>
+    Public Sub CulturaleExportListsTheRowsFactor()
+        Using db = Indagine()
+            Apri(Function(a) a.FattoriDiQualitàAmbitoCulturaleProfessionaleToolStripMenuItem)
+            Dim form = AlvoTra.My.MyProject.Forms.FormReportQualitaCulturale
+
+            Premi(form.DataGridGenerale, 5, 0)
+
+            Assert.Equal({"3 - 1", "24", "52"}, Esportati(0))
+            Assert.Equal({"2"}, Esportati(6))
+            Assert.Equal("FattoreQualita > 17", form.ElencoCompletoItemBindingSource.Filter)
+        End Using
+    End Sub
+
+    ' 4.3: the Totale block's culturale row exports the culturale items only; 4.5: an unanswered
+    ' item leaves its Punteggio empty and the export goes on.
+    <Fact>
+    Public Sub DichiaratoPercepitoExportsEachRowsItems()
+        Using db = Indagine()
+            Apri(Function(a) a.DichiaratoPercepitoToolStripMenuItem)
+            Dim form = AlvoTra.My.MyProject.Forms.FormReportDichiaratoPercepito
+
+            Premi(form.DataGridAmbiti, 4, 18)
+            Assert.Equal(Enumerable.Repeat("C", CInt(db.Scalar("SELECT COUNT(*) FROM ElencoCompletoItem WHERE Ambito = 'C'"))), Esportati(1))
+            Premi(form.DataGridCriteri, 4, 16)
+            Assert.Equal(db.Scalar("SELECT COUNT(*) FROM ElencoCompletoItem WHERE Criterio IN ('ef', 'eq')"), CLng(Esportati(0).Length))
+            Assert.Equal({"3", "3"}, Esportati(6))
+        End Using
+    End Sub
+
+    ' 4.6: the quality factors' Dichiarato / percepito chart shows its value labels; Chiudi brings
+    ' FormAvvio back.
+    <Fact>
+    Public Sub QualityChartsLabelTheirBars()
+        Using db = Indagine()
+            Dim voci As Func(Of FormAvvio, ToolStripMenuItem)() = {
+                Function(a) a.FattoriDiQualitàAmbitoDidatticoToolStripMenuItem, Function(a) a.FattoriDiQualitàAmbitoOrganizzativoToolStripMenuItem,
+                Function(a) a.FattoriDiQualitàAmbitoCulturaleProfessionaleToolStripMenuItem, Function(a) a.FattoriDiQualitàToolStripMenuItem}
+            For Each voce In voci
+                Dim form = Apri(voce)
+                Dim grafico As ZedGraph.ZedGraphControl = form.Controls.Find("ZGC_DichiaratoPercepito", True).Single()
+                Assert.NotEmpty(grafico.GraphPane.GraphObjList.OfType(Of ZedGraph.TextObj)())
+                form.Close()
+                Application.DoEvents()
+                Assert.True(AlvoTra.My.MyProject.Forms.FormAvvio.Visible)
+            Next
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub StampaGraficoSavesTheChart()
+        Using db = Indagine(), utente As New Utente(Path.Combine(db.Folder, "grafico.png"))
+            Apri(Function(a) a.CriteriToolStripMenuItem)
+            Dim form = AlvoTra.My.MyProject.Forms.FormReportCriteri
+            form.TabControl1.SelectedTab = form.TabPageDichiaratoPercepito
+
+            form.GraficoToolStripMenuItem.PerformClick()
+
+            Assert.True(New FileInfo(Path.Combine(db.Folder, "grafico.png")).Length > 0)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub StampaDatiPrintsTheGrid()
+        Dim cartella = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
+        Directory.CreateDirectory(cartella)
+        Dim prima = Directory.GetFiles(cartella).Length
+        Using db = Indagine()
+            Apri(Function(a) a.DatiGeneraliToolStripMenuItem)
+            Dim form = AlvoTra.My.MyProject.Forms.FormReportDatiGenerali
+            form.TabControl1.SelectedTab = form.TabPageAmbiti
+
+            form.DatiToolStripMenuItem.PerformClick()
+
+            Dim limite = Date.Now.AddSeconds(15)
+            Do While Directory.GetFiles(cartella).Length = prima AndAlso Date.Now < limite
+                Threading.Thread.Sleep(200)
+            Loop
+            Assert.Equal(prima + 1, Directory.GetFiles(cartella).Length)
         End Using
     End Sub
 

@@ -811,6 +811,7 @@ Public Class FormReportAmbiti
                 ii = ii + 1
             End If
         Next
+        ElencoCompletoItemBindingSource.RemoveFilter() ' Puts back the form's own list: the totals iterate it too
     End Sub
 
     ''' <summary>
@@ -841,19 +842,19 @@ Public Class FormReportAmbiti
             Case 1, 6, 11
                 ' Rows 1, 6 and 11 export instruments of the first group, rows 2, 7 and 12 the
                 ' second, rows 3, 8 and 13 the third.
-                Filtro = Filtro & " and (Strumento = 'AD' or Strumento = 'IDS' or Strumento = 'IFS')"
+                Filtro = Filtro & " and (Strumento = 'AD' or Strumento = 'IDS' or Strumento = 'IFS' or Strumento = 'IDSGA')"
             Case 2, 7, 12
-                Filtro = Filtro & " and (Strumento = 'FgS' or Strumento = 'QAPC1' or Strumento = 'QAPC2' or Strumento = 'TAPC' or Strumento = 'ISDis' or Strumento = 'QGDis' or Strumento = 'QGR' or Strumento = 'QG')"
+                Filtro = Filtro & " and (Strumento = 'FgS' or Strumento = 'QAPC1' or Strumento = 'QAPC2' or Strumento = 'TAPC' or Strumento = 'ISDis' or Strumento = 'QGDis' or Strumento = 'QG')"
             Case 3, 8, 13
-                Filtro = Filtro & " and (Strumento = 'FgD' or Strumento = 'QAE' or Strumento = 'QCS' or Strumento = 'QDC' or Strumento = 'QDSost')"
+                Filtro = Filtro & " and (Strumento = 'FgD' or Strumento = 'QPSegr' or Strumento = 'QAE' or Strumento = 'QCS' or Strumento = 'QDC' or Strumento = 'QDSost')"
             Case 15, 19
                 Filtro = ""
             Case 16
-                Filtro = "Strumento = 'AD' or Strumento = 'IDS' or Strumento = 'IFS'"
+                Filtro = "Strumento = 'AD' or Strumento = 'IDS' or Strumento = 'IFS' or Strumento = 'IDSGA'"
             Case 17
-                Filtro = "Strumento = 'FgS' or Strumento = 'QAPC1' or Strumento = 'QAPC2' or Strumento = 'TAPC' or Strumento = 'ISDis' or Strumento = 'QGDis' or Strumento = 'QGR' or Strumento = 'QG'"
+                Filtro = "Strumento = 'FgS' or Strumento = 'QAPC1' or Strumento = 'QAPC2' or Strumento = 'TAPC' or Strumento = 'ISDis' or Strumento = 'QGDis' or Strumento = 'QG'"
             Case 18
-                Filtro = "Strumento = 'FgD' or Strumento = 'QAE' or Strumento = 'QCS' or Strumento = 'QDC' or Strumento = 'QDSost'"
+                Filtro = "Strumento = 'FgD' or Strumento = 'QPSegr' or Strumento = 'QAE' or Strumento = 'QCS' or Strumento = 'QDC' or Strumento = 'QDSost'"
         End Select
 
         ControllaPresenzaOpenOffice()
@@ -919,6 +920,7 @@ Public Class FormReportAmbiti
 
             End If
         Next
+        ElencoCompletoItemBindingSource.RemoveFilter() ' Puts back the form's own list: the totals iterate it too
 
 
     End Sub

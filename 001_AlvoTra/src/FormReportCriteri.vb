@@ -752,6 +752,7 @@ Public Class FormReportCriteri
                 End Try
             End If
         Next
+        Me.ElencoCompletoItemBindingSource.RemoveFilter() ' Puts back the form's own list: the totals iterate it too
     End Sub
     Private Sub DataGridDichiaratoPercepito_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridDichiaratoPercepito.CellContentClick
         Dim FiltroSQL_Righe As String
@@ -780,19 +781,19 @@ Public Class FormReportCriteri
             Case 0, 4, 5, 9, 10, 14
                 FiltroSQL_Colonne = FiltroSQL_Righe
             Case 1, 6, 11
-                FiltroSQL_Colonne = FiltroSQL_Righe & " and (Strumento = 'AD' or Strumento = 'IDS' or Strumento = 'IFS')"
+                FiltroSQL_Colonne = FiltroSQL_Righe & " and (Strumento = 'AD' or Strumento = 'IDS' or Strumento = 'IFS' or Strumento = 'IDSGA')"
             Case 2, 7, 12
-                FiltroSQL_Colonne = FiltroSQL_Righe & " and (Strumento = 'FgS' or Strumento = 'QAPC1' or Strumento = 'QAPC2' or Strumento = 'TAPC' or Strumento = 'ISDis' or Strumento = 'QGDis' or Strumento = 'QGR' or Strumento = 'QG')"
+                FiltroSQL_Colonne = FiltroSQL_Righe & " and (Strumento = 'FgS' or Strumento = 'QAPC1' or Strumento = 'QAPC2' or Strumento = 'TAPC' or Strumento = 'ISDis' or Strumento = 'QGDis' or Strumento = 'QG')"
             Case 3, 8, 13
-                FiltroSQL_Colonne = FiltroSQL_Righe & " and (Strumento = 'FgD' or Strumento = 'QAE' or Strumento = 'QCS' or Strumento = 'QDC' or Strumento = 'QDSost')"
+                FiltroSQL_Colonne = FiltroSQL_Righe & " and (Strumento = 'FgD' or Strumento = 'QPSegr' or Strumento = 'QAE' or Strumento = 'QCS' or Strumento = 'QDC' or Strumento = 'QDSost')"
             Case 15, 19
                 FiltroSQL_Colonne = ""
             Case 16
-                FiltroSQL_Colonne = "Strumento = 'AD' or Strumento = 'IDS' or Strumento = 'IFS'"
+                FiltroSQL_Colonne = "Strumento = 'AD' or Strumento = 'IDS' or Strumento = 'IFS' or Strumento = 'IDSGA'"
             Case 17
-                FiltroSQL_Colonne = "Strumento = 'FgS' or Strumento = 'QAPC1' or Strumento = 'QAPC2' or Strumento = 'TAPC' or Strumento = 'ISDis' or Strumento = 'QGDis' or Strumento = 'QGR' or Strumento = 'QG'"
+                FiltroSQL_Colonne = "Strumento = 'FgS' or Strumento = 'QAPC1' or Strumento = 'QAPC2' or Strumento = 'TAPC' or Strumento = 'ISDis' or Strumento = 'QGDis' or Strumento = 'QG'"
             Case 18
-                FiltroSQL_Colonne = "Strumento = 'FgD' or Strumento = 'QAE' or Strumento = 'QCS' or Strumento = 'QDC' or Strumento = 'QDSost'"
+                FiltroSQL_Colonne = "Strumento = 'FgD' or Strumento = 'QPSegr' or Strumento = 'QAE' or Strumento = 'QCS' or Strumento = 'QDC' or Strumento = 'QDSost'"
         End Select
 
         ControllaPresenzaOpenOffice()
@@ -847,6 +848,7 @@ Public Class FormReportCriteri
                 End Try
             End If
         Next
+        Me.ElencoCompletoItemBindingSource.RemoveFilter() ' Puts back the form's own list: the totals iterate it too
     End Sub
 
     Private Sub DatiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DatiToolStripMenuItem.Click

@@ -653,14 +653,14 @@ Public Class FormReportDichiaratoPercepito
         ' The block picks the instrument group whose items are listed.
         Select Case e.RowIndex
             Case 0, 1, 2, 3, 4
-                sFiltro = "(Strumento = 'AD' or Strumento = 'IDS' or Strumento = 'IFS')"
+                sFiltro = "(Strumento = 'AD' or Strumento = 'IDS' or Strumento = 'IFS' or Strumento = 'IDSGA')"
             Case 5, 6, 7, 8, 9
-                sFiltro = "(Strumento = 'FgS' or Strumento = 'QAPC1' or Strumento = 'QAPC2' or Strumento = 'TAPC' or Strumento = 'ISDis' or Strumento = 'QGDis' or Strumento = 'QGR' or Strumento = 'QG')"
+                sFiltro = "(Strumento = 'FgS' or Strumento = 'QAPC1' or Strumento = 'QAPC2' or Strumento = 'TAPC' or Strumento = 'ISDis' or Strumento = 'QGDis' or Strumento = 'QG')"
             Case 10, 11, 12, 13, 14
-                sFiltro = "(Strumento = 'FgD' or Strumento = 'QAE' or Strumento = 'QCS' or Strumento = 'QDC' or Strumento = 'QDSost')"
+                sFiltro = "(Strumento = 'FgD' or Strumento = 'QPSegr' or Strumento = 'QAE' or Strumento = 'QCS' or Strumento = 'QDC' or Strumento = 'QDSost')"
         End Select
         ' A detail row narrows by ambito. Header and block total rows keep only the instrument
-        ' filter. Rows 15, 18 and 19 end with an empty filter, which lists every item.
+        ' filter. Rows 15 and 19 end with an empty filter, which lists every item.
         Select Case e.RowIndex
             Case 1, 6, 11
                 sFiltro = sFiltro & "and (Ambito = 'D')"
@@ -674,6 +674,8 @@ Public Class FormReportDichiaratoPercepito
                 sFiltro = "Ambito = 'D'"
             Case 17
                 sFiltro = "Ambito = 'O'"
+            Case 18
+                sFiltro = "Ambito = 'C'"
         End Select
 
         ' The presence check must run before any sheet is created.
@@ -732,6 +734,7 @@ Public Class FormReportDichiaratoPercepito
                 Try : Catch Exc As Exception : End Try
             End If
         Next
+        ElencoCompletoItemBindingSource.RemoveFilter() ' Puts back the form's own list: the totals iterate it too
     End Sub
 
     Private Sub DataGridCriteri_CellContentClick(ByVal sender As System.Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridCriteri.CellContentClick
@@ -742,11 +745,11 @@ Public Class FormReportDichiaratoPercepito
         Dim sFiltro As String = ""
         Select Case e.RowIndex
             Case 0, 1, 2, 3, 4
-                sFiltro = "(Strumento = 'AD' or Strumento = 'IDS' or Strumento = 'IFS')"
+                sFiltro = "(Strumento = 'AD' or Strumento = 'IDS' or Strumento = 'IFS' or Strumento = 'IDSGA')"
             Case 5, 6, 7, 8, 9
-                sFiltro = "(Strumento = 'FgS' or Strumento = 'QAPC1' or Strumento = 'QAPC2' or Strumento = 'TAPC' or Strumento = 'ISDis' or Strumento = 'QGDis' or Strumento = 'QGR' or Strumento = 'QG')"
+                sFiltro = "(Strumento = 'FgS' or Strumento = 'QAPC1' or Strumento = 'QAPC2' or Strumento = 'TAPC' or Strumento = 'ISDis' or Strumento = 'QGDis' or Strumento = 'QG')"
             Case 10, 11, 12, 13, 14
-                sFiltro = "(Strumento = 'FgD' or Strumento = 'QAE' or Strumento = 'QCS' or Strumento = 'QDC' or Strumento = 'QDSost')"
+                sFiltro = "(Strumento = 'FgD' or Strumento = 'QPSegr' or Strumento = 'QAE' or Strumento = 'QCS' or Strumento = 'QDC' or Strumento = 'QDSost')"
         End Select
         Select Case e.RowIndex
             Case 1, 6, 11
@@ -761,6 +764,8 @@ Public Class FormReportDichiaratoPercepito
                 sFiltro = "Criterio = 'ef' or Criterio = 'eq'"
             Case 17
                 sFiltro = "Criterio = 'ez' or Criterio = 'fz'"
+            Case 18
+                sFiltro = "Criterio = 'rl' or Criterio = 'sg'"
         End Select
 
         ModuloOpenoffice.ControllaPresenzaOpenOffice()
@@ -807,11 +812,12 @@ Public Class FormReportDichiaratoPercepito
                 ModuloOpenoffice.ScriviCellaSinistra(3, RigaExcel, ElencoCompletoItemBindingSource.Item(i)("VariabileOperativa") & "")
                 ModuloOpenoffice.ScriviCellaCentro(4, RigaExcel, ElencoCompletoItemBindingSource.Item(i)("Strumento") & "")
                 ModuloOpenoffice.ScriviCellaNumero(5, RigaExcel, ElencoCompletoItemBindingSource.Item(i)("PunteggioDomanda") & "")
-                ModuloOpenoffice.ScriviCellaNumero(6, RigaExcel, ElencoCompletoItemBindingSource.Item(i)("PunteggioRisposteDep") & "")
+                If Not IsDBNull(ElencoCompletoItemBindingSource.Item(i)("PunteggioRisposteDep")) Then ModuloOpenoffice.ScriviCellaNumero(6, RigaExcel, ElencoCompletoItemBindingSource.Item(i)("PunteggioRisposteDep") & "")
                 RigaExcel = RigaExcel + 1
                 Try : Catch Exc As Exception : End Try
             End If
         Next
+        ElencoCompletoItemBindingSource.RemoveFilter() ' Puts back the form's own list: the totals iterate it too
     End Sub
 
     Private Sub DatiToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles DatiToolStripMenuItem.Click

@@ -483,7 +483,6 @@ Public Class FormReportQualitaCulturale
             .YAxis.Title.IsVisible = False
 
 
-            ZedGraph.BarItem.CreateBarLabels(ZGC_DichiaratoPercepito.GraphPane, True, "f0", "Arial", 6, Drawing.Color.Black, False, False, False)
 
         End With
 
@@ -491,6 +490,7 @@ Public Class FormReportQualitaCulturale
         AggiungiBarre2(ColoriBarre(8), "Percepito utenti", 2)
         AggiungiBarre2(ColoriBarre(9), "Percepito operatori", 3)
         AggiungiBarre2(ColoriBarre(2), "Totale", 4)
+        ZedGraph.BarItem.CreateBarLabels(ZGC_DichiaratoPercepito.GraphPane, True, "f0", "Arial", 6, Drawing.Color.Black, False, False, False)
 
         ZGC_DichiaratoPercepito.Visible = True
 
@@ -616,7 +616,7 @@ Public Class FormReportQualitaCulturale
 
         Dim autorizzazione As Boolean
 
-        Dim FiltroRb As String = "FattoreQualita = " & e.RowIndex + 24
+        Dim FiltroRb As String = "FattoreQualita = " & e.RowIndex + 18
 
         ControllaPresenzaOpenOffice()
 
@@ -724,6 +724,7 @@ Public Class FormReportQualitaCulturale
             End If
 
         Next
+        ElencoCompletoItemBindingSource.Filter = "FattoreQualita > " & 17 ' Puts back the form's own list: the totals iterate it too
 
 
     End Sub

@@ -365,12 +365,11 @@ Public Class FormReportQualitaDidattico
         myPane1.XAxis.Title.IsVisible = False
         myPane1.YAxis.Title.IsVisible = False
 
-        BarItem.CreateBarLabels(myPane1, True, "f0", "Arial", 6, Color.Black, False, False, False)
-
         AggiungiBarre2(Colori(4), "Dichiarato", 1)
         AggiungiBarre2(Colori(8), "Percepito utenti", 2)
         AggiungiBarre2(Colori(9), "Percepito operatori", 3)
         AggiungiBarre2(Colori(2), "Totale", 4)
+        BarItem.CreateBarLabels(myPane1, True, "f0", "Arial", 6, Color.Black, False, False, False)
 
         ZGC_DichiaratoPercepito.Visible = True
 
@@ -484,7 +483,7 @@ Public Class FormReportQualitaDidattico
         ScriviCellaCentro(6, iRiga, "Punteggio")
         iRiga = iRiga + 1
 
-        ' This narrows the items to the clicked factor and replaces the filter set at load.
+        ' This narrows the items to the clicked factor; the filter set at load is put back at the end.
         ElencoCompletoItemBindingSource.RemoveFilter()
         ElencoCompletoItemBindingSource.Filter = Filtro
 
@@ -553,6 +552,7 @@ Public Class FormReportQualitaDidattico
 
             End If
         Next
+        ElencoCompletoItemBindingSource.Filter = "FattoreQualita < " & 10 ' Puts back the form's own list: the totals iterate it too
 
     End Sub
 

@@ -437,12 +437,12 @@ Public Class FormReportQualitaOrganizzativo
         myPane.YAxis.Scale.Max = 100
         myPane.XAxis.Title.IsVisible = False
         myPane.YAxis.Title.IsVisible = False
-        BarItem.CreateBarLabels(myPane, True, "f0", "Arial", 6, Color.Black, False, False, False)
 
         AggiungiBarre2(coloritab(4), "Dichiarato", 1)
         AggiungiBarre2(coloritab(8), "Percepito utenti", 2)
         AggiungiBarre2(coloritab(9), "Percepito operatori", 3)
         AggiungiBarre2(coloritab(2), "Totale", 4)
+        BarItem.CreateBarLabels(myPane, True, "f0", "Arial", 6, Color.Black, False, False, False)
 
 
         ZGC_DichiaratoPercepito.Visible = True

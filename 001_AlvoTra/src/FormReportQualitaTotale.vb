@@ -392,13 +392,12 @@ Public Class FormReportQualitaTotale
         Grafico2.XAxis.Title.IsVisible = False
         Grafico2.YAxis.Title.IsVisible = False
 
-        'definisco le labels
-        ZedGraph.BarItem.CreateBarLabels(Grafico2, True, "f0", "Arial", 6, Color.Black, False, False, False)
-
         Call AggiungiBarre2(ColoriBarra(4), "Dichiarato", 1)
         Call AggiungiBarre2(ColoriBarra(8), "Percepito utenti", 2)
         Call AggiungiBarre2(ColoriBarra(9), "Percepito operatori", 3)
         Call AggiungiBarre2(ColoriBarra(2), "Totale", 4)
+        'definisco le labels
+        ZedGraph.BarItem.CreateBarLabels(Grafico2, True, "f0", "Arial", 6, Color.Black, False, False, False)
 
         Me.ZGC_DichiaratoPercepito.Visible = True
 
@@ -593,6 +592,7 @@ Public Class FormReportQualitaTotale
                 RigaCorrente += 1
             End If
         Next
+        Me.ElencoCompletoItemBindingSource.RemoveFilter() ' Puts back the form's own list: the totals iterate it too
 
     End Sub
 
