@@ -14,6 +14,7 @@ Public Class FormReportCriteri
 
     Private Sub FormReport_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
         Me.DatiElaboratiBindingSource.DataMember = "ElencoCompletoItem_DatiElaborati" ' Mono drops a relation DataMember set during InitializeComponent
+        Me.ZGC_Ambiti.Parent = Nothing : Me.ZGC_Ambiti.Parent = Me.Panel2 ' Mono leaves the window of a chart hidden by the designer off the form: re-parenting shows it
         ' The wait cursor stays until the first totals finish in ImpostaPunteggiTotali, after
         ' Shown.
         Me.Cursor = Cursors.WaitCursor

@@ -27,6 +27,7 @@ Public Class FormReportDichiaratoPercepito
 
     Private Sub FormReport_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.DatiElaboratiBindingSource.DataMember = "ElencoCompletoItem_DatiElaborati" ' Mono drops a relation DataMember set during InitializeComponent
+        Me.ZGC_Ambiti.Parent = Nothing : Me.ZGC_Ambiti.Parent = Me.Panel2 ' Mono leaves the window of a chart hidden by the designer off the form: re-parenting shows it
         ' The wait cursor stays on until the end of ImpostaPunteggiTotali, which is where it is
         ' reset.
         Me.Cursor = Cursors.WaitCursor

@@ -17,6 +17,7 @@ Public Class FormReportQualitaCulturale
 
     Private Sub FormReport_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.DatiElaboratiBindingSource.DataMember = "ElencoCompletoItem_DatiElaborati" ' Mono drops a relation DataMember set during InitializeComponent
+        Me.ZGC_Generale.Parent = Nothing : Me.ZGC_Generale.Parent = Me.Panel2 ' Mono leaves the window of a chart hidden by the designer off the form: re-parenting shows it
 
         ' recupera gli elenchi
         Me.FattoriQualitaTableAdapter.Fill(Me.ReportDataSet.FattoriQualita)

@@ -16,6 +16,7 @@ Public Class FormReportQualitaDidattico
 
     Private Sub FormReport_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Me.DatiElaboratiBindingSource.DataMember = "ElencoCompletoItem_DatiElaborati" ' Mono drops a relation DataMember set during InitializeComponent
+        Me.ZGC_Generale.Parent = Nothing : Me.ZGC_Generale.Parent = Me.Panel2 ' Mono leaves the window of a chart hidden by the designer off the form: re-parenting shows it
         FattoriQualitaTableAdapter.Fill(Me.ReportDataSet.FattoriQualita)
         Me.Cursor = Cursors.WaitCursor
         DatiElaboratiTableAdapter.Fill(Me.ReportDataSet.DatiElaborati)

@@ -23,6 +23,7 @@ Public Class FormReportQualitaOrganizzativo
 
     Private Sub FormReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Me.DatiElaboratiBindingSource.DataMember = "ElencoCompletoItem_DatiElaborati" ' Mono drops a relation DataMember set during InitializeComponent
+        Me.ZGC_Generale.Parent = Nothing : Me.ZGC_Generale.Parent = Me.Panel2 ' Mono leaves the window of a chart hidden by the designer off the form: re-parenting shows it
 
         FattoriQualitaTableAdapter.Fill(ReportDataSet.FattoriQualita)
 

@@ -19,6 +19,7 @@ Public Class FormReportQualitaTotale
 
     Private Sub FormReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
         Me.DatiElaboratiBindingSource.DataMember = "ElencoCompletoItem_DatiElaborati" ' Mono drops a relation DataMember set during InitializeComponent
+        Me.ZGC_Generale.Parent = Nothing : Me.ZGC_Generale.Parent = Me.Panel2 ' Mono leaves the window of a chart hidden by the designer off the form: re-parenting shows it
         Me.FattoriQualitaTableAdapter.Fill(Me.ReportDataSet.FattoriQualita)
         'carico i dati da elaborare
         Me.Cursor = Cursors.WaitCursor
