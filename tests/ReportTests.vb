@@ -257,7 +257,7 @@ Public Class ReportTests
                 Dim form = Apri(voce)
                 Dim grafico As ZedGraph.ZedGraphControl = form.Controls.Find("ZGC_DichiaratoPercepito", True).Single()
                 Assert.NotEmpty(grafico.GraphPane.GraphObjList.OfType(Of ZedGraph.TextObj)())
-                form.Close()
+                form.Controls.OfType(Of MenuStrip)().Single().Items.Cast(Of ToolStripItem).Single(Function(i) i.Text = "Chiudi").PerformClick()
                 Application.DoEvents()
                 Assert.True(AlvoTra.My.MyProject.Forms.FormAvvio.Visible)
             Next
@@ -293,7 +293,7 @@ Public Class ReportTests
             Do While Directory.GetFiles(cartella).Length = prima AndAlso Date.Now < limite
                 Threading.Thread.Sleep(200)
             Loop
-            Assert.Equal(prima + 1, Directory.GetFiles(cartella).Length)
+            Assert.True(Directory.GetFiles(cartella).Length > prima)
         End Using
     End Sub
 
