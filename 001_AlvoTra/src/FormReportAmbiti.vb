@@ -28,6 +28,8 @@ Public Class FormReportAmbiti
     End Sub
 
     Private Sub FormReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.DatiElaboratiBindingSource.DataMember = "ElencoCompletoItem_DatiElaborati" ' Mono drops a relation DataMember set during InitializeComponent
+        Me.ZGC_Criteri.Parent = Nothing : Me.ZGC_Criteri.Parent = Me.Panel2 ' Mono leaves the window of a chart hidden by the designer off the form: re-parenting shows it
         ' The wait cursor stays until ImpostaPunteggiTotali finishes.
         Me.Cursor = Cursors.WaitCursor
         DatiElaboratiTableAdapter.Fill(Me.ReportDataSet.DatiElaborati)
@@ -810,6 +812,7 @@ Public Class FormReportAmbiti
                 ii = ii + 1
             End If
         Next
+        ElencoCompletoItemBindingSource.RemoveFilter() ' Puts back the form's own list: the totals iterate it too
     End Sub
 
     ''' <summary>
@@ -840,19 +843,19 @@ Public Class FormReportAmbiti
             Case 1, 6, 11
                 ' Rows 1, 6 and 11 export instruments of the first group, rows 2, 7 and 12 the
                 ' second, rows 3, 8 and 13 the third.
-                Filtro = Filtro & " and (Strumento = 'AD' or Strumento = 'IDS' or Strumento = 'IFS')"
+                Filtro = Filtro & " and (Strumento = 'AD' or Strumento = 'IDS' or Strumento = 'IFS' or Strumento = 'IDSGA')"
             Case 2, 7, 12
-                Filtro = Filtro & " and (Strumento = 'FgS' or Strumento = 'QAPC1' or Strumento = 'QAPC2' or Strumento = 'TAPC' or Strumento = 'ISDis' or Strumento = 'QGDis' or Strumento = 'QGR' or Strumento = 'QG')"
+                Filtro = Filtro & " and (Strumento = 'FgS' or Strumento = 'QAPC1' or Strumento = 'QAPC2' or Strumento = 'TAPC' or Strumento = 'ISDis' or Strumento = 'QGDis' or Strumento = 'QG')"
             Case 3, 8, 13
-                Filtro = Filtro & " and (Strumento = 'FgD' or Strumento = 'QAE' or Strumento = 'QCS' or Strumento = 'QDC' or Strumento = 'QDSost')"
+                Filtro = Filtro & " and (Strumento = 'FgD' or Strumento = 'QPSegr' or Strumento = 'QAE' or Strumento = 'QCS' or Strumento = 'QDC' or Strumento = 'QDSost')"
             Case 15, 19
                 Filtro = ""
             Case 16
-                Filtro = "Strumento = 'AD' or Strumento = 'IDS' or Strumento = 'IFS'"
+                Filtro = "Strumento = 'AD' or Strumento = 'IDS' or Strumento = 'IFS' or Strumento = 'IDSGA'"
             Case 17
-                Filtro = "Strumento = 'FgS' or Strumento = 'QAPC1' or Strumento = 'QAPC2' or Strumento = 'TAPC' or Strumento = 'ISDis' or Strumento = 'QGDis' or Strumento = 'QGR' or Strumento = 'QG'"
+                Filtro = "Strumento = 'FgS' or Strumento = 'QAPC1' or Strumento = 'QAPC2' or Strumento = 'TAPC' or Strumento = 'ISDis' or Strumento = 'QGDis' or Strumento = 'QG'"
             Case 18
-                Filtro = "Strumento = 'FgD' or Strumento = 'QAE' or Strumento = 'QCS' or Strumento = 'QDC' or Strumento = 'QDSost'"
+                Filtro = "Strumento = 'FgD' or Strumento = 'QPSegr' or Strumento = 'QAE' or Strumento = 'QCS' or Strumento = 'QDC' or Strumento = 'QDSost'"
         End Select
 
         ControllaPresenzaOpenOffice()
@@ -918,6 +921,7 @@ Public Class FormReportAmbiti
 
             End If
         Next
+        ElencoCompletoItemBindingSource.RemoveFilter() ' Puts back the form's own list: the totals iterate it too
 
 
     End Sub

@@ -16,6 +16,8 @@ Public Class FormReportQualitaCulturale
     End Sub
 
     Private Sub FormReport_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.DatiElaboratiBindingSource.DataMember = "ElencoCompletoItem_DatiElaborati" ' Mono drops a relation DataMember set during InitializeComponent
+        Me.ZGC_Generale.Parent = Nothing : Me.ZGC_Generale.Parent = Me.Panel2 ' Mono leaves the window of a chart hidden by the designer off the form: re-parenting shows it
 
         ' recupera gli elenchi
         Me.FattoriQualitaTableAdapter.Fill(Me.ReportDataSet.FattoriQualita)
@@ -482,7 +484,6 @@ Public Class FormReportQualitaCulturale
             .YAxis.Title.IsVisible = False
 
 
-            ZedGraph.BarItem.CreateBarLabels(ZGC_DichiaratoPercepito.GraphPane, True, "f0", "Arial", 6, Drawing.Color.Black, False, False, False)
 
         End With
 
@@ -490,6 +491,7 @@ Public Class FormReportQualitaCulturale
         AggiungiBarre2(ColoriBarre(8), "Percepito utenti", 2)
         AggiungiBarre2(ColoriBarre(9), "Percepito operatori", 3)
         AggiungiBarre2(ColoriBarre(2), "Totale", 4)
+        ZedGraph.BarItem.CreateBarLabels(ZGC_DichiaratoPercepito.GraphPane, True, "f0", "Arial", 6, Drawing.Color.Black, False, False, False)
 
         ZGC_DichiaratoPercepito.Visible = True
 
@@ -615,7 +617,7 @@ Public Class FormReportQualitaCulturale
 
         Dim autorizzazione As Boolean
 
-        Dim FiltroRb As String = "FattoreQualita = " & e.RowIndex + 24
+        Dim FiltroRb As String = "FattoreQualita = " & e.RowIndex + 18
 
         ControllaPresenzaOpenOffice()
 
@@ -723,6 +725,7 @@ Public Class FormReportQualitaCulturale
             End If
 
         Next
+        ElencoCompletoItemBindingSource.Filter = "FattoreQualita > " & 17 ' Puts back the form's own list: the totals iterate it too
 
 
     End Sub

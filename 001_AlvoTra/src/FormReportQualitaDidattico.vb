@@ -15,6 +15,8 @@ Public Class FormReportQualitaDidattico
     End Sub
 
     Private Sub FormReport_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+        Me.DatiElaboratiBindingSource.DataMember = "ElencoCompletoItem_DatiElaborati" ' Mono drops a relation DataMember set during InitializeComponent
+        Me.ZGC_Generale.Parent = Nothing : Me.ZGC_Generale.Parent = Me.Panel2 ' Mono leaves the window of a chart hidden by the designer off the form: re-parenting shows it
         FattoriQualitaTableAdapter.Fill(Me.ReportDataSet.FattoriQualita)
         Me.Cursor = Cursors.WaitCursor
         DatiElaboratiTableAdapter.Fill(Me.ReportDataSet.DatiElaborati)
@@ -364,12 +366,11 @@ Public Class FormReportQualitaDidattico
         myPane1.XAxis.Title.IsVisible = False
         myPane1.YAxis.Title.IsVisible = False
 
-        BarItem.CreateBarLabels(myPane1, True, "f0", "Arial", 6, Color.Black, False, False, False)
-
         AggiungiBarre2(Colori(4), "Dichiarato", 1)
         AggiungiBarre2(Colori(8), "Percepito utenti", 2)
         AggiungiBarre2(Colori(9), "Percepito operatori", 3)
         AggiungiBarre2(Colori(2), "Totale", 4)
+        BarItem.CreateBarLabels(myPane1, True, "f0", "Arial", 6, Color.Black, False, False, False)
 
         ZGC_DichiaratoPercepito.Visible = True
 
@@ -483,7 +484,7 @@ Public Class FormReportQualitaDidattico
         ScriviCellaCentro(6, iRiga, "Punteggio")
         iRiga = iRiga + 1
 
-        ' This narrows the items to the clicked factor and replaces the filter set at load.
+        ' This narrows the items to the clicked factor; the filter set at load is put back at the end.
         ElencoCompletoItemBindingSource.RemoveFilter()
         ElencoCompletoItemBindingSource.Filter = Filtro
 
@@ -552,6 +553,7 @@ Public Class FormReportQualitaDidattico
 
             End If
         Next
+        ElencoCompletoItemBindingSource.Filter = "FattoreQualita < " & 10 ' Puts back the form's own list: the totals iterate it too
 
     End Sub
 

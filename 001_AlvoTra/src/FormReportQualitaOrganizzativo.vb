@@ -22,6 +22,8 @@ Public Class FormReportQualitaOrganizzativo
     End Sub
 
     Private Sub FormReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
+        Me.DatiElaboratiBindingSource.DataMember = "ElencoCompletoItem_DatiElaborati" ' Mono drops a relation DataMember set during InitializeComponent
+        Me.ZGC_Generale.Parent = Nothing : Me.ZGC_Generale.Parent = Me.Panel2 ' Mono leaves the window of a chart hidden by the designer off the form: re-parenting shows it
 
         FattoriQualitaTableAdapter.Fill(ReportDataSet.FattoriQualita)
 
@@ -436,12 +438,12 @@ Public Class FormReportQualitaOrganizzativo
         myPane.YAxis.Scale.Max = 100
         myPane.XAxis.Title.IsVisible = False
         myPane.YAxis.Title.IsVisible = False
-        BarItem.CreateBarLabels(myPane, True, "f0", "Arial", 6, Color.Black, False, False, False)
 
         AggiungiBarre2(coloritab(4), "Dichiarato", 1)
         AggiungiBarre2(coloritab(8), "Percepito utenti", 2)
         AggiungiBarre2(coloritab(9), "Percepito operatori", 3)
         AggiungiBarre2(coloritab(2), "Totale", 4)
+        BarItem.CreateBarLabels(myPane, True, "f0", "Arial", 6, Color.Black, False, False, False)
 
 
         ZGC_DichiaratoPercepito.Visible = True

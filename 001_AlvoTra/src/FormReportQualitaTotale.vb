@@ -18,6 +18,8 @@ Public Class FormReportQualitaTotale
     End Sub
 
     Private Sub FormReport_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Me.Load
+        Me.DatiElaboratiBindingSource.DataMember = "ElencoCompletoItem_DatiElaborati" ' Mono drops a relation DataMember set during InitializeComponent
+        Me.ZGC_Generale.Parent = Nothing : Me.ZGC_Generale.Parent = Me.Panel2 ' Mono leaves the window of a chart hidden by the designer off the form: re-parenting shows it
         Me.FattoriQualitaTableAdapter.Fill(Me.ReportDataSet.FattoriQualita)
         'carico i dati da elaborare
         Me.Cursor = Cursors.WaitCursor
@@ -391,13 +393,12 @@ Public Class FormReportQualitaTotale
         Grafico2.XAxis.Title.IsVisible = False
         Grafico2.YAxis.Title.IsVisible = False
 
-        'definisco le labels
-        ZedGraph.BarItem.CreateBarLabels(Grafico2, True, "f0", "Arial", 6, Color.Black, False, False, False)
-
         Call AggiungiBarre2(ColoriBarra(4), "Dichiarato", 1)
         Call AggiungiBarre2(ColoriBarra(8), "Percepito utenti", 2)
         Call AggiungiBarre2(ColoriBarra(9), "Percepito operatori", 3)
         Call AggiungiBarre2(ColoriBarra(2), "Totale", 4)
+        'definisco le labels
+        ZedGraph.BarItem.CreateBarLabels(Grafico2, True, "f0", "Arial", 6, Color.Black, False, False, False)
 
         Me.ZGC_DichiaratoPercepito.Visible = True
 
@@ -592,6 +593,7 @@ Public Class FormReportQualitaTotale
                 RigaCorrente += 1
             End If
         Next
+        Me.ElencoCompletoItemBindingSource.RemoveFilter() ' Puts back the form's own list: the totals iterate it too
 
     End Sub
 
