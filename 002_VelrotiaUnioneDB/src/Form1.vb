@@ -72,6 +72,7 @@ Public Class Form1
             Me.IstitutoBindingSource(0)(colonna) = ds.Tables("Istituto").Rows(0)(colonna)
         Next
         Me.IstitutoBindingSource.EndEdit()
+        Me.IstitutoBindingSource.ResetBindings(False) ' Mono's bound text boxes miss this change until the bindings are reset
 
         For riga = 0 To ds.Tables("Scuole").Rows.Count - 1
             ' Writing by index riga assumes the master Scuole table starts empty. Any existing
