@@ -427,17 +427,14 @@ Public Class FormDatiIstituto
             e.Cancel = True
         End If
     End Sub
-    ''' <summary>
-    ''' Mono's grid deletes on the Delete key without raising UserDeletingRow: the key is caught
-    ''' here first and handed to that handler, which may cancel it.
-    ''' </summary>
+    ' Mono's grid deletes on the Delete key without raising UserDeletingRow: the key is taken
+    ' here, before the grid, and the row is removed only if that handler does not cancel.
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean
-        If keyData = Keys.Delete AndAlso ReferentiDataGridView.Focused AndAlso ReferentiDataGridView.AllowUserToDeleteRows AndAlso ReferentiDataGridView.SelectedRows.Count > 0 Then
-            Dim e As New DataGridViewRowCancelEventArgs(ReferentiDataGridView.SelectedRows(0))
-            ReferentiDataGridView_UserDeletingRow(ReferentiDataGridView, e)
-            If e.Cancel Then Return True
-        End If
-        Return MyBase.ProcessCmdKey(msg, keyData)
+        If keyData <> Keys.Delete OrElse Not ReferentiDataGridView.Focused OrElse Not ReferentiDataGridView.AllowUserToDeleteRows OrElse ReferentiDataGridView.CurrentRow Is Nothing Then Return MyBase.ProcessCmdKey(msg, keyData)
+        Dim e As New DataGridViewRowCancelEventArgs(ReferentiDataGridView.CurrentRow)
+        ReferentiDataGridView_UserDeletingRow(ReferentiDataGridView, e)
+        If Not e.Cancel Then ReferentiBindingSource.RemoveCurrent()
+        Return True
     End Function
     Private Sub InserisciDatiScuole()
         ' La query DestinatariScuola è legata a DestinatariBindingSource
