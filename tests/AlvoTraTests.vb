@@ -407,13 +407,13 @@ Public Class AlvoTraTests
             For Each risposta In {"No", "Yes"}
                 form.ButtonModificaReferenti.PerformClick()
                 form.ReferentiDataGridView.Focus()
-                form.ReferentiDataGridView.CurrentCell = form.ReferentiDataGridView.Rows(1).Cells(0)
                 form.ReferentiDataGridView.Rows(1).Selected = True
                 Dim tasto As New Message()
                 form.GetType().GetMethod("ProcessCmdKey", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(form, New Object() {tasto, Keys.Delete})
                 form.ButtonConfermaReferente.PerformClick()
                 Assert.Equal(If(risposta = "No", 2L, 1L), db.Scalar("SELECT COUNT(*) FROM Referenti"))
             Next
+            Assert.Equal("Anna Rossi", db.Scalar("SELECT Nome FROM Referenti"))
             Assert.Equal({"Confermi l'eliminazione di questo record?", "Confermi l'eliminazione di questo record?"}, utente.Messaggi)
         End Using
     End Sub

@@ -430,10 +430,10 @@ Public Class FormDatiIstituto
     ' Mono's grid deletes on the Delete key without raising UserDeletingRow: the key is taken
     ' here, before the grid, and the row is removed only if that handler does not cancel.
     Protected Overrides Function ProcessCmdKey(ByRef msg As Message, keyData As Keys) As Boolean
-        If keyData <> Keys.Delete OrElse Not ReferentiDataGridView.Focused OrElse Not ReferentiDataGridView.AllowUserToDeleteRows OrElse ReferentiDataGridView.CurrentRow Is Nothing Then Return MyBase.ProcessCmdKey(msg, keyData)
-        Dim e As New DataGridViewRowCancelEventArgs(ReferentiDataGridView.CurrentRow)
+        If keyData <> Keys.Delete OrElse Not ReferentiDataGridView.Focused OrElse Not ReferentiDataGridView.AllowUserToDeleteRows OrElse ReferentiDataGridView.SelectedRows.Count = 0 Then Return MyBase.ProcessCmdKey(msg, keyData)
+        Dim e As New DataGridViewRowCancelEventArgs(ReferentiDataGridView.SelectedRows(0))
         ReferentiDataGridView_UserDeletingRow(ReferentiDataGridView, e)
-        If Not e.Cancel Then ReferentiBindingSource.RemoveCurrent()
+        If Not e.Cancel Then ReferentiBindingSource.RemoveAt(e.Row.Index)
         Return True
     End Function
     Private Sub InserisciDatiScuole()
