@@ -396,7 +396,7 @@ Public Class AlvoTraTests
             Application.DoEvents()
             For Each nome In {"Anna Rossi", "Bruno Verdi"}
                 form.ButtonNuovoReferente.PerformClick()
-                Digita(form.ReferentiDataGridView, 0, form.ReferentiBindingSource.Position, nome)
+                Digita(form.ReferentiDataGridView, 0, form.ReferentiBindingSource.Count - 1, nome)
                 form.ButtonConfermaReferente.PerformClick()
             Next
             form.ButtonModificaReferenti.PerformClick()

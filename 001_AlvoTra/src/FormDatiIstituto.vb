@@ -161,9 +161,7 @@ Public Class FormDatiIstituto
         For cont5 = 0 To ElencoCompletoItemBindingSource.Count - 1
             ' Inserisce i dati relativi ad una riga nel relativo bindingsorce
             DatiElaboratiBindingSource.AddNew()
-            ' Mono's AddNew leaves Position where it was (.NET moves it to the new row), and the
-            ' lines below write to the row at Position.
-            DatiElaboratiBindingSource.Position = DatiElaboratiBindingSource.Count - 1
+            DatiElaboratiBindingSource.Position = DatiElaboratiBindingSource.Count - 1 ' Mono's AddNew leaves Position where it was
             ' Compila i campi con i valori relativi alla query
             DatiElaboratiBindingSource(DatiElaboratiBindingSource.Position)("CodiceScuola") = CodiceScuolaInUso
             ' Source and target names differ: NumProg goes to NumProgItem, Strumento to
@@ -185,8 +183,7 @@ Public Class FormDatiIstituto
     End Sub
     Private Sub FormDatiIstituto_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' Evento: In fase di caricamento del form
-        ' Under Mono, InitializeComponent drops the relation DataMember of a BindingSource whose
-        ' DataSource is another BindingSource: it is set again here, before the tables are filled.
+        ' Mono drops a relation DataMember set during InitializeComponent
         ComuniBindingSource.DataMember = "Province_Comuni"
         ProvincePerScuolaComuniPerScuoleBindingSource.DataMember = "ProvincePerScuola_ComuniPerScuole"
         ElencoCompletoItemBindingSource.DataMember = "StrumentiPerDatiElaborati_ElencoCompletoItem"
@@ -252,7 +249,7 @@ Public Class FormDatiIstituto
     Private Sub CompilaRecordIstituto(NumeroTmp As Integer)
         ' Compila il BindingSource "DestinatariBindingSource" partendo dal BindingSource "StrumentiBindingSource"
         DestinatariBindingSource.AddNew()
-        DestinatariBindingSource.Position = DestinatariBindingSource.Count - 1
+        DestinatariBindingSource.Position = DestinatariBindingSource.Count - 1 ' Mono's AddNew leaves Position where it was
         DestinatariBindingSource(DestinatariBindingSource.Position)("CodiceScuola") = 0
         DestinatariBindingSource(DestinatariBindingSource.Position)("CodiceStrumento") = StrumentiBindingSource(NumeroTmp)("CodiceStrumento")
         DestinatariBindingSource(DestinatariBindingSource.Position)("Strumento") = StrumentiBindingSource(NumeroTmp)("Strumento")
@@ -286,7 +283,7 @@ Public Class FormDatiIstituto
     End Sub
     Private Sub ButtonNuovaScuola_Click(sender As Object, e As EventArgs) Handles ButtonNuovaScuola.Click
         ScuoleBindingSource.AddNew()
-        ScuoleBindingSource.Position = ScuoleBindingSource.Count - 1
+        ScuoleBindingSource.Position = ScuoleBindingSource.Count - 1 ' Mono's AddNew leaves Position where it was
         ' A new school starts with the institute's province, comune and CAP.
         ScuoleBindingSource(ScuoleBindingSource.Position)("Provincia") = IstitutoBindingSource(IstitutoBindingSource.Position)("Provincia")
         ScuoleBindingSource(ScuoleBindingSource.Position)("Comune") = IstitutoBindingSource(IstitutoBindingSource.Position)("Comune")
@@ -383,7 +380,6 @@ Public Class FormDatiIstituto
     Private Sub ButtonNuovoReferente_Click(sender As Object, e As EventArgs) Handles ButtonNuovoReferente.Click
         ' Inserisce un nuovo referente
         ReferentiBindingSource.AddNew()
-        ReferentiBindingSource.Position = ReferentiBindingSource.Count - 1
         ImpostaPulsantiReferenti(True)
     End Sub
     Private Sub ImpostaPulsantiReferenti(ByVal Stato As Boolean)
@@ -453,7 +449,7 @@ Public Class FormDatiIstituto
     Private Sub CompilaRecordScuole(NumeroTmp As Integer)
         ' Compila il BindingSource "DestinatariBindingSource" partendo dal BindingSource "StrumentiBindingSource"
         DestinatariBindingSource.AddNew()
-        DestinatariBindingSource.Position = DestinatariBindingSource.Count - 1
+        DestinatariBindingSource.Position = DestinatariBindingSource.Count - 1 ' Mono's AddNew leaves Position where it was
         ' CodiceScuola equals the filter set in InserisciDatiScuoles caller, so the committed row
         ' stays in the filtered view.
         DestinatariBindingSource(DestinatariBindingSource.Position)("CodiceScuola") = ScuoleBindingSource(ScuoleBindingSource.Position)("ID")
