@@ -23,17 +23,8 @@ Partial Public Class InformazioniDataSet
         Inherits Global.System.Data.DataTable
         Public Sub New()
             MyBase.New("Strumenti")
-            Dim columnId As New Global.System.Data.DataColumn("Id", GetType(Integer))
-            columnId.AutoIncrement = true
-            columnId.AutoIncrementSeed = -1
-            columnId.AutoIncrementStep = -1
-            columnId.AllowDBNull = false
-            columnId.Unique = true
-            Me.Columns.Add(columnId)
-            Me.PrimaryKey = New Global.System.Data.DataColumn() {columnId}
-            Me.Columns.Add("CodiceStrumento", GetType(String))
-            Me.Columns.Add("Strumento", GetType(String))
-            Me.Columns.Add("NomeDocumento", GetType(String))
+            AddColumns(Me, -1, "CodiceStrumento", GetType(String), "Strumento", GetType(String), "NomeDocumento", GetType(String))
+            Me.Columns("ID").ColumnName = "Id"
         End Sub
     End Class
 
