@@ -6,24 +6,11 @@ Imports AlvoTra
 ' recipients, structure, instructions, information, recalculation).
 Public Class AlvoTraTests
 
-    Private Shared Function Avvia() As FormAvvio
-        Dim form As FormAvvio = AlvoTra.My.MyProject.Forms.FormAvvio
-        form.Show()
-        Application.DoEvents()
-        Return form
-    End Function
-
     Private Shared Function DatiIstituto() As FormDatiIstituto
-        Avvia().IstitutoScuoleToolStripMenuItem.PerformClick()
+        AvviaAlvoTra().IstitutoScuoleToolStripMenuItem.PerformClick()
         Application.DoEvents()
         Return AlvoTra.My.MyProject.Forms.FormDatiIstituto
     End Function
-
-    ' The user's click on a grid's cell (a button column's button).
-    Private Shared Sub Clicca(ByVal grid As DataGridView, ByVal colonna As Integer, ByVal riga As Integer)
-        grid.CurrentCell = grid.Rows(riga).Cells(colonna)
-        grid.GetType().GetMethod("OnCellContentClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, New Object() {New DataGridViewCellEventArgs(colonna, riga)})
-    End Sub
 
     ' What the user types or chooses in a bound control, handed on to its row as leaving the
     ' control does.
@@ -69,7 +56,7 @@ Public Class AlvoTraTests
     <Fact>
     Public Sub StartDisablesWhatNeedsSchoolsOrCompilations()
         Using db As New Database()
-            Dim form = Avvia()
+            Dim form = AvviaAlvoTra()
 
             Assert.True(form.IstitutoScuoleToolStripMenuItem.Enabled)
             Assert.False(form.InserimentoDestinatariToolStripMenuItem1.Enabled)
@@ -125,7 +112,7 @@ Public Class AlvoTraTests
     Public Sub InserimentoDestinatariSavesTypedNumbers()
         Using db As New Database()
             db.PreparaIstituto()
-            Avvia().InserimentoDestinatariToolStripMenuItem1.PerformClick()
+            AvviaAlvoTra().InserimentoDestinatariToolStripMenuItem1.PerformClick()
             Application.DoEvents()
             Dim form = AlvoTra.My.MyProject.Forms.FormDestinatari
             Assert.Equal({"AD", "IDS", "IFS", "IDSGA", "QPSegr", "FgS", "FgD"}, form.DestinatariBindingSource.Cast(Of DataRowView).Select(Function(r) r("CodiceStrumento")))
@@ -148,7 +135,7 @@ Public Class AlvoTraTests
     <Fact>
     Public Sub StrutturaShowsTheModelAndOpensAnInstrument()
         Using db As New Database()
-            Avvia().StrutturaVELROTIAToolStripMenuItem.PerformClick()
+            AvviaAlvoTra().StrutturaVELROTIAToolStripMenuItem.PerformClick()
             Application.DoEvents()
             Dim form = AlvoTra.My.MyProject.Forms.FormStrutturaVelrotia
             Assert.Equal(5, form.TabControl1.TabCount)
@@ -158,7 +145,7 @@ Public Class AlvoTraTests
             Assert.True(form.ElencoCompletoItemPerFattoriQualitaBindingSource.Count > 0)
             form.TabControl1.SelectedIndex = 4
 
-            Dim aperti = Aperture(1, Sub() Clicca(form.StrumentiDataGridView, 2, 3))
+            Dim aperti = Aperture(1, Sub() PremiCella(form.StrumentiDataGridView, 2, 3))
 
             Assert.Equal("IDSGA.pdf", Path.GetFileName(aperti.Single()))
             Assert.Equal("strumenti", Path.GetFileName(Path.GetDirectoryName(aperti.Single())))
@@ -170,7 +157,7 @@ Public Class AlvoTraTests
     <Fact>
     Public Sub IstruzioniOpenTheirDocuments()
         Using db As New Database()
-            Dim form = Avvia()
+            Dim form = AvviaAlvoTra()
             Dim voci = {form.IstruzioniGeneraliToolStripMenuItem, form.InstallazionepdfToolStripMenuItem, form.InserireIDatiDIstitutoToolStripMenuItem,
                         form.InserimentoDestinatariToolStripMenuItem, form.StrutturaDiVELROTIAToolStripMenuItem, form.InserimentoDatiUtilizzandoIlSoftwareToolStripMenuItem,
                         form.InserimentoDatiEsportandoFogliDiCalcoloToolStripMenuItem, form.IReportToolStripMenuItem}
@@ -188,13 +175,13 @@ Public Class AlvoTraTests
     <Fact>
     Public Sub IstruzioniSpecificheOpenEachInstrumentsDocument()
         Using db As New Database()
-            Avvia().IstruzioniSpecificheStrumentiIndagineToolStripMenuItem.PerformClick()
+            AvviaAlvoTra().IstruzioniSpecificheStrumentiIndagineToolStripMenuItem.PerformClick()
             Application.DoEvents()
             Dim form = AlvoTra.My.MyProject.Forms.FormIstruzioniStrumentiIndagine
             Dim codici = db.Rows("SELECT NomeDocumento FROM Strumenti ORDER BY Id").Rows.Cast(Of DataRow).Select(Function(r) r(0) & ".pdf").OrderBy(Function(n) n, StringComparer.Ordinal).ToArray()
             Assert.Equal(17, form.StrumentiDataGridView.RowCount)
 
-            Dim aperti = Aperture(17, Sub() Enumerable.Range(0, 17).ToList().ForEach(Sub(i) Clicca(form.StrumentiDataGridView, 2, i)))
+            Dim aperti = Aperture(17, Sub() Enumerable.Range(0, 17).ToList().ForEach(Sub(i) PremiCella(form.StrumentiDataGridView, 2, i)))
 
             Assert.Equal(codici, aperti.Select(AddressOf Path.GetFileName))
             Assert.All(aperti, Sub(a) Assert.True(File.Exists(a) AndAlso a.Contains("/istruzioni/istruzionistrumenti/"), a))
@@ -205,7 +192,7 @@ Public Class AlvoTraTests
     <Fact>
     Public Sub InformazioniHandsOnItsLinks()
         Using db As New Database()
-            Dim form = Avvia()
+            Dim form = AvviaAlvoTra()
             Dim utente As New Timer With {.Interval = 50}
             AddHandler utente.Tick,
                 Sub()
@@ -237,7 +224,7 @@ Public Class AlvoTraTests
             db.PreparaIstituto()
             db.Execute("INSERT INTO CompilazioniGenerale (CodiceScuola, CodiceStrumento, Data) VALUES (0, 'AD', @p0)", New Date(2026, 3, 25))
             db.Execute("INSERT INTO CompilazioniDati (IDGenerale, CodiceScuola, CodiceStrumento, NumProgItem, OrdineSubitem, Punteggio) VALUES (1, 0, 'AD', 2, NULL, 3)")
-            Dim form = Avvia()
+            Dim form = AvviaAlvoTra()
             Assert.True(form.ReportToolStripMenuItem.Enabled)
 
             form.RicalcolaToolStripMenuItem.PerformClick()
@@ -255,7 +242,7 @@ Public Class AlvoTraTests
     <Fact>
     Public Sub EsciEndsTheProgram()
         Using db As New Database()
-            Dim form = Avvia()
+            Dim form = AvviaAlvoTra()
 
             form.EsciToolStripMenuItem.PerformClick()
             Application.DoEvents()
@@ -270,7 +257,7 @@ Public Class AlvoTraTests
         Using db As New Database()
             db.PreparaIstituto()
             db.Execute("INSERT INTO CompilazioniGenerale (CodiceScuola, CodiceStrumento, Data) VALUES (0, 'AD', @p0)", New Date(2026, 3, 25))
-            Dim form = Avvia()
+            Dim form = AvviaAlvoTra()
 
             Assert.True(form.InserimentoDestinatariToolStripMenuItem1.Enabled)
             Assert.True(form.FogliCompilazioneToolStripMenuItem.Enabled)
@@ -320,7 +307,7 @@ Public Class AlvoTraTests
         Using db As New Database()
             db.PreparaIstituto()
             db.Execute("UPDATE Destinatari SET Compilati = 4 WHERE CodiceScuola = 0")
-            Avvia().InserimentoDestinatariToolStripMenuItem1.PerformClick()
+            AvviaAlvoTra().InserimentoDestinatariToolStripMenuItem1.PerformClick()
             Application.DoEvents()
             Dim form = AlvoTra.My.MyProject.Forms.FormDestinatari
 
@@ -342,7 +329,7 @@ Public Class AlvoTraTests
             db.Execute("INSERT INTO CompilazioniDati (IDGenerale, CodiceScuola, CodiceStrumento, NumProgItem, OrdineSubitem, Punteggio) VALUES " &
                        "(1, 0, 'AD', 1, NULL, 4), (2, 0, 'AD', 1, NULL, 1), (1, 0, 'AD', 2, NULL, -1), (1, 0, 'AD', 3, NULL, 2), (1, 0, 'AD', 3, 2, 3), (1, 1, 'QAPC1', 100, NULL, 2)")
 
-            Avvia().RicalcolaToolStripMenuItem.PerformClick()
+            AvviaAlvoTra().RicalcolaToolStripMenuItem.PerformClick()
             Application.DoEvents()
 
             Dim righe = db.Rows("SELECT PunteggioRaggiunto, NumeroRisposte, NumeroRisposteVuote, MediaRisposte FROM DatiElaborati WHERE CodiceScuola = 0 AND CodiceStrumento = 'AD' ORDER BY ID").Rows.Cast(Of DataRow)

@@ -7,17 +7,10 @@ Imports AlvoTra
 ' column, row, background and text.
 Public Class FogliTests
 
-    Private Shared Function Avvia() As FormAvvio
-        Dim form As FormAvvio = AlvoTra.My.MyProject.Forms.FormAvvio
-        form.Show()
-        Application.DoEvents()
-        Return form
-    End Function
-
     ' Utilità > Realizzazione Fogli: the instrument and the school chosen in their grids, Stampa;
     ' the file dialog takes the user's next answer.
     Private Shared Sub Realizza(ByVal codice As String, ByVal scuola As Integer)
-        Avvia().FogliCompilazioneToolStripMenuItem.PerformClick()
+        AvviaAlvoTra().FogliCompilazioneToolStripMenuItem.PerformClick()
         Dim form = AlvoTra.My.MyProject.Forms.FormRealizzaFogliIndagine
         Application.DoEvents()
         form.StrumentiBindingSource.Position = form.StrumentiBindingSource.Find("CodiceStrumento", codice)
@@ -46,7 +39,7 @@ Public Class FogliTests
 
     ' Utilità > Importazione dati da Fogli, Apri foglio: the file dialog takes the next answer.
     Private Shared Function Importa() As FormImportazioneFogliIndagine
-        Avvia().ImportazioneDatiDaFoglioToolStripMenuItem.PerformClick()
+        AvviaAlvoTra().ImportazioneDatiDaFoglioToolStripMenuItem.PerformClick()
         Dim form = AlvoTra.My.MyProject.Forms.FormImportazioneFogliIndagine
         Application.DoEvents()
         form.ButtonApriFoglio.PerformClick()
@@ -252,7 +245,7 @@ Public Class FogliTests
     <InlineData("TabPageFattoriQualita", " |Fattore Qualità|Num|Indicatore Qualità|Num|Variabile operativa|Strumento", 4)>
     Public Sub StructureIsExportedToAShownSheet(ByVal scheda As String, ByVal intestazioni As String, ByVal colonnaNum As Integer)
         Using db As New Database()
-            Avvia().StrutturaVELROTIAToolStripMenuItem.PerformClick()
+            AvviaAlvoTra().StrutturaVELROTIAToolStripMenuItem.PerformClick()
             Dim form = AlvoTra.My.MyProject.Forms.FormStrutturaVelrotia
             Application.DoEvents()
             form.TabControl1.SelectedTab = form.TabControl1.TabPages(scheda)

@@ -24,19 +24,10 @@ Public Class ReportTests
 
     ' FormAvvio opens the report from its Report menu and closes; the report is then shown.
     Private Shared Function Apri(ByVal voce As Func(Of FormAvvio, ToolStripMenuItem)) As Form
-        Dim avvio = AlvoTra.My.MyProject.Forms.FormAvvio
-        avvio.Show()
-        Application.DoEvents()
-        voce(avvio).PerformClick()
+        voce(AvviaAlvoTra()).PerformClick()
         Application.DoEvents()
         Return Application.OpenForms.Cast(Of Form).Single(Function(f) f.Name.StartsWith("FormReport"))
     End Function
-
-    ' The user clicks the button cell of a grid row.
-    Private Shared Sub Premi(ByVal griglia As DataGridView, ByVal colonna As Integer, ByVal riga As Integer)
-        GetType(DataGridView).GetMethod("OnCellContentClick", Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic).Invoke(griglia, {New DataGridViewCellEventArgs(colonna, riga)})
-        Application.DoEvents()
-    End Sub
 
     ' A column of the sheet that the last export opened, without its header.
     Private Shared Function Esportati(ByVal colonna As Integer) As String()
@@ -204,9 +195,9 @@ Public Class ReportTests
             Apri(Function(a) a.AmbitiToolStripMenuItem)
             Dim form = AlvoTra.My.MyProject.Forms.FormReportAmbiti
 
-            Premi(form.DataGridDichiaratoPercepito, 4, 1)
+            PremiCella(form.DataGridDichiaratoPercepito, 4, 1)
             Assert.Equal({"AD", "AD", "IDS", "IFS", "IDSGA"}, Esportati(4))
-            Premi(form.DataGridDichiaratoPercepito, 4, 3)
+            PremiCella(form.DataGridDichiaratoPercepito, 4, 3)
             Assert.Contains("QPSegr", Esportati(4))
             form.ButtonReimposta.PerformClick()
 
@@ -221,7 +212,7 @@ Public Class ReportTests
             Apri(Function(a) a.FattoriDiQualitàAmbitoCulturaleProfessionaleToolStripMenuItem)
             Dim form = AlvoTra.My.MyProject.Forms.FormReportQualitaCulturale
 
-            Premi(form.DataGridGenerale, 5, 0)
+            PremiCella(form.DataGridGenerale, 5, 0)
 
             Assert.Equal({"3 - 1", "24", "52"}, Esportati(0))
             Assert.Equal({"2"}, Esportati(6))
@@ -237,9 +228,9 @@ Public Class ReportTests
             Apri(Function(a) a.DichiaratoPercepitoToolStripMenuItem)
             Dim form = AlvoTra.My.MyProject.Forms.FormReportDichiaratoPercepito
 
-            Premi(form.DataGridAmbiti, 4, 18)
+            PremiCella(form.DataGridAmbiti, 4, 18)
             Assert.Equal(Enumerable.Repeat("C", CInt(db.Scalar("SELECT COUNT(*) FROM ElencoCompletoItem WHERE Ambito = 'C'"))), Esportati(1))
-            Premi(form.DataGridCriteri, 4, 16)
+            PremiCella(form.DataGridCriteri, 4, 16)
             Assert.Equal(db.Scalar("SELECT COUNT(*) FROM ElencoCompletoItem WHERE Criterio IN ('ef', 'eq')"), CLng(Esportati(0).Length))
             Assert.Equal({"3", "3"}, Esportati(6))
         End Using

@@ -46,3 +46,21 @@ Public Class Utente
     End Sub
 
 End Class
+
+' What the tests do in 001 as its user does: start it at FormAvvio, click a grid's button cell.
+Friend Module AlvoTraUtente
+
+    Friend Function AvviaAlvoTra() As AlvoTra.FormAvvio
+        Dim form As AlvoTra.FormAvvio = AlvoTra.My.MyProject.Forms.FormAvvio
+        form.Show()
+        Application.DoEvents()
+        Return form
+    End Function
+
+    Friend Sub PremiCella(ByVal grid As DataGridView, ByVal colonna As Integer, ByVal riga As Integer)
+        grid.CurrentCell = grid.Rows(riga).Cells(colonna)
+        GetType(DataGridView).GetMethod("OnCellContentClick", BindingFlags.Instance Or BindingFlags.NonPublic).Invoke(grid, New Object() {New DataGridViewCellEventArgs(colonna, riga)})
+        Application.DoEvents()
+    End Sub
+
+End Module
