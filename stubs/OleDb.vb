@@ -55,10 +55,18 @@ Namespace Global.System.Data.OleDb
         End Function
 
         ' As Jet's generated commands: INSERT leaves out the AutoNumber ID, UPDATE and DELETE
-        ' find the row by its primary key.
-        Public Function Update(ByVal dataTable As DataTable) As Integer
+        ' find the row by its primary key. insertsID (no member of Jet's: it stands for a
+        ' TableAdapter's own INSERT that names the ID) inserts every column, the ID too.
+        Public Function Update(ByVal dataTable As DataTable, Optional ByVal insertsID As Boolean = False) As Integer
             Using builder As New SqliteCommandBuilder(Adapter)
                 builder.ConflictOption = ConflictOption.OverwriteChanges
+                If insertsID Then
+                    Dim columns = (From column As DataColumn In dataTable.Columns Select "[" & column.ColumnName & "]").ToArray()
+                    Adapter.InsertCommand = New SqliteCommand("INSERT INTO [" & dataTable.TableName & "] (" & String.Join(", ", columns) & ") VALUES (" & String.Join(", ", columns.Select(Function(column) "?")) & ")", Adapter.SelectCommand.Connection)
+                    For Each column As DataColumn In dataTable.Columns
+                        Adapter.InsertCommand.Parameters.Add(New SqliteParameter() With {.SourceColumn = column.ColumnName})
+                    Next
+                End If
                 Return Adapter.Update(dataTable)
             End Using
         End Function

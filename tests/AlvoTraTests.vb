@@ -267,12 +267,14 @@ Public Class AlvoTraTests
     End Sub
 
     ' Closing creates the institute's 7 recipients (1 at AD, IDS, IDSGA, else 0), 10 for each
-    ' school, and one processed row per item of each of their instruments.
+    ' school, and one processed row per item of each of their instruments; a school confirmed
+    ' after a cancelled one is saved under the ID that its rows carry.
     <Fact>
     Public Sub ClosingCreatesRecipientsAndProcessedRows()
         Using db As New Database(), utente As New Utente()
             Dim form = DatiIstituto()
             For Each livello In {"Scuola Primaria", "Scuola Infanzia"}
+                If livello = "Scuola Infanzia" Then form.ButtonNuovaScuola.PerformClick() : form.ButtonAnnullaScuola.PerformClick()
                 form.ButtonNuovaScuola.PerformClick()
                 Imposta(form.NomeScuoleTextBox, livello & " Prova")
                 Imposta(form.ComboBoxLivelloScolastico, livello)
@@ -283,11 +285,13 @@ Public Class AlvoTraTests
             Dim istituto = db.Rows("SELECT CodiceStrumento, Destinatari, Compilati, NonCompletati FROM Destinatari WHERE CodiceScuola = 0 ORDER BY ID").Rows.Cast(Of DataRow)
             Assert.Equal({"AD", "IDS", "IFS", "IDSGA", "QPSegr", "FgS", "FgD"}, istituto.Select(Function(r) r(0)))
             Assert.Equal({1L, 1L, 0L, 1L, 0L, 0L, 0L}, istituto.Select(Function(r) CLng(r(1))))
-            For Each scuola As Long In {1L, 2L}
+            Dim scuole = db.Rows("SELECT ID FROM Scuole").Rows.Cast(Of DataRow).Select(Function(r) CLng(r(0))).ToList()
+            Assert.Equal(2, scuole.Count)
+            For Each scuola In scuole
                 Assert.Equal({"QAPC1", "QAPC2", "TAPC", "ISDis", "QGDis", "QG", "QAE", "QCS", "QDC", "QDSost"},
                              db.Rows("SELECT CodiceStrumento FROM Destinatari WHERE CodiceScuola = @p0 ORDER BY ID", scuola).Rows.Cast(Of DataRow).Select(Function(r) r(0)))
             Next
-            Assert.Equal(0L, db.Scalar("SELECT COUNT(*) FROM Destinatari WHERE CodiceScuola NOT IN (0, 1, 2) OR Compilati <> 0 OR NonCompletati <> 0"))
+            Assert.Equal(0L, db.Scalar("SELECT COUNT(*) FROM Destinatari WHERE CodiceScuola NOT IN (SELECT 0 UNION SELECT ID FROM Scuole) OR Compilati <> 0 OR NonCompletati <> 0"))
             Dim attese = db.Rows("SELECT d.CodiceScuola, e.Strumento, e.NumProg, e.OrdineSubitem, e.PunteggioDomanda FROM Destinatari d JOIN ElencoCompletoItem e ON e.Strumento = d.CodiceStrumento ORDER BY d.CodiceScuola, d.ID, e.ID").Rows.Cast(Of DataRow)
             Dim create = db.Rows("SELECT CodiceScuola, CodiceStrumento, NumProgItem, OrdineSubitem, PunteggioMassimo FROM DatiElaborati ORDER BY CodiceScuola, ID").Rows.Cast(Of DataRow)
             Assert.Equal(attese.Select(Function(r) String.Join("|", r.ItemArray)), create.Select(Function(r) String.Join("|", r.ItemArray)))

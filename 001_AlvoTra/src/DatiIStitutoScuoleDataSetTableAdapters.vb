@@ -70,7 +70,7 @@ Namespace DatiIStitutoScuoleDataSetTableAdapters
     Public Class ScuoleTableAdapter
         Inherits TableAdapterBase
         Public Sub New()
-            MyBase.New("SELECT ID, LivelloScolastico, NomeScuole, Indirizzo, Comune, Provincia, CAP, Telefono, Fax, ""e-mail"" FROM Scuole ORDER BY ID")
+            MyBase.New("SELECT ID, LivelloScolastico, NomeScuole, Indirizzo, Comune, Provincia, CAP, Telefono, Fax, ""e-mail"" FROM Scuole ORDER BY ID", True)
         End Sub
     End Class
 

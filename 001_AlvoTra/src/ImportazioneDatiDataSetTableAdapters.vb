@@ -14,7 +14,7 @@ Namespace ImportazioneDatiDataSetTableAdapters
     Public Class CompilazioniGeneraleTableAdapter
         Inherits TableAdapterBase
         Public Sub New()
-            MyBase.New("SELECT ID, CodiceScuola, CodiceStrumento, Data FROM CompilazioniGenerale ORDER BY ID")
+            MyBase.New("SELECT ID, CodiceScuola, CodiceStrumento, Data FROM CompilazioniGenerale ORDER BY ID", True)
         End Sub
     End Class
 

@@ -9,8 +9,13 @@ Public MustInherit Class TableAdapterBase
 
     Private ReadOnly SelectCommandText As String
 
-    Protected Sub New(ByVal selectCommandText As String)
+    ' True for the tables whose new IDs the code writes into other rows before saving (a new
+    ' school's, a new compilation's): such a row is saved under the ID it has.
+    Private ReadOnly InsertsID As Boolean
+
+    Protected Sub New(ByVal selectCommandText As String, Optional ByVal insertsID As Boolean = False)
         Me.SelectCommandText = selectCommandText
+        Me.InsertsID = insertsID
     End Sub
 
     Public Property ClearBeforeFill As Boolean = True
@@ -24,7 +29,7 @@ Public MustInherit Class TableAdapterBase
 
     Public Function Update(ByVal dataTable As DataTable) As Integer
         Using connection As New OleDbConnection(ConnectionString)
-            Return New OleDbDataAdapter(SelectCommandText, connection).Update(dataTable)
+            Return New OleDbDataAdapter(SelectCommandText, connection).Update(dataTable, InsertsID)
         End Using
     End Function
 

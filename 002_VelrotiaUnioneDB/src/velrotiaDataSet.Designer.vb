@@ -116,7 +116,7 @@ Namespace velrotiaDataSetTableAdapters
     Public Class CompilazioniGeneraleTableAdapter
         Inherits TableAdapterBase
         Public Sub New()
-            MyBase.New("SELECT ID, CodiceScuola, CodiceStrumento, Data FROM CompilazioniGenerale ORDER BY ID")
+            MyBase.New("SELECT ID, CodiceScuola, CodiceStrumento, Data FROM CompilazioniGenerale ORDER BY ID", True)
         End Sub
     End Class
 

@@ -129,7 +129,7 @@ Namespace InserimentoDatiDataSetTableAdapters
     Public Class CompilazioniGeneraleTableAdapter
         Inherits TableAdapterBase
         Public Sub New()
-            MyBase.New("SELECT ID, CodiceScuola, CodiceStrumento, Data FROM CompilazioniGenerale ORDER BY ID")
+            MyBase.New("SELECT ID, CodiceScuola, CodiceStrumento, Data FROM CompilazioniGenerale ORDER BY ID", True)
         End Sub
     End Class
 
