@@ -272,8 +272,11 @@ Public Class ReportTests
     Public Sub StampaDatiPrintsTheGrid()
         Dim cartella = Path.Combine(Environment.GetFolderPath(Environment.SpecialFolder.UserProfile), "PDF")
         Directory.CreateDirectory(cartella)
-        Dim prima = Directory.GetFiles(cartella).Length
+        Dim prima = Directory.GetFiles(cartella)
         Using db = Indagine()
+            ' A name long enough that the title runs past a line, begun by a mark of this test's own.
+            Dim segno = Guid.NewGuid().ToString("N")
+            db.Execute("UPDATE Istituto SET NomeIstituto = @p0", "IC " & segno & " con un nome lungo quanto l'archivio ne tiene, di Lampedusa")
             Apri(Function(a) a.DatiGeneraliToolStripMenuItem)
             Dim form = AlvoTra.My.MyProject.Forms.FormReportDatiGenerali
             form.TabControl1.SelectedTab = form.TabPageAmbiti
@@ -281,10 +284,29 @@ Public Class ReportTests
             form.DatiToolStripMenuItem.PerformClick()
 
             Dim limite = Date.Now.AddSeconds(15)
-            Do While Directory.GetFiles(cartella).Length = prima AndAlso Date.Now < limite
+            Do While Directory.GetFiles(cartella).Length = prima.Length AndAlso Date.Now < limite
                 Threading.Thread.Sleep(200)
             Loop
-            Assert.True(Directory.GetFiles(cartella).Length > prima)
+            Assert.True(Directory.GetFiles(cartella).Length > prima.Length)
+
+            ' The items' grid, seven columns, prints landscape over pages (its PDF found by the mark among
+            ' other jobs): each page with the right-hand columns (Totale, Risposte, Risposta) and the whole title.
+            form.TabControl1.SelectedTab = form.TabPagePunteggiItem
+            form.DatiToolStripMenuItem.PerformClick()
+            Dim testo = Path.Combine(db.Folder, "stampa.txt"), pagine As String() = {}
+            limite = Date.Now.AddSeconds(30)
+            Do While pagine.Length = 0 AndAlso Date.Now < limite
+                Threading.Thread.Sleep(500)
+                For Each pdf In Directory.GetFiles(cartella).Except(prima)
+                    Shell("pdftotext """ & pdf & """ """ & testo & """", AppWinStyle.Hide, True)
+                    Dim letto = If(File.Exists(testo), File.ReadAllText(testo), "")
+                    If letto.Contains(segno) AndAlso letto.Contains("Variabile Operativa") Then pagine = letto.Split(vbFormFeed).Where(Function(p) p.Trim() <> "").ToArray()
+                Next
+            Loop
+            Assert.True(pagine.Length > 1)
+            For Each pagina In pagine
+                Assert.All({"Totale", "Risposte", "Risposta", "Lampedusa"}, Sub(t) Assert.Contains(t, pagina))
+            Next
         End Using
     End Sub
 

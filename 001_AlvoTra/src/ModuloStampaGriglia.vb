@@ -25,6 +25,8 @@ Module ModuloStampaGriglia
             documento.DocumentName = Titolo
             documento.DefaultPageSettings.Landscape = ColonneInStampa.Count > 6
             AddHandler documento.PrintPage, AddressOf StampaPagina
+            ' Mono lays the pages out landscape and then also hands CUPS landscape=True, which turns every page after the first and cuts its right-hand columns: the job goes without it.
+            AddHandler documento.EndPrint, Sub() documento.DefaultPageSettings.Landscape = False
             Try
                 documento.Print()
             Catch ex As Exception
@@ -40,8 +42,9 @@ Module ModuloStampaGriglia
         Dim area As New RectangleF(e.MarginBounds.X * 0.72F, e.MarginBounds.Y * 0.72F, e.MarginBounds.Width * 0.72F, e.MarginBounds.Height * 0.72F)
         Dim carattere As New Font(GrigliaInStampa.Font.FontFamily, 8)
         Dim titolo As New Font(carattere.FontFamily, 12, FontStyle.Bold)
-        e.Graphics.DrawString(TitoloInStampa, titolo, Brushes.Black, area.Left, area.Top)
-        Dim y As Single = area.Top + titolo.GetHeight(e.Graphics) * 1.5F
+        Dim altezzaTitolo As Single = e.Graphics.MeasureString(TitoloInStampa, titolo, CInt(area.Width)).Height
+        e.Graphics.DrawString(TitoloInStampa, titolo, Brushes.Black, New RectangleF(area.Left, area.Top, area.Width, altezzaTitolo))
+        Dim y As Single = area.Top + altezzaTitolo + titolo.GetHeight(e.Graphics) * 0.5F
         y += StampaRiga(e.Graphics, area, ColonneInStampa.ConvertAll(Function(c) c.HeaderText), New Font(carattere, FontStyle.Bold), Color.LightGray, y)
         Dim righeNellaPagina As Integer = 0
         Do While RigaInStampa < GrigliaInStampa.Rows.Count
