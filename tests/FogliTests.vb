@@ -7,15 +7,17 @@ Imports AlvoTra
 ' column, row, background and text.
 Public Class FogliTests
 
-    ' Utilità > Realizzazione Fogli: the instrument and the school chosen in their grids, Stampa;
-    ' the file dialog takes the user's next answer.
-    Private Shared Sub Realizza(ByVal codice As String, ByVal scuola As Integer)
+    ' Utilità > Realizzazione Fogli: for each instrument in turn, the instrument and the school
+    ' chosen in their grids, Stampa; the file dialog takes the user's next answer.
+    Private Shared Sub Realizza(ByVal scuola As Integer, ByVal ParamArray codici() As String)
         AvviaAlvoTra().FogliCompilazioneToolStripMenuItem.PerformClick()
         Dim form = AlvoTra.My.MyProject.Forms.FormRealizzaFogliIndagine
         Application.DoEvents()
-        form.StrumentiBindingSource.Position = form.StrumentiBindingSource.Find("CodiceStrumento", codice)
-        form.ScuoleBindingSource.Position = form.ScuoleBindingSource.Find("ID", scuola)
-        form.ButtonStampa.PerformClick()
+        For Each codice In codici
+            form.StrumentiBindingSource.Position = form.StrumentiBindingSource.Find("CodiceStrumento", codice)
+            form.ScuoleBindingSource.Position = form.ScuoleBindingSource.Find("ID", scuola)
+            form.ButtonStampa.PerformClick()
+        Next
         form.Close()
     End Sub
 
@@ -60,7 +62,7 @@ Public Class FogliTests
             db.PreparaIstituto()
             Dim foglio = Path.Combine(db.Folder, "QG.xls")
             Using utente As New Utente(foglio)
-                Realizza("QG", 2)
+                Realizza(2, "QG")
             End Using
 
             Dim celle = LeggiCelle(foglio)
@@ -73,34 +75,37 @@ Public Class FogliTests
         End Using
     End Sub
 
-    ' The other layouts: an institute's instrument with no school; the 6-to-0 scale of a focus
-    ' group; the 9-to-0 scale of TAPC with its school in P1; the item codes in the hidden column P.
+    ' The other layouts, made in one visit: an institute's instrument with no school; the 6-to-0
+    ' scale of a focus group; the 9-to-0 scale of TAPC with its school in P1; the item codes in the
+    ' hidden column P. A shorter instrument's sheet made after a longer one's is whole.
     <Fact>
     Public Sub OtherLayoutsAreMade()
         Using db As New Database()
             db.PreparaIstituto()
-            Dim fogli = {"AD", "FgS", "TAPC"}.Select(Function(c) Path.Combine(db.Folder, c & ".xls")).ToArray()
+            Dim fogli = {"AD", "QAPC1", "FgS", "TAPC", "FgD", "QAPC1"}.Select(Function(c, i) Path.Combine(db.Folder, i & c & ".xls")).ToArray()
             Using utente As New Utente(fogli)
-                Realizza("AD", 1)
-                Realizza("FgS", 1)
-                Realizza("TAPC", 1)
+                Realizza(1, "AD", "QAPC1", "FgS", "TAPC", "FgD", "QAPC1")
             End Using
 
             Dim ad = LeggiCelle(fogli(0))
             Assert.Equal({"- 1#1", "FFCC00 ", "- 2#1"}, {ad("D5"), ad("A10"), ad("D10")})
             Assert.EndsWith(" AD", ad("A1"))
             Assert.False(ad.ContainsKey("D1") OrElse ad.ContainsKey("B3"))
-            Dim fgs = LeggiCelle(fogli(1))
+            Dim fgs = LeggiCelle(fogli(2))
             Assert.EndsWith(" FgS", fgs("A1"))
             Assert.Equal({"6", "5", "4", "3", "2", "1", "0"}, "BCDEFGH".Select(Function(c) fgs(c & "5").Split(" "c)(1)))
             Assert.All("BCDEFGH".Select(Function(c) fgs(c & "6")), Sub(c) Assert.Equal("FFCC00 ", c))
             Assert.Equal({"- 60", "- 65"}, {fgs("P6"), fgs("P21")})
             Assert.False(fgs.ContainsKey("D1") OrElse fgs.ContainsKey("P1"))
-            Dim tapc = LeggiCelle(fogli(2))
+            Dim tapc = LeggiCelle(fogli(3))
             Assert.Equal({"TAPC", "scuola#1", "Scuola Primaria Primaria Prova"}, {tapc("A1"), tapc("P1"), tapc("B3")}.Select(Function(c) c.Substring(c.IndexOf(" ") + 1)))
             Assert.Equal({"9", "8", "7", "6", "5", "4", "3", "2", "1", "0"}, "BCDEFGHIJK".Select(Function(c) tapc(c & "5").Split(" "c)(1)))
             Assert.All("BCDEFGHIJK".Select(Function(c) tapc(c & "9")), Sub(c) Assert.Equal("FFCC00 ", c))
             Assert.Equal({"- 399", "- 400"}, {tapc("P6"), tapc("P9")})
+            Dim qapc1 = LeggiCelle(fogli(1))
+            Assert.EndsWith(" scuola#1", qapc1("D1"))
+            Assert.Equal({"- 16#1", "- \rDomanda 3 dello strumento QAPC1\r", "FFCC00 ", "- 18#2"}, {qapc1("D5"), qapc1("B13"), qapc1("A15"), qapc1("D15")})
+            Assert.Equal(File.ReadAllText(fogli(1)), File.ReadAllText(fogli(5)))
         End Using
     End Sub
 
@@ -113,7 +118,7 @@ Public Class FogliTests
             db.Execute("INSERT INTO CompilazioniGenerale (CodiceScuola, CodiceStrumento, Data) VALUES (1, 'AD', @p0)", New Date(2026, 3, 25))
             Dim foglio = Path.Combine(db.Folder, "QG.xls")
             Using utente As New Utente(foglio, foglio)
-                Realizza("QG", 2)
+                Realizza(2, "QG")
                 Compila(foglio, "A6", "X", "A13", "X", "A14", "X", "A17", " x ")
 
                 Dim form = Importa()
@@ -146,7 +151,7 @@ Public Class FogliTests
             db.PreparaIstituto()
             Dim foglio = Path.Combine(db.Folder, "TAPC.xls")
             Using utente As New Utente(foglio, foglio)
-                Realizza("TAPC", 1)
+                Realizza(1, "TAPC")
                 Compila(foglio, "C6", "X", "K9", "X")
 
                 Dim form = Importa()
@@ -167,7 +172,7 @@ Public Class FogliTests
             db.PreparaIstituto()
             Dim foglio = Path.Combine(db.Folder, "QG.xls")
             Using utente As New Utente(foglio, foglio)
-                Realizza("QG", 2)
+                Realizza(2, "QG")
                 Compila(foglio, "A6", "X")
 
                 Dim form = Importa()
@@ -189,7 +194,7 @@ Public Class FogliTests
             db.PreparaIstituto()
             Dim foglio = Path.Combine(db.Folder, "QG.xls")
             Using utente As New Utente(foglio, foglio)
-                Realizza("QG", 2)
+                Realizza(2, "QG")
                 Compila(foglio, "A6", "X", "A14", "X", "A17", "X")
                 Dim compilato = File.ReadAllText(foglio)
 
@@ -221,7 +226,7 @@ Public Class FogliTests
             Dim prima = Scritto(db)
             Dim foglio = Path.Combine(db.Folder, "QG.xls")
             Using utente As New Utente(foglio, foglio)
-                Realizza("QG", 2)
+                Realizza(2, "QG")
                 Compila(foglio, "A6", "X", "A14", "X", "A17", "X", cella, testo)
 
                 Dim form = Importa()

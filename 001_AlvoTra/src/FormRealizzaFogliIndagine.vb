@@ -71,6 +71,7 @@ Public Class FormRealizzaFogliIndagine
 
             Case Else : ModuloStandard()
         End Select
+        ElencoCompletoItemPerFogliBindingSource.Position = 0 ' Mono's CurrencyManager throws if the instrument changes while this list stands past the next list's end
         ColoreSfondoColorato = "&HEFEFEF"
 
         SalvaFoglioIndagine(FileName)
