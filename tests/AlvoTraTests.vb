@@ -107,7 +107,8 @@ Public Class AlvoTraTests
         End Using
     End Sub
 
-    ' Job 3: the institute's and a school's instruments; a typed number is saved on close.
+    ' Job 3: the institute's and a school's instruments; a typed number is saved on close, a
+    ' refused one left in its cell is dropped when another list is chosen.
     <Fact>
     Public Sub InserimentoDestinatariSavesTypedNumbers()
         Using db As New Database()
@@ -118,8 +119,12 @@ Public Class AlvoTraTests
             Assert.Equal({"AD", "IDS", "IFS", "IDSGA", "QPSegr", "FgS", "FgD"}, form.DestinatariBindingSource.Cast(Of DataRowView).Select(Function(r) r("CodiceStrumento")))
 
             Digita(form.DestinatariDataGridView, 2, 5, "12")
+            Digita(form.DestinatariDataGridView, 2, 6, "abc")
             form.RadioButtonScuole.Checked = True
+            Assert.Equal(10, form.DestinatariDataGridView.Rows.Count)
+            Digita(form.DestinatariDataGridView, 2, 0, "abc")
             form.ScuoleBindingSource.Position = 1
+            Assert.Equal(10, form.DestinatariDataGridView.Rows.Count)
             Assert.Equal(10, form.DestinatariBindingSource.Count)
             Assert.All(form.DestinatariBindingSource.Cast(Of DataRowView), Sub(r) Assert.Equal(2, r("CodiceScuola")))
             Digita(form.DestinatariDataGridView, 2, 0, "20")

@@ -21,6 +21,7 @@ Public Class FormDestinatari
     End Sub
 
     Private Sub RadioButtonIstituto_CheckedChanged(sender As Object, e As EventArgs) Handles RadioButtonIstituto.CheckedChanged
+        DestinatariDataGridView.CancelEdit() ' Mono lets a click through while a refused entry is still being edited: drop it before the filter changes the rows
         DestinatariBindingSource.RemoveFilter()
         If RadioButtonIstituto.Checked Then
             DestinatariBindingSource.Filter = "CodiceScuola = " & 0
@@ -55,6 +56,7 @@ Public Class FormDestinatari
         ' until Shown sets the flag.
         If Not DatiCaricati Then Return
         If DestinatariDataGridView.Visible Then
+            DestinatariDataGridView.CancelEdit() ' Mono lets a click through while a refused entry is still being edited: drop it before the filter changes the rows
             DestinatariBindingSource.RemoveFilter()
             DestinatariBindingSource.Filter = "CodiceScuola = " & ScuoleBindingSource(ScuoleBindingSource.Position)("ID")
         End If
