@@ -271,8 +271,9 @@ Public Class AlvoTraTests
         End Using
     End Sub
 
-    ' Closing creates the institute's 7 recipients (1 at AD, IDS, IDSGA, else 0), 10 for each
-    ' school, and one processed row per item of each of their instruments.
+    ' The schools' grid shows the schools confirmed. Closing creates the institute's 7 recipients
+    ' (1 at AD, IDS, IDSGA, else 0), 10 for each school, and one processed row per item of each
+    ' of their instruments.
     <Fact>
     Public Sub ClosingCreatesRecipientsAndProcessedRows()
         Using db As New Database(), utente As New Utente()
@@ -283,6 +284,7 @@ Public Class AlvoTraTests
                 Imposta(form.ComboBoxLivelloScolastico, livello)
                 form.ButtonConfermaPlessi.PerformClick()
             Next
+            Assert.Equal(2, form.ScuoleDataGridView.Rows.Count)
             form.ChiudiToolStripMenuItem.PerformClick()
 
             Dim istituto = db.Rows("SELECT CodiceStrumento, Destinatari, Compilati, NonCompletati FROM Destinatari WHERE CodiceScuola = 0 ORDER BY ID").Rows.Cast(Of DataRow)

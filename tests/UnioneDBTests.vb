@@ -34,6 +34,7 @@ Public Class UnioneDBTests
             form.ButtonPrimoDatabase.PerformClick()
 
             Assert.Equal({"Dati importati"}, utente.Messaggi)
+            Assert.Equal(2, form.ScuoleDataGridView.Rows.Count)
             Assert.False(form.ButtonPrimoDatabase.Enabled)
             Assert.True(form.ButtonDatabaseSuccessivi.Enabled)
             Assert.Equal("IC Prova", master.Scalar("SELECT NomeIstituto FROM Istituto"))

@@ -337,6 +337,7 @@ Public Class FormDatiIstituto
         ' The Destinatari rows take the school's ID as it stands before the Update below.
         InserisciDatiScuole()
         ScuoleTableAdapter.Update(DatiIStitutoScuoleDataSet.Scuole)
+        ScuoleBindingSource.ResetBindings(False) ' Mono's grid keeps a stray row for each confirmed school: its rows are rebuilt from the list
         TabControl1.Focus()
         If TabControl1.TabPages.Contains(TabPageNuovaScuola) Then
             TabControl1.TabPages.Remove(TabPageNuovaScuola)

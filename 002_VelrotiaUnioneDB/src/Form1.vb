@@ -84,6 +84,7 @@ Public Class Form1
             Next
         Next
         Me.ScuoleBindingSource.EndEdit()
+        Me.ScuoleBindingSource.ResetBindings(False) ' Mono's grid keeps a blank row for each added school until the bindings are reset
 
         For riga = 0 To ds.Tables("Destinatari").Rows.Count - 1
             ' A row is added only when the master has fewer rows, so existing rows are overwritten
