@@ -107,7 +107,8 @@ Public Class AlvoTraTests
         End Using
     End Sub
 
-    ' Job 3: the institute's and a school's instruments; a typed number is saved on close.
+    ' Job 3: the institute's and a school's instruments; a typed number is saved on close, a
+    ' refused one left in its cell is dropped when another list is chosen.
     <Fact>
     Public Sub InserimentoDestinatariSavesTypedNumbers()
         Using db As New Database()
@@ -118,8 +119,12 @@ Public Class AlvoTraTests
             Assert.Equal({"AD", "IDS", "IFS", "IDSGA", "QPSegr", "FgS", "FgD"}, form.DestinatariBindingSource.Cast(Of DataRowView).Select(Function(r) r("CodiceStrumento")))
 
             Digita(form.DestinatariDataGridView, 2, 5, "12")
+            Digita(form.DestinatariDataGridView, 2, 6, "abc")
             form.RadioButtonScuole.Checked = True
+            Assert.Equal(10, form.DestinatariDataGridView.Rows.Count)
+            Digita(form.DestinatariDataGridView, 2, 0, "abc")
             form.ScuoleBindingSource.Position = 1
+            Assert.Equal(10, form.DestinatariDataGridView.Rows.Count)
             Assert.Equal(10, form.DestinatariBindingSource.Count)
             Assert.All(form.DestinatariBindingSource.Cast(Of DataRowView), Sub(r) Assert.Equal(2, r("CodiceScuola")))
             Digita(form.DestinatariDataGridView, 2, 0, "20")
@@ -266,9 +271,10 @@ Public Class AlvoTraTests
         End Using
     End Sub
 
-    ' Closing creates the institute's 7 recipients (1 at AD, IDS, IDSGA, else 0), 10 for each
-    ' school, and one processed row per item of each of their instruments; a school confirmed
-    ' after a cancelled one is saved under the ID that its rows carry.
+    ' The schools' grid shows the schools confirmed. Closing creates the institute's 7 recipients
+    ' (1 at AD, IDS, IDSGA, else 0), 10 for each school, and one processed row per item of each
+    ' of their instruments; a school confirmed after a cancelled one is saved under the ID that
+    ' its rows carry.
     <Fact>
     Public Sub ClosingCreatesRecipientsAndProcessedRows()
         Using db As New Database(), utente As New Utente()
@@ -280,6 +286,7 @@ Public Class AlvoTraTests
                 Imposta(form.ComboBoxLivelloScolastico, livello)
                 form.ButtonConfermaPlessi.PerformClick()
             Next
+            Assert.Equal(2, form.ScuoleDataGridView.Rows.Count)
             form.ChiudiToolStripMenuItem.PerformClick()
 
             Dim istituto = db.Rows("SELECT CodiceStrumento, Destinatari, Compilati, NonCompletati FROM Destinatari WHERE CodiceScuola = 0 ORDER BY ID").Rows.Cast(Of DataRow)
