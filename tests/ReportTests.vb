@@ -110,7 +110,8 @@ Public Class ReportTests
     End Sub
 
     ' The didactic factors are 1 to 9: item 1 scores factor 1, item 16 factor 7 (Percezione
-    ' utenti in the Dichiarato / percepito grid).
+    ' utenti in the Dichiarato / percepito grid). Without AD, factor 1 has no answered item and
+    ' shows 0, in its cells and its bar.
     <Fact>
     Public Sub QualitaDidatticoScoresFactorsOneToNine()
         Using db = Indagine()
@@ -120,6 +121,13 @@ Public Class ReportTests
             Assert.Equal({"1", "4", "3", "75"}, Celle(form.DataGridGenerale, 0, 0, 2, 3, 4))
             Assert.Equal({"7", "4", "3", "75"}, Celle(form.DataGridGenerale, 6, 0, 2, 3, 4))
             Assert.Equal({"0", "0", "0", "4", "3", "75"}, Celle(form.DataGridDichiaratoPercepito, 6, 2, 3, 4, 5, 6, 7))
+
+            form.CheckedListBoxStrumenti.SetItemChecked(form.CheckedListBoxStrumenti.Items.IndexOf("AD"), False)
+            form.ButtonReimposta.PerformClick()
+
+            Assert.Equal({"1", "0", "0", "0"}, Celle(form.DataGridGenerale, 0, 0, 2, 3, 4))
+            Assert.Equal({"0", "0", "0"}, Celle(form.DataGridDichiaratoPercepito, 0, 2, 3, 4))
+            Assert.Equal(0.0, form.ZGC_Generale.GraphPane.CurveList(0).Points(0).Y)
         End Using
     End Sub
 
@@ -130,6 +138,11 @@ Public Class ReportTests
             Dim form = AlvoTra.My.MyProject.Forms.FormReportQualitaOrganizzativo
             Assert.Equal(8, form.DataGridGenerale.Rows.Count)
             Assert.Equal({"10", "3", "3", "100"}, Celle(form.DataGridGenerale, 0, 0, 2, 3, 4))
+
+            form.CheckedListBoxStrumenti.SetItemChecked(form.CheckedListBoxStrumenti.Items.IndexOf("AD"), False)
+            form.ButtonReimposta.PerformClick()
+
+            Assert.Equal({"10", "0", "0", "0"}, Celle(form.DataGridGenerale, 0, 0, 2, 3, 4))
         End Using
     End Sub
 
@@ -140,6 +153,13 @@ Public Class ReportTests
             Dim form = AlvoTra.My.MyProject.Forms.FormReportQualitaCulturale
             Assert.Equal(7, form.DataGridGenerale.Rows.Count)
             Assert.Equal({"18", "4", "2", "50"}, Celle(form.DataGridGenerale, 0, 0, 2, 3, 4))
+
+            ' School 2 has no answer to item 24.
+            form.RadioButtonScuole.PerformClick()
+            form.ScuoleDataGridView.CurrentCell = form.ScuoleDataGridView.Rows(1).Cells(1)
+
+            Assert.Equal({"18", "0", "0", "0"}, Celle(form.DataGridGenerale, 0, 0, 2, 3, 4))
+            Assert.Equal({"0", "0", "0"}, Celle(form.DataGridDichiaratoPercepito, 0, 5, 6, 7))
         End Using
     End Sub
 
@@ -152,6 +172,11 @@ Public Class ReportTests
             Assert.Equal({"1", "4", "3", "75"}, Celle(form.DataGridGenerale, 0, 0, 2, 3, 4))
             Assert.Equal({"10", "3", "3", "100"}, Celle(form.DataGridGenerale, 9, 0, 2, 3, 4))
             Assert.Equal({"18", "4", "2", "50"}, Celle(form.DataGridGenerale, 17, 0, 2, 3, 4))
+
+            form.RadioButtonScuole.PerformClick()
+            form.ScuoleDataGridView.CurrentCell = form.ScuoleDataGridView.Rows(1).Cells(1)
+
+            Assert.Equal({"18", "0", "0", "0"}, Celle(form.DataGridGenerale, 17, 0, 2, 3, 4))
         End Using
     End Sub
 

@@ -320,7 +320,6 @@ Public Class FormReportQualitaCulturale
 
 
         For j = 0 To 100
-            If dati(j) > 0 Then
                 For i = 0 To DataGridGenerale.Rows.Count - 1
 
                     ' Rows are matched by the number in column 0, which
@@ -358,7 +357,6 @@ Public Class FormReportQualitaCulturale
                         Next
                     End If
                 Next
-            End If
         Next
 
         Me.Enabled = True

@@ -230,9 +230,6 @@ Public Class FormReportQualitaDidattico
 
         Next
         For i = 0 To 100
-            ' A factor with a zero total is skipped. Its cells keep whatever an earlier run wrote,
-            ' and stay empty on the first run.
-            If PunteggioTotale(i) > 0 Then
                 For X = 0 To DataGridGenerale.Rows.Count - 1
                     ' A row matches when its number equals the factor index. This relies on the
                     ' numbering written in InserisciDefinizioniGriglie.
@@ -263,7 +260,6 @@ Public Class FormReportQualitaDidattico
                     End If
                 Next
 
-            End If
         Next
 
         Me.Enabled = True

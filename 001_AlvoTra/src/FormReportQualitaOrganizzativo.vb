@@ -290,8 +290,6 @@ Public Class FormReportQualitaOrganizzativo
 
         For IFatt = 0 To 100
 
-            If PuntDep(IFatt) > 0 Then
-
                 For INGR As Integer = 0 To Me.DataGridGenerale.Rows.Count - 1
 
                     If Me.DataGridGenerale.Rows(INGR).Cells(0).Value = IFatt Then
@@ -327,8 +325,6 @@ Public Class FormReportQualitaOrganizzativo
                     End If
 
                 Next INGR
-
-            End If
 
         Next IFatt
 

@@ -254,7 +254,6 @@ Public Class FormReportQualitaTotale
         'ho estratto i punteggi totali
         'li reinserisco nelle tabelle
         For F = 0 To 100
-            If FattoriQualita(F) > 0 Then
                 'generale
                 For CH = 0 To Me.DataGridGenerale.Rows.Count - 1
                     ' Rows are matched by the number in column 0, which
@@ -286,7 +285,6 @@ Public Class FormReportQualitaTotale
                         Next
                     End If
                 Next
-            End If
         Next
 
         Me.Enabled = True
