@@ -56,13 +56,16 @@ Public Class ReportTests
         End Using
     End Sub
 
+    ' Item 1 scores 7 in its 2 answers here: its average 3,5 is added as it is, as the Ambiti
+    ' report adds it.
     <Fact>
     Public Sub DatiGeneraliSumsEachAmbito()
         Using db = Indagine()
+            db.Execute("UPDATE DatiElaborati SET PunteggioRaggiunto = 7 WHERE CodiceScuola = 0 AND NumProgItem = 1")
             Apri(Function(a) a.DatiGeneraliToolStripMenuItem)
             Dim form = AlvoTra.My.MyProject.Forms.FormReportDatiGenerali
-            Assert.Equal({"8", "6", "75,00"}, Celle(form.DataGridViewAmbiti, 0, 1, 2, 3))
-            Assert.Equal({"15", "11", "73,33"}, Celle(form.DataGridViewAmbiti, 3, 1, 2, 3))
+            Assert.Equal({"8", "6,5", "81,25"}, Celle(form.DataGridViewAmbiti, 0, 1, 2, 3))
+            Assert.Equal({"15", "11,5", "76,67"}, Celle(form.DataGridViewAmbiti, 3, 1, 2, 3))
         End Using
     End Sub
 

@@ -117,14 +117,14 @@ Public Class FormReportDatiGenerali
     ''' </summary>
     Private Sub ImpostaDatiAmbito()
         Dim totaleD As Integer = 0
-        Dim totaleRisposteD As Integer = 0
+        Dim totaleRisposteD As Double = 0
         Dim totaleO As Integer = 0
-        Dim totaleRisposteO As Integer = 0
+        Dim totaleRisposteO As Double = 0
         Dim totaleC As Integer = 0
-        Dim totaleRisposteC As Integer = 0
+        Dim totaleRisposteC As Double = 0
 
         Dim totaletutti As Integer = 0
-        Dim totaletuttiRisposte As Integer = 0
+        Dim totaletuttiRisposte As Double = 0
 
         For i As Integer = 0 To ElencoCompletoItemBindingSource.Count - 1
 
@@ -135,8 +135,6 @@ Public Class FormReportDatiGenerali
                 Select Case ElencoCompletoItemBindingSource(i)("Ambito")
                     Case "D"
                         totaleD = totaleD + ElencoCompletoItemBindingSource(i)("PunteggioDomanda")
-                        ' The averages are added into Integer totals, so each one is rounded to a
-                        ' whole number as it is added.
                         totaleRisposteD = totaleRisposteD + ElencoCompletoItemBindingSource(i)("PunteggioRisposteDep")
                     Case "O"
                         totaleO = totaleO + ElencoCompletoItemBindingSource(i)("PunteggioDomanda")
