@@ -57,7 +57,7 @@ Public Class ReportTests
     End Sub
 
     ' Item 1 scores 7 in its 2 answers here: its average 3,5 is added as it is, as the Ambiti
-    ' report adds it.
+    ' report adds it; each row is tall enough for its two-line label.
     <Fact>
     Public Sub DatiGeneraliSumsEachAmbito()
         Using db = Indagine()
@@ -66,6 +66,8 @@ Public Class ReportTests
             Dim form = AlvoTra.My.MyProject.Forms.FormReportDatiGenerali
             Assert.Equal({"8", "6,5", "81,25"}, Celle(form.DataGridViewAmbiti, 0, 1, 2, 3))
             Assert.Equal({"15", "11,5", "76,67"}, Celle(form.DataGridViewAmbiti, 3, 1, 2, 3))
+            ' The cell draws its text 4 pixels inside the row (border and padding).
+            Assert.All(form.DataGridViewAmbiti.Rows.Cast(Of DataGridViewRow), Sub(r) Assert.InRange(TextRenderer.MeasureText(CStr(r.Cells(0).Value), r.Cells(0).InheritedStyle.Font).Height, 1, r.Height - 4))
         End Using
     End Sub
 

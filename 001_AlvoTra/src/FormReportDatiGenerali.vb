@@ -19,6 +19,7 @@ Public Class FormReportDatiGenerali
         Me.IstitutoTableAdapter.Fill(Me.ReportDataSet.Istituto)
         Me.StrumentiTableAdapter.Fill(Me.ReportDataSet.Strumenti)
         Me.ScuoleTableAdapter.Fill(Me.ReportDataSet.Scuole)
+        Me.DataGridViewAmbiti.RowTemplate.Height = 35 ' Mono draws a label's line break, so a one-line row hides the second line: rows as tall as the other reports' show both
         CaricaListe()
 
     End Sub
