@@ -40,6 +40,11 @@ Public Class ReportTests
         Return colonne.Select(Function(c) CStr(griglia.Rows(riga).Cells(c).FormattedValue)).ToArray()
     End Function
 
+    ' The rows that the screen paints gold.
+    Private Shared Function Dorate(ByVal griglia As DataGridView) As Integer()
+        Return griglia.Rows.Cast(Of DataGridViewRow).Where(Function(r) r.Cells(0).InheritedStyle.BackColor = Drawing.Color.Gold).Select(Function(r) r.Index).ToArray()
+    End Function
+
     <Fact>
     Public Sub DatiCompilazioneCountsEachInstrument()
         Using db = Indagine()
@@ -84,6 +89,9 @@ Public Class ReportTests
             ' Percezione utenti.
             Assert.Equal({"4", "3", "75"}, Celle(form.DataGridDichiaratoPercepito, 1, 1, 2, 3))
             Assert.Equal({"4", "3", "75"}, Celle(form.DataGridDichiaratoPercepito, 2, 1, 2, 3))
+            ' Only each block's header row is gold.
+            Assert.Equal({0, 5, 10, 15}, Dorate(form.DataGridCriteri))
+            Assert.Equal({0, 5, 10, 15}, Dorate(form.DataGridDichiaratoPercepito))
         End Using
     End Sub
 
@@ -97,6 +105,8 @@ Public Class ReportTests
             ' Efficienza-funzionalita: organizzativo item 2, culturale item 24.
             Assert.Equal({"3", "3", "100"}, Celle(form.DataGridAmbiti, 7, 1, 2, 3))
             Assert.Equal({"4", "2", "50"}, Celle(form.DataGridAmbiti, 8, 1, 2, 3))
+            Assert.Equal({0, 5, 10, 15}, Dorate(form.DataGridAmbiti))
+            Assert.Equal({0, 5, 10, 15}, Dorate(form.DataGridDichiaratoPercepito))
         End Using
     End Sub
 
@@ -111,6 +121,8 @@ Public Class ReportTests
             Assert.Equal({"7", "6", "86"}, Celle(form.DataGridAmbiti, 4, 1, 2, 3))
             ' Percezione utenti (QAPC1, ISDis): didattico item 16.
             Assert.Equal({"4", "3", "75"}, Celle(form.DataGridAmbiti, 6, 1, 2, 3))
+            Assert.Equal({0, 5, 10, 15}, Dorate(form.DataGridAmbiti))
+            Assert.Equal({0, 5, 10, 15}, Dorate(form.DataGridCriteri))
         End Using
     End Sub
 

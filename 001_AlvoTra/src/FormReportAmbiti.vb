@@ -117,6 +117,7 @@ Public Class FormReportAmbiti
             ' Each block has a gold header row (offset 0), three criterion or group rows (1-3) and
             ' a total row (4). Block 3 sums the other three.
             DataGridCriteri.Rows(i * 5).Cells(0).Value = ListaPrimaria(i)
+            DataGridCriteri.Rows(i * 5).DefaultCellStyle = New DataGridViewCellStyle(DataGridCriteri.Rows(i * 5).DefaultCellStyle) ' Mono shares one style among the rows that Rows.Add() makes: the header row takes a copy of its own
             DataGridCriteri.Rows(i * 5).DefaultCellStyle.BackColor = Color.Gold
 
             DataGridCriteri.Rows(i * 5 + 4).Cells(0).Value = ListaSecondaria(i)
@@ -127,6 +128,7 @@ Public Class FormReportAmbiti
 
 
             DataGridDichiaratoPercepito.Rows(i * 5).Cells(0).Value = ListaPrimaria(i)
+            DataGridDichiaratoPercepito.Rows(i * 5).DefaultCellStyle = New DataGridViewCellStyle(DataGridDichiaratoPercepito.Rows(i * 5).DefaultCellStyle) ' Mono shares one style among the rows that Rows.Add() makes: the header row takes a copy of its own
             DataGridDichiaratoPercepito.Rows(i * 5).DefaultCellStyle.BackColor = Color.Gold
 
             DataGridDichiaratoPercepito.Rows(i * 5 + 4).Cells(0).Value = ListaSecondaria(i)

@@ -114,6 +114,7 @@ Public Class FormReportCriteri
 
         For cont = 0 To 3
             Me.DataGridAmbiti.Rows(cont * 5).Cells(0).Value = ListaPrimaria(cont)
+            Me.DataGridAmbiti.Rows(cont * 5).DefaultCellStyle = New DataGridViewCellStyle(Me.DataGridAmbiti.Rows(cont * 5).DefaultCellStyle) ' Mono shares one style among the rows that Rows.Add() makes: the header row takes a copy of its own
             Me.DataGridAmbiti.Rows(cont * 5).DefaultCellStyle.BackColor = Color.Gold
 
             Me.DataGridAmbiti.Rows(cont * 5 + 4).Cells(0).Value = ListaTotali(cont)
@@ -123,6 +124,7 @@ Public Class FormReportCriteri
             Next
 
             Me.DataGridDichiaratoPercepito.Rows(cont * 5).Cells(0).Value = ListaPrimaria(cont)
+            Me.DataGridDichiaratoPercepito.Rows(cont * 5).DefaultCellStyle = New DataGridViewCellStyle(Me.DataGridDichiaratoPercepito.Rows(cont * 5).DefaultCellStyle) ' Mono shares one style among the rows that Rows.Add() makes: the header row takes a copy of its own
             Me.DataGridDichiaratoPercepito.Rows(cont * 5).DefaultCellStyle.BackColor = Color.Gold
 
             Me.DataGridDichiaratoPercepito.Rows(cont * 5 + 4).Cells(0).Value = ListaTotali(cont)

@@ -115,6 +115,7 @@ Public Class FormReportDichiaratoPercepito
         For i = 0 To 3
             ' Row i*5 is the block header and takes the instrument group name.
             DataGridAmbiti.Rows(i * 5).Cells(0).Value = ListaPrimaria(i)
+            DataGridAmbiti.Rows(i * 5).DefaultCellStyle = New DataGridViewCellStyle(DataGridAmbiti.Rows(i * 5).DefaultCellStyle) ' Mono shares one style among the rows that Rows.Add() makes: the header row takes a copy of its own
             DataGridAmbiti.Rows(i * 5).DefaultCellStyle.BackColor = Color.Gold
             ' Row i*5+4 is the block total row.
             DataGridAmbiti.Rows(i * 5 + 4).Cells(0).Value = sTot(i)
@@ -125,6 +126,7 @@ Public Class FormReportDichiaratoPercepito
             Next
             '
             DataGridCriteri.Rows(i * 5).Cells(0).Value = ListaPrimaria(i)
+            DataGridCriteri.Rows(i * 5).DefaultCellStyle = New DataGridViewCellStyle(DataGridCriteri.Rows(i * 5).DefaultCellStyle) ' Mono shares one style among the rows that Rows.Add() makes: the header row takes a copy of its own
             DataGridCriteri.Rows(i * 5).DefaultCellStyle.BackColor = Color.Gold
             DataGridCriteri.Rows(i * 5 + 4).Cells(0).Value = sTot(i)
             '
