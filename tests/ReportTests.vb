@@ -40,6 +40,11 @@ Public Class ReportTests
         Return colonne.Select(Function(c) CStr(griglia.Rows(riga).Cells(c).FormattedValue)).ToArray()
     End Function
 
+    ' The rows that the screen paints gold.
+    Private Shared Function Dorate(ByVal griglia As DataGridView) As Integer()
+        Return griglia.Rows.Cast(Of DataGridViewRow).Where(Function(r) r.Cells(0).InheritedStyle.BackColor = Drawing.Color.Gold).Select(Function(r) r.Index).ToArray()
+    End Function
+
     <Fact>
     Public Sub DatiCompilazioneCountsEachInstrument()
         Using db = Indagine()
@@ -56,13 +61,18 @@ Public Class ReportTests
         End Using
     End Sub
 
+    ' Item 1 scores 7 in its 2 answers here: its average 3,5 is added as it is, as the Ambiti
+    ' report adds it; each row is tall enough for its two-line label.
     <Fact>
     Public Sub DatiGeneraliSumsEachAmbito()
         Using db = Indagine()
+            db.Execute("UPDATE DatiElaborati SET PunteggioRaggiunto = 7 WHERE CodiceScuola = 0 AND NumProgItem = 1")
             Apri(Function(a) a.DatiGeneraliToolStripMenuItem)
             Dim form = AlvoTra.My.MyProject.Forms.FormReportDatiGenerali
-            Assert.Equal({"8", "6", "75,00"}, Celle(form.DataGridViewAmbiti, 0, 1, 2, 3))
-            Assert.Equal({"15", "11", "73,33"}, Celle(form.DataGridViewAmbiti, 3, 1, 2, 3))
+            Assert.Equal({"8", "6,5", "81,25"}, Celle(form.DataGridViewAmbiti, 0, 1, 2, 3))
+            Assert.Equal({"15", "11,5", "76,67"}, Celle(form.DataGridViewAmbiti, 3, 1, 2, 3))
+            ' The cell draws its text 4 pixels inside the row (border and padding).
+            Assert.All(form.DataGridViewAmbiti.Rows.Cast(Of DataGridViewRow), Sub(r) Assert.InRange(TextRenderer.MeasureText(CStr(r.Cells(0).Value), r.Cells(0).InheritedStyle.Font).Height, 1, r.Height - 4))
         End Using
     End Sub
 
@@ -79,6 +89,9 @@ Public Class ReportTests
             ' Percezione utenti.
             Assert.Equal({"4", "3", "75"}, Celle(form.DataGridDichiaratoPercepito, 1, 1, 2, 3))
             Assert.Equal({"4", "3", "75"}, Celle(form.DataGridDichiaratoPercepito, 2, 1, 2, 3))
+            ' Only each block's header row is gold.
+            Assert.Equal({0, 5, 10, 15}, Dorate(form.DataGridCriteri))
+            Assert.Equal({0, 5, 10, 15}, Dorate(form.DataGridDichiaratoPercepito))
         End Using
     End Sub
 
@@ -92,6 +105,8 @@ Public Class ReportTests
             ' Efficienza-funzionalita: organizzativo item 2, culturale item 24.
             Assert.Equal({"3", "3", "100"}, Celle(form.DataGridAmbiti, 7, 1, 2, 3))
             Assert.Equal({"4", "2", "50"}, Celle(form.DataGridAmbiti, 8, 1, 2, 3))
+            Assert.Equal({0, 5, 10, 15}, Dorate(form.DataGridAmbiti))
+            Assert.Equal({0, 5, 10, 15}, Dorate(form.DataGridDichiaratoPercepito))
         End Using
     End Sub
 
@@ -106,11 +121,14 @@ Public Class ReportTests
             Assert.Equal({"7", "6", "86"}, Celle(form.DataGridAmbiti, 4, 1, 2, 3))
             ' Percezione utenti (QAPC1, ISDis): didattico item 16.
             Assert.Equal({"4", "3", "75"}, Celle(form.DataGridAmbiti, 6, 1, 2, 3))
+            Assert.Equal({0, 5, 10, 15}, Dorate(form.DataGridAmbiti))
+            Assert.Equal({0, 5, 10, 15}, Dorate(form.DataGridCriteri))
         End Using
     End Sub
 
     ' The didactic factors are 1 to 9: item 1 scores factor 1, item 16 factor 7 (Percezione
-    ' utenti in the Dichiarato / percepito grid).
+    ' utenti in the Dichiarato / percepito grid). Without AD, factor 1 has no answered item and
+    ' shows 0, in its cells and its bar.
     <Fact>
     Public Sub QualitaDidatticoScoresFactorsOneToNine()
         Using db = Indagine()
@@ -120,6 +138,13 @@ Public Class ReportTests
             Assert.Equal({"1", "4", "3", "75"}, Celle(form.DataGridGenerale, 0, 0, 2, 3, 4))
             Assert.Equal({"7", "4", "3", "75"}, Celle(form.DataGridGenerale, 6, 0, 2, 3, 4))
             Assert.Equal({"0", "0", "0", "4", "3", "75"}, Celle(form.DataGridDichiaratoPercepito, 6, 2, 3, 4, 5, 6, 7))
+
+            form.CheckedListBoxStrumenti.SetItemChecked(form.CheckedListBoxStrumenti.Items.IndexOf("AD"), False)
+            form.ButtonReimposta.PerformClick()
+
+            Assert.Equal({"1", "0", "0", "0"}, Celle(form.DataGridGenerale, 0, 0, 2, 3, 4))
+            Assert.Equal({"0", "0", "0"}, Celle(form.DataGridDichiaratoPercepito, 0, 2, 3, 4))
+            Assert.Equal(0.0, form.ZGC_Generale.GraphPane.CurveList(0).Points(0).Y)
         End Using
     End Sub
 
@@ -130,6 +155,11 @@ Public Class ReportTests
             Dim form = AlvoTra.My.MyProject.Forms.FormReportQualitaOrganizzativo
             Assert.Equal(8, form.DataGridGenerale.Rows.Count)
             Assert.Equal({"10", "3", "3", "100"}, Celle(form.DataGridGenerale, 0, 0, 2, 3, 4))
+
+            form.CheckedListBoxStrumenti.SetItemChecked(form.CheckedListBoxStrumenti.Items.IndexOf("AD"), False)
+            form.ButtonReimposta.PerformClick()
+
+            Assert.Equal({"10", "0", "0", "0"}, Celle(form.DataGridGenerale, 0, 0, 2, 3, 4))
         End Using
     End Sub
 
@@ -140,6 +170,13 @@ Public Class ReportTests
             Dim form = AlvoTra.My.MyProject.Forms.FormReportQualitaCulturale
             Assert.Equal(7, form.DataGridGenerale.Rows.Count)
             Assert.Equal({"18", "4", "2", "50"}, Celle(form.DataGridGenerale, 0, 0, 2, 3, 4))
+
+            ' School 2 has no answer to item 24.
+            form.RadioButtonScuole.PerformClick()
+            form.ScuoleDataGridView.CurrentCell = form.ScuoleDataGridView.Rows(1).Cells(1)
+
+            Assert.Equal({"18", "0", "0", "0"}, Celle(form.DataGridGenerale, 0, 0, 2, 3, 4))
+            Assert.Equal({"0", "0", "0"}, Celle(form.DataGridDichiaratoPercepito, 0, 5, 6, 7))
         End Using
     End Sub
 
@@ -152,6 +189,11 @@ Public Class ReportTests
             Assert.Equal({"1", "4", "3", "75"}, Celle(form.DataGridGenerale, 0, 0, 2, 3, 4))
             Assert.Equal({"10", "3", "3", "100"}, Celle(form.DataGridGenerale, 9, 0, 2, 3, 4))
             Assert.Equal({"18", "4", "2", "50"}, Celle(form.DataGridGenerale, 17, 0, 2, 3, 4))
+
+            form.RadioButtonScuole.PerformClick()
+            form.ScuoleDataGridView.CurrentCell = form.ScuoleDataGridView.Rows(1).Cells(1)
+
+            Assert.Equal({"18", "0", "0", "0"}, Celle(form.DataGridGenerale, 17, 0, 2, 3, 4))
         End Using
     End Sub
 
