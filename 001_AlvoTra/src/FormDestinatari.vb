@@ -55,7 +55,7 @@ Public Class FormDestinatari
         ' Fill in Load moves the school position before the form is shown, so no filter is applied
         ' until Shown sets the flag.
         If Not DatiCaricati Then Return
-        If DestinatariDataGridView.Visible Then
+        If ScuoleDataGridView.Visible Then
             DestinatariDataGridView.CancelEdit() ' Mono lets a click through while a refused entry is still being edited: drop it before the filter changes the rows
             DestinatariBindingSource.RemoveFilter()
             DestinatariBindingSource.Filter = "CodiceScuola = " & ScuoleBindingSource(ScuoleBindingSource.Position)("ID")
