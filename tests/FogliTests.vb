@@ -211,13 +211,14 @@ Public Class FogliTests
     End Sub
 
     ' Each refusal: a sheet already imported, an unknown instrument, a school code that is not
-    ' "scuola#N" or names no school, an instrument whose recipients have all answered. The sheet is
-    ' closed, the form ready for another, and nothing written.
+    ' "scuola#N", names no school or has no number, an instrument whose recipients have all
+    ' answered. The sheet is closed, the form ready for another, and nothing written.
     <Theory>
     <InlineData("B2", "dati importati", "", "Questi dati sono già stati importati nel database")>
     <InlineData("A1", "QX", "", "Il foglio non corrisponde a nessuno strumento d'indagine conosciuto. Non è possibile importare i dati.")>
     <InlineData("D1", "classe#2", "", "Il codice della scuola non è valido. Non è possibile importare i dati.")>
     <InlineData("D1", "scuola#3", "", "Il codice della scuola non è valido. Non è possibile importare i dati.")>
+    <InlineData("D1", "scuola#due", "", "Il foglio contiene dati non leggibili. Non è possibile importare i dati.")>
     <InlineData("A6", "X", "UPDATE Destinatari SET Compilati = 3 WHERE CodiceScuola = 2 AND CodiceStrumento = 'QG'", "Il numero dei questionari compilati ha raggiunto quello dei destinatari. Non è possibile importare altri questionari.")>
     Public Sub RefusedSheetWritesNothing(ByVal cella As String, ByVal testo As String, ByVal destinatari As String, ByVal messaggio As String)
         Using db As New Database()

@@ -41,6 +41,13 @@ Public Class FormImportazioneFogliIndagine
 
     Private Sub FormImportazioneFogliIndagine_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
         ' Every close path, the Chiudi menu included, shows FormAvvio again.
+        If PanelFoglioImportato.Visible = True Then
+            Try
+                ChiudiFoglio()
+            Catch ex As Exception
+
+            End Try
+        End If
         FormAvvio.Show()
     End Sub
 
@@ -84,10 +91,11 @@ Public Class FormImportazioneFogliIndagine
         If DlgApriCSV.ShowDialog() = DialogResult.OK Then
             NomeFileXlsTmp = DlgApriCSV.FileName
             Try
-                ' A file that fails to open hides the panel and ends quietly. The form has not
+                ' A file that fails to open shows a message, hides the panel and ends. The form has not
                 ' been disabled yet at this point.
                 ApriFoglioCalcolo(NomeFileXlsTmp)
             Catch ex As Exception
+                MessageBox.Show(Me, "Impossibile aprire il foglio selezionato: " & ex.Message, "Azione annullata")
                 PanelFoglioImportato.Visible = False
                 Exit Sub
             End Try
@@ -121,6 +129,7 @@ Public Class FormImportazioneFogliIndagine
         ButtonApriFoglio.Enabled = False
 
         'Chiamare la correta funzione di recupero dati in base al questionario fornito
+        Try
         Select Case CodiceStrumentoInUso
             ' The tool code from cell (0, 0) picks the reader. Codes not listed here are refused
             ' before any database row is touched.
@@ -169,6 +178,18 @@ Public Class FormImportazioneFogliIndagine
                 Me.Enabled = True
                 ButtonApriFoglio.Enabled = True
         End Select
+        Catch ex As Exception
+            MessageBox.Show(Me, "Il foglio contiene dati non leggibili. Non è possibile importare i dati.", "Azione annullata")
+            DestinatariBindingSource.RemoveFilter()
+            Try
+                ChiudiFoglio()
+            Catch exChiudi As Exception
+
+            End Try
+            PanelFoglioImportato.Visible = False
+            Me.Enabled = True
+            ButtonApriFoglio.Enabled = True
+        End Try
 
 
     End Sub
