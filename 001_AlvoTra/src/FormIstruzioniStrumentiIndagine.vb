@@ -27,7 +27,7 @@ Public Class FormIstruzioniStrumentiIndagine
 
         ' Index 2 is the Stampa button column; reordering the columns changes which click opens a
         ' document.
-        If e.ColumnIndex = 2 Then
+        If e.ColumnIndex = 2 AndAlso e.RowIndex >= 0 Then
             ' A name such as "ABC" opens ABC.pdf under istruzioni\istruzionistrumenti in the
             ' program folder.
             Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "\istruzioni\istruzionistrumenti\" & StrumentiBindingSource(StrumentiBindingSource.Position)("NomeDocumento") & ".pdf")
