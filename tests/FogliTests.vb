@@ -76,8 +76,9 @@ Public Class FogliTests
     End Sub
 
     ' The other layouts, made in one visit: an institute's instrument with no school; the 6-to-0
-    ' scale of a focus group; the 9-to-0 scale of TAPC with its school in P1; the item codes in the
-    ' hidden column P. A shorter instrument's sheet made after a longer one's is whole.
+    ' scale of a focus group; the 9-to-0 scale of TAPC with its school in P1, and in B3 above the
+    ' scale's legend; the item codes in the hidden column P. A shorter instrument's sheet made after
+    ' a longer one's is whole.
     <Fact>
     Public Sub OtherLayoutsAreMade()
         Using db As New Database()
@@ -98,7 +99,7 @@ Public Class FogliTests
             Assert.Equal({"- 60", "- 65"}, {fgs("P6"), fgs("P21")})
             Assert.False(fgs.ContainsKey("D1") OrElse fgs.ContainsKey("P1"))
             Dim tapc = LeggiCelle(fogli(3))
-            Assert.Equal({"TAPC", "scuola#1", "Scuola Primaria Primaria Prova"}, {tapc("A1"), tapc("P1"), tapc("B3")}.Select(Function(c) c.Substring(c.IndexOf(" ") + 1)))
+            Assert.Equal({"TAPC", "scuola#1", "Scuola Primaria Primaria Prova\rDa 9  (molto positivo)  a  0 (molto negativo)"}, {tapc("A1"), tapc("P1"), tapc("B3")}.Select(Function(c) c.Substring(c.IndexOf(" ") + 1)))
             Assert.Equal({"9", "8", "7", "6", "5", "4", "3", "2", "1", "0"}, "BCDEFGHIJK".Select(Function(c) tapc(c & "5").Split(" "c)(1)))
             Assert.All("BCDEFGHIJK".Select(Function(c) tapc(c & "9")), Sub(c) Assert.Equal("FFCC00 ", c))
             Assert.Equal({"- 399", "- 400"}, {tapc("P6"), tapc("P9")})

@@ -266,11 +266,12 @@ Public Class FormRealizzaFogliIndagine
         ScriviSpiegazioni()
         Riga += 1
         UnisciCelle(1, Riga, 10, Riga)
-        ScriviCellaCentro(1, 2, "Da 9  (molto positivo)  a  0 (molto negativo)")
         ImpostaAltezzaRiga(Riga, 1200)
 
         '' tipo scuola del referente
-        ScriviCellaCentro(1, Riga, ScuoleBindingSource(ScuoleBindingSource.Position)("LivelloScolastico") & " " & ScuoleBindingSource(ScuoleBindingSource.Position)("NomeScuole"))
+        ' Row 2 holds the school and, under it, the scale: the items start on row 3, where the
+        ' import reads them.
+        ScriviCellaCentro(1, Riga, ScuoleBindingSource(ScuoleBindingSource.Position)("LivelloScolastico") & " " & ScuoleBindingSource(ScuoleBindingSource.Position)("NomeScuole") & vbCr & "Da 9  (molto positivo)  a  0 (molto negativo)")
 
         For ind = 0 To ElencoCompletoItemPerFogliBindingSource.Count - 1
             Try
