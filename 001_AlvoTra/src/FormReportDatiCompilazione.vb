@@ -443,8 +443,12 @@ Public Class FormReportDatiCompilazione
                 If StrumentiBindingSource.Item(i)("CodiceStrumento") = DataGridDatiCompilazione(0, e.RowIndex).Value Then
                     ' The PDF is looked up in the strumenti folder beside the executable and
                     ' opened with its associated program; if the file is missing, Process.Start
-                    ' throws.
-                    System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "\strumenti\" & StrumentiBindingSource.Item(i)("NomeDocumento") & ".pdf")
+                    ' throws and its message is shown.
+                    Try
+                        System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "\strumenti\" & StrumentiBindingSource.Item(i)("NomeDocumento") & ".pdf")
+                    Catch ex As Exception
+                        MsgBox("Impossibile aprire il documento: " & ex.Message, MsgBoxStyle.Exclamation, "Documento non disponibile")
+                    End Try
                 End If
             Next
         End If
