@@ -85,6 +85,7 @@ Public Class FormStrutturaVelrotia
     Private Sub StampaDatiCompleti()
         Dim riga, colonna As Integer       ' contatoti utilizzati con OpenOffice
         Dim TestoDaScrivereInCella As String
+        Dim RigheIncomplete As Boolean = False
 
         ColorePerSfondoAlternato = "&HEFEFEF"
         Call ControllaPresenzaOpenOffice()
@@ -215,9 +216,13 @@ Public Class FormStrutturaVelrotia
             Catch ex As Exception
                 ' Any error skips the rest of the current row. riga has already been advanced, and
                 ' cells written before the error stay on the sheet.
+                RigheIncomplete = True
                 Continue For
             End Try
         Next
+        If RigheIncomplete Then
+            MsgBox("Alcune righe non sono state esportate completamente.", MsgBoxStyle.Exclamation, "Esportazione incompleta")
+        End If
     End Sub
 
     ''' <summary>
@@ -227,6 +232,7 @@ Public Class FormStrutturaVelrotia
     Private Sub StampaDatiAmbiti()
         Dim riga, colonna As Integer       ' contatoti utilizzati con OpenOffice
         Dim TestoDaScrivereInCella As String
+        Dim AmbitiIncompleti As Boolean = False
 
         ColorePerSfondoAlternato = "&HEFEFEF"
         Call ControllaPresenzaOpenOffice()
@@ -347,9 +353,13 @@ Public Class FormStrutturaVelrotia
             Catch ex As Exception
                 ' An error skips the remaining items of this area, and export continues with the
                 ' next area.
+                AmbitiIncompleti = True
                 Continue For
             End Try
         Next
+        If AmbitiIncompleti Then
+            MsgBox("Alcuni ambiti non sono stati esportati completamente.", MsgBoxStyle.Exclamation, "Esportazione incompleta")
+        End If
     End Sub
 
     ''' <summary>
@@ -620,7 +630,11 @@ Public Class FormStrutturaVelrotia
             ' Column index 2 is the NomeDocumento button column, the third in the grid. The path
             ' is the application folder, then "strumenti\", then NomeDocumento, then ".pdf". The
             ' file opens with whatever program is associated with it.
-            Process.Start(My.Application.Info.DirectoryPath & "\strumenti\" & StrumentiBindingSource.Item(StrumentiBindingSource.Position)("NomeDocumento") & ".pdf")
+            Try
+                Process.Start(My.Application.Info.DirectoryPath & "\strumenti\" & StrumentiBindingSource.Item(StrumentiBindingSource.Position)("NomeDocumento") & ".pdf")
+            Catch ex As Exception
+                MsgBox("Impossibile aprire il documento: " & ex.Message, MsgBoxStyle.Exclamation, "Documento non disponibile")
+            End Try
         End If
     End Sub
 
