@@ -107,7 +107,7 @@ Module ModuloOpenoffice
 
         NomeFileFoglioCalcolo = ConvertToUrl(NomeFileFoglioCalcolo)
 
-        OggDocumento = OggDesktop.loadComponentFromURL(NomeFileFoglioCalcolo, "_blank", 0, NessunParametro)
+        OggDocumento = OggDesktop.loadComponentFromURL(NomeFileFoglioCalcolo, "_blank", 0, args)
         ' Every writer below works on this first sheet. They all share OggCella, and each call
         ' overwrites it.
         OggFoglio = OggDocumento.getSheets().getByIndex(0)
@@ -468,7 +468,11 @@ Module ModuloOpenoffice
             OggDocumento.close(True)
 
         Catch ex As Exception
-
+            Try
+                OggDocumento.close(True)
+            Catch
+            End Try
+            MsgBox("Impossibile salvare il file " & StringaNomeXls, MsgBoxStyle.Critical, "Salvataggio non riuscito")
         End Try
 
     End Sub
