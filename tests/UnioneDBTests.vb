@@ -93,6 +93,7 @@ Public Class UnioneDBTests
     <Theory>
     <InlineData("UPDATE Istituto SET Telefono = '0200000'", "I due database non corrispondono allo stesso Istituto. I dati non verranno importati.")>
     <InlineData("UPDATE Scuole SET NomeScuole = 'Altra' WHERE ID = 2", "Nei due database non sono presenti le stesse scuole. I dati non verranno importati.")>
+    <InlineData("INSERT INTO Scuole (LivelloScolastico, NomeScuole) VALUES ('Scuola Primaria', 'Terza')", "Nei due database non sono presenti le stesse scuole. I dati non verranno importati.")>
     <InlineData("UPDATE Destinatari SET Destinatari = 5 WHERE ID = 4", "Il numero dei destinatari non corrisponde. I dati non verranno importati.")>
     <InlineData("DELETE FROM DatiElaborati WHERE ID = 1", "Il numero dei record nei dati elaborati non corrisponde. I dati non verranno importati.")>
     <InlineData("UPDATE DatiElaborati SET CodiceScuola = 1 WHERE ID = 1", "Il database dei dati elaborati non corrisponde. I dati non verranno importati.")>

@@ -206,6 +206,7 @@ Public Class Form1
 
         DADatiElaborati = New OleDbDataAdapter("SELECT * FROM DatiElaborati", dc)
         DADatiElaborati.Fill(ds, "DatiElaborati")
+        dc.Close()
         For colonna = 0 To 10
             ' The comparison ignores case. Appending "" turns DBNull into an empty string, so NULL
             ' and empty text count as equal.
@@ -216,6 +217,11 @@ Public Class Form1
                 Return
             End If
         Next
+        If Me.ScuoleBindingSource.Count < ds.Tables("Scuole").Rows.Count Then
+            MsgBox("Nei due database non sono presenti le stesse scuole. I dati non verranno importati.", MsgBoxStyle.Critical, "Azione annullata")
+            Me.Enabled = True
+            Return
+        End If
         For riga = 0 To ds.Tables("Scuole").Rows.Count - 1
             For colonna = 0 To 9
                 If (Me.ScuoleBindingSource(riga)(colonna) & "").ToString.ToLower <> (ds.Tables("Scuole").Rows(riga)(colonna) & "").ToString.ToLower Then
@@ -325,7 +331,7 @@ Public Class Form1
 
 
             End If
-            If Me.DatiElaboratiBindingSource(riga)("PunteggioRaggiunto") > 0 Then
+            If IsDBNull(Me.DatiElaboratiBindingSource(riga)("PunteggioRaggiunto")) = False AndAlso Me.DatiElaboratiBindingSource(riga)("PunteggioRaggiunto") > 0 Then
                 ' The average is recomputed from the summed totals, not averaged between files.
                 ' For example, a master with 30 points over 10 answers and a file with 18 over 6
                 ' gives 48 / 16 = 3. It is only updated when the score is above zero, which also
