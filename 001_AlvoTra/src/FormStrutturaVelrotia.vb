@@ -369,6 +369,7 @@ Public Class FormStrutturaVelrotia
     Private Sub StampaDatiCriteri()
         Dim riga, colonna As Integer       ' contatoti utilizzati con OpenOffice
         Dim TestoDaScrivereInCella As String
+        Dim CriteriIncompleti As Boolean = False
 
         ColorePerSfondoAlternato = "&HEFEFEF"
         Call ControllaPresenzaOpenOffice()
@@ -459,9 +460,13 @@ Public Class FormStrutturaVelrotia
                 Next
 
             Catch ex As Exception
+                CriteriIncompleti = True
                 Continue For
             End Try
         Next
+        If CriteriIncompleti Then
+            MsgBox("Alcuni criteri non sono stati esportati completamente.", MsgBoxStyle.Exclamation, "Esportazione incompleta")
+        End If
     End Sub
 
     ''' <summary>
@@ -471,6 +476,7 @@ Public Class FormStrutturaVelrotia
     Private Sub StampaFattoriQualita()
         Dim riga, colonna As Integer       ' contatoti utilizzati con OpenOffice
         Dim TestoDaScrivereInCella As String
+        Dim FattoriIncompleti As Boolean = False
 
         ColorePerSfondoAlternato = "&HEFEFEF"
         Call ControllaPresenzaOpenOffice()
@@ -615,9 +621,13 @@ Public Class FormStrutturaVelrotia
 
 
             Catch ex As Exception
+                FattoriIncompleti = True
                 Continue For
             End Try
         Next
+        If FattoriIncompleti Then
+            MsgBox("Alcuni fattori di qualità non sono stati esportati completamente.", MsgBoxStyle.Exclamation, "Esportazione incompleta")
+        End If
     End Sub
 
     ''' <summary>
