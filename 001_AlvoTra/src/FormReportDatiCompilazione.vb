@@ -437,7 +437,7 @@ Public Class FormReportDatiCompilazione
 
         ' Column 5 is the button column Oulsante; this index follows the column order set in the
         ' designer.
-        If e.ColumnIndex = 5 Then
+        If e.ColumnIndex = 5 AndAlso e.RowIndex >= 0 Then
             'mando in stampa lo strumento
             For i As Integer = 0 To StrumentiBindingSource.Count - 1
                 If StrumentiBindingSource.Item(i)("CodiceStrumento") = DataGridDatiCompilazione(0, e.RowIndex).Value Then

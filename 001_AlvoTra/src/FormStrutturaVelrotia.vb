@@ -636,7 +636,7 @@ Public Class FormStrutturaVelrotia
     ''' </summary>
     Private Sub StrumentiDataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles StrumentiDataGridView.CellContentClick
         ' al click sulla colonna strumento apre il file corrispondente
-        If e.ColumnIndex = 2 Then
+        If e.ColumnIndex = 2 AndAlso e.RowIndex >= 0 Then
             ' Column index 2 is the NomeDocumento button column, the third in the grid. The path
             ' is the application folder, then "strumenti\", then NomeDocumento, then ".pdf". The
             ' file opens with whatever program is associated with it.
