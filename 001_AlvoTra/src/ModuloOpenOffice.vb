@@ -486,7 +486,11 @@ Module ModuloOpenoffice
             OggDocumento.store()
             OggDocumento.close(True)
         Catch ex As Exception
-
+            Try
+                OggDocumento.close(True)
+            Catch
+            End Try
+            MsgBox("Impossibile salvare il foglio.", MsgBoxStyle.Critical, "Salvataggio non riuscito")
         End Try
 
     End Sub
