@@ -30,7 +30,11 @@ Public Class FormIstruzioniStrumentiIndagine
         If e.ColumnIndex = 2 AndAlso e.RowIndex >= 0 Then
             ' A name such as "ABC" opens ABC.pdf under istruzioni\istruzionistrumenti in the
             ' program folder.
-            Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "\istruzioni\istruzionistrumenti\" & StrumentiBindingSource(StrumentiBindingSource.Position)("NomeDocumento") & ".pdf")
+            Try
+                Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "\istruzioni\istruzionistrumenti\" & StrumentiBindingSource(StrumentiBindingSource.Position)("NomeDocumento") & ".pdf")
+            Catch ex As Exception
+                MsgBox("Impossibile aprire il documento: " & ex.Message, MsgBoxStyle.Exclamation, "Documento non disponibile")
+            End Try
         End If
 
 
