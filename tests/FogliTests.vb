@@ -76,8 +76,9 @@ Public Class FogliTests
     End Sub
 
     ' The other layouts, made in one visit: an institute's instrument with no school; the 6-to-0
-    ' scale of a focus group; the 9-to-0 scale of TAPC with its school in P1; the item codes in the
-    ' hidden column P. A shorter instrument's sheet made after a longer one's is whole.
+    ' scale of a focus group; the 9-to-0 scale of TAPC with its school in P1, and in B3 above the
+    ' scale's legend; the item codes in the hidden column P. A shorter instrument's sheet made after
+    ' a longer one's is whole.
     <Fact>
     Public Sub OtherLayoutsAreMade()
         Using db As New Database()
@@ -98,7 +99,7 @@ Public Class FogliTests
             Assert.Equal({"- 60", "- 65"}, {fgs("P6"), fgs("P21")})
             Assert.False(fgs.ContainsKey("D1") OrElse fgs.ContainsKey("P1"))
             Dim tapc = LeggiCelle(fogli(3))
-            Assert.Equal({"TAPC", "scuola#1", "Scuola Primaria Primaria Prova"}, {tapc("A1"), tapc("P1"), tapc("B3")}.Select(Function(c) c.Substring(c.IndexOf(" ") + 1)))
+            Assert.Equal({"TAPC", "scuola#1", "Scuola Primaria Primaria Prova\rDa 9  (molto positivo)  a  0 (molto negativo)"}, {tapc("A1"), tapc("P1"), tapc("B3")}.Select(Function(c) c.Substring(c.IndexOf(" ") + 1)))
             Assert.Equal({"9", "8", "7", "6", "5", "4", "3", "2", "1", "0"}, "BCDEFGHIJK".Select(Function(c) tapc(c & "5").Split(" "c)(1)))
             Assert.All("BCDEFGHIJK".Select(Function(c) tapc(c & "9")), Sub(c) Assert.Equal("FFCC00 ", c))
             Assert.Equal({"- 399", "- 400"}, {tapc("P6"), tapc("P9")})
@@ -211,13 +212,14 @@ Public Class FogliTests
     End Sub
 
     ' Each refusal: a sheet already imported, an unknown instrument, a school code that is not
-    ' "scuola#N" or names no school, an instrument whose recipients have all answered. The sheet is
-    ' closed, the form ready for another, and nothing written.
+    ' "scuola#N", names no school or has no number, an instrument whose recipients have all
+    ' answered. The sheet is closed, the form ready for another, and nothing written.
     <Theory>
     <InlineData("B2", "dati importati", "", "Questi dati sono già stati importati nel database")>
     <InlineData("A1", "QX", "", "Il foglio non corrisponde a nessuno strumento d'indagine conosciuto. Non è possibile importare i dati.")>
     <InlineData("D1", "classe#2", "", "Il codice della scuola non è valido. Non è possibile importare i dati.")>
     <InlineData("D1", "scuola#3", "", "Il codice della scuola non è valido. Non è possibile importare i dati.")>
+    <InlineData("D1", "scuola#due", "", "Il foglio contiene dati non leggibili. Non è possibile importare i dati.")>
     <InlineData("A6", "X", "UPDATE Destinatari SET Compilati = 3 WHERE CodiceScuola = 2 AND CodiceStrumento = 'QG'", "Il numero dei questionari compilati ha raggiunto quello dei destinatari. Non è possibile importare altri questionari.")>
     Public Sub RefusedSheetWritesNothing(ByVal cella As String, ByVal testo As String, ByVal destinatari As String, ByVal messaggio As String)
         Using db As New Database()

@@ -437,14 +437,18 @@ Public Class FormReportDatiCompilazione
 
         ' Column 5 is the button column Oulsante; this index follows the column order set in the
         ' designer.
-        If e.ColumnIndex = 5 Then
+        If e.ColumnIndex = 5 AndAlso e.RowIndex >= 0 Then
             'mando in stampa lo strumento
             For i As Integer = 0 To StrumentiBindingSource.Count - 1
                 If StrumentiBindingSource.Item(i)("CodiceStrumento") = DataGridDatiCompilazione(0, e.RowIndex).Value Then
                     ' The PDF is looked up in the strumenti folder beside the executable and
                     ' opened with its associated program; if the file is missing, Process.Start
-                    ' throws.
-                    System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "\strumenti\" & StrumentiBindingSource.Item(i)("NomeDocumento") & ".pdf")
+                    ' throws and its message is shown.
+                    Try
+                        System.Diagnostics.Process.Start(My.Application.Info.DirectoryPath & "\strumenti\" & StrumentiBindingSource.Item(i)("NomeDocumento") & ".pdf")
+                    Catch ex As Exception
+                        MsgBox("Impossibile aprire il documento: " & ex.Message, MsgBoxStyle.Exclamation, "Documento non disponibile")
+                    End Try
                 End If
             Next
         End If

@@ -85,6 +85,7 @@ Public Class FormStrutturaVelrotia
     Private Sub StampaDatiCompleti()
         Dim riga, colonna As Integer       ' contatoti utilizzati con OpenOffice
         Dim TestoDaScrivereInCella As String
+        Dim RigheIncomplete As Boolean = False
 
         ColorePerSfondoAlternato = "&HEFEFEF"
         Call ControllaPresenzaOpenOffice()
@@ -215,9 +216,13 @@ Public Class FormStrutturaVelrotia
             Catch ex As Exception
                 ' Any error skips the rest of the current row. riga has already been advanced, and
                 ' cells written before the error stay on the sheet.
+                RigheIncomplete = True
                 Continue For
             End Try
         Next
+        If RigheIncomplete Then
+            MsgBox("Alcune righe non sono state esportate completamente.", MsgBoxStyle.Exclamation, "Esportazione incompleta")
+        End If
     End Sub
 
     ''' <summary>
@@ -227,6 +232,7 @@ Public Class FormStrutturaVelrotia
     Private Sub StampaDatiAmbiti()
         Dim riga, colonna As Integer       ' contatoti utilizzati con OpenOffice
         Dim TestoDaScrivereInCella As String
+        Dim AmbitiIncompleti As Boolean = False
 
         ColorePerSfondoAlternato = "&HEFEFEF"
         Call ControllaPresenzaOpenOffice()
@@ -347,9 +353,13 @@ Public Class FormStrutturaVelrotia
             Catch ex As Exception
                 ' An error skips the remaining items of this area, and export continues with the
                 ' next area.
+                AmbitiIncompleti = True
                 Continue For
             End Try
         Next
+        If AmbitiIncompleti Then
+            MsgBox("Alcuni ambiti non sono stati esportati completamente.", MsgBoxStyle.Exclamation, "Esportazione incompleta")
+        End If
     End Sub
 
     ''' <summary>
@@ -359,6 +369,7 @@ Public Class FormStrutturaVelrotia
     Private Sub StampaDatiCriteri()
         Dim riga, colonna As Integer       ' contatoti utilizzati con OpenOffice
         Dim TestoDaScrivereInCella As String
+        Dim CriteriIncompleti As Boolean = False
 
         ColorePerSfondoAlternato = "&HEFEFEF"
         Call ControllaPresenzaOpenOffice()
@@ -449,9 +460,13 @@ Public Class FormStrutturaVelrotia
                 Next
 
             Catch ex As Exception
+                CriteriIncompleti = True
                 Continue For
             End Try
         Next
+        If CriteriIncompleti Then
+            MsgBox("Alcuni criteri non sono stati esportati completamente.", MsgBoxStyle.Exclamation, "Esportazione incompleta")
+        End If
     End Sub
 
     ''' <summary>
@@ -461,6 +476,7 @@ Public Class FormStrutturaVelrotia
     Private Sub StampaFattoriQualita()
         Dim riga, colonna As Integer       ' contatoti utilizzati con OpenOffice
         Dim TestoDaScrivereInCella As String
+        Dim FattoriIncompleti As Boolean = False
 
         ColorePerSfondoAlternato = "&HEFEFEF"
         Call ControllaPresenzaOpenOffice()
@@ -605,9 +621,13 @@ Public Class FormStrutturaVelrotia
 
 
             Catch ex As Exception
+                FattoriIncompleti = True
                 Continue For
             End Try
         Next
+        If FattoriIncompleti Then
+            MsgBox("Alcuni fattori di qualità non sono stati esportati completamente.", MsgBoxStyle.Exclamation, "Esportazione incompleta")
+        End If
     End Sub
 
     ''' <summary>
@@ -616,11 +636,15 @@ Public Class FormStrutturaVelrotia
     ''' </summary>
     Private Sub StrumentiDataGridView_CellContentClick(sender As Object, e As DataGridViewCellEventArgs) Handles StrumentiDataGridView.CellContentClick
         ' al click sulla colonna strumento apre il file corrispondente
-        If e.ColumnIndex = 2 Then
+        If e.ColumnIndex = 2 AndAlso e.RowIndex >= 0 Then
             ' Column index 2 is the NomeDocumento button column, the third in the grid. The path
             ' is the application folder, then "strumenti\", then NomeDocumento, then ".pdf". The
             ' file opens with whatever program is associated with it.
-            Process.Start(My.Application.Info.DirectoryPath & "\strumenti\" & StrumentiBindingSource.Item(StrumentiBindingSource.Position)("NomeDocumento") & ".pdf")
+            Try
+                Process.Start(My.Application.Info.DirectoryPath & "\strumenti\" & StrumentiBindingSource.Item(StrumentiBindingSource.Position)("NomeDocumento") & ".pdf")
+            Catch ex As Exception
+                MsgBox("Impossibile aprire il documento: " & ex.Message, MsgBoxStyle.Exclamation, "Documento non disponibile")
+            End Try
         End If
     End Sub
 
