@@ -729,7 +729,7 @@ Public Class FormReportAmbiti
 
         ImpostaLarghezzaColonna(3, 15000)
 
-        Dim pippo As Boolean = True
+        Dim Presente As Boolean = True
         Dim ii As Integer = 0
 
         ' Sheet row 0 holds the headers for columns 0-6. ii advances only for kept items, so data
@@ -750,17 +750,17 @@ Public Class FormReportAmbiti
         Dim i As Integer
         Dim j As Integer
         For i = 0 To ElencoCompletoItemBindingSource.Count - 1
-            pippo = True
+            Presente = True
 
             ' The same exclusion as the totals, using StrumentiDaEliminare from the last
             ' recalculation.
             For j = 0 To StrumentiDaEliminare.Count - 1
                 If ElencoCompletoItemBindingSource(i)("Strumento") = StrumentiDaEliminare(j) Then
-                    pippo = False
+                    Presente = False
                 End If
             Next
 
-            If pippo = True Then
+            If Presente = True Then
                 Dim NumRiga As String
 
                 ' The Num column reads "NumProg - OrdineSubitem", e.g. 12 and 3 give "12 - 3", or
@@ -872,7 +872,7 @@ Public Class FormReportAmbiti
 
         ImpostaLarghezzaColonna(3, 15000)
 
-        Dim pippo As Boolean = True
+        Dim Presente As Boolean = True
         Dim ii As Integer = 0
 
         ScriviCellaCentro(0, ii, "Num")
@@ -891,14 +891,14 @@ Public Class FormReportAmbiti
         Dim i As Integer
         Dim j As Integer
         For i = 0 To ElencoCompletoItemBindingSource.Count - 1
-            pippo = True
+            Presente = True
             For j = 0 To StrumentiDaEliminare.Count - 1
                 If ElencoCompletoItemBindingSource(i)("Strumento") = StrumentiDaEliminare(j) Then
-                    pippo = False
+                    Presente = False
                 End If
             Next
 
-            If pippo = True Then
+            If Presente = True Then
 
                 Dim NumRiga As String
 

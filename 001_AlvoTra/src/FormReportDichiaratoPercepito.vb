@@ -201,7 +201,7 @@ Public Class FormReportDichiaratoPercepito
         'imposta punteggi totali dichiarato, percepito utenti, percepito operatori, totale
         '
         Dim PunteggioMassimo(,) As Object
-        Dim ControllaCriterio As Boolean
+        Dim Presente As Boolean
         Dim Punteggio(,) As Object
         Dim sStrumento As String
         Dim sCriterio As String
@@ -212,23 +212,23 @@ Public Class FormReportDichiaratoPercepito
         Dim RigaGriglia As Integer, ColonnaGriglia As Integer, k As Integer
 
         Dim i As Integer
-        Dim NumeroElementiDaEsaminare As Integer
+        Dim NumeroStrumentiDaEliminare As Integer
         Dim Selezione As CheckState
         '
-        NumeroElementiDaEsaminare = 0
+        NumeroStrumentiDaEliminare = 0
         For i = 0 To CheckedListBoxStrumenti.Items.Count - 1
             Selezione = CheckedListBoxStrumenti.GetItemCheckState(i)
-            If Selezione = CheckState.Unchecked Then NumeroElementiDaEsaminare = NumeroElementiDaEsaminare + 1
+            If Selezione = CheckState.Unchecked Then NumeroStrumentiDaEliminare = NumeroStrumentiDaEliminare + 1
         Next
         '
         'Salva elementi da togliere in un array
-        ReDim StrumentiDaEliminare(0 To (NumeroElementiDaEsaminare - 1))
-        NumeroElementiDaEsaminare = 0
+        ReDim StrumentiDaEliminare(0 To (NumeroStrumentiDaEliminare - 1))
+        NumeroStrumentiDaEliminare = 0
         For i = 0 To CheckedListBoxStrumenti.Items.Count - 1
             Selezione = CheckedListBoxStrumenti.GetItemCheckState(i)
             If Selezione = CheckState.Unchecked Then
-                StrumentiDaEliminare(NumeroElementiDaEsaminare) = CheckedListBoxStrumenti.GetItemText(CheckedListBoxStrumenti.Items(i))
-                NumeroElementiDaEsaminare = NumeroElementiDaEsaminare + 1
+                StrumentiDaEliminare(NumeroStrumentiDaEliminare) = CheckedListBoxStrumenti.GetItemText(CheckedListBoxStrumenti.Items(i))
+                NumeroStrumentiDaEliminare = NumeroStrumentiDaEliminare + 1
             End If
         Next
         '
@@ -240,7 +240,7 @@ Public Class FormReportDichiaratoPercepito
             Next
         Next
         '
-        ControllaCriterio = True
+        Presente = True
         ' Index 3 on either axis holds totals. PunteggioMassimo/Punteggio are indexed (instrument
         ' group, criterion) and PunteggioMassimo2/Punteggio2 are indexed (ambito, instrument
         ' group). Elements start as Nothing, which late-bound + treats as zero.
@@ -250,15 +250,15 @@ Public Class FormReportDichiaratoPercepito
         ReDim Punteggio2(3, 3)
         '
         For i = 0 To ElencoCompletoItemBindingSource.Count - 1
-            ControllaCriterio = True
+            Presente = True
             ' The instrument code is matched exactly and case-sensitively against the unchecked
             ' list.
             For k = 0 To Linq.Enumerable.Count(StrumentiDaEliminare) - 1
                 If ElencoCompletoItemBindingSource.Item(i)("Strumento") = StrumentiDaEliminare(k) Then
-                    ControllaCriterio = False
+                    Presente = False
                 End If
             Next
-            If ControllaCriterio = True Then
+            If Presente = True Then
                 ' Ambito is upper-cased, so d and D match the same row. A code outside D, O and C
                 ' keeps the row index from the previous item.
                 sAmbito = (ElencoCompletoItemBindingSource.Item(i)("Ambito").ToString).ToUpper
@@ -693,7 +693,7 @@ Public Class FormReportDichiaratoPercepito
         ModuloOpenoffice.ColoreSfondoColorato = "&HFFCC00"
         ModuloOpenoffice.ImpostaLarghezzaColonna(3, 15000)
 
-        Dim ControllaCriterio As Boolean = True
+        Dim Presente As Boolean = True
         Dim i As Integer, k As Integer, RigaExcel As Integer = 0
         Dim sNumProg As String
         ModuloOpenoffice.ScriviCellaCentro(0, RigaExcel, "Num")
@@ -710,14 +710,14 @@ Public Class FormReportDichiaratoPercepito
         ElencoCompletoItemBindingSource.Filter = sFiltro
         '
         For i = 0 To ElencoCompletoItemBindingSource.Count - 1
-            ControllaCriterio = True
+            Presente = True
             ' Exclusion uses the array from the last recalculation.
             For k = 0 To Linq.Enumerable.Count(StrumentiDaEliminare) - 1
                 If ElencoCompletoItemBindingSource.Item(i)("Strumento") = StrumentiDaEliminare(k) Then
-                    ControllaCriterio = False
+                    Presente = False
                 End If
             Next
-            If ControllaCriterio = True Then
+            If Presente = True Then
                 'Imposta NumProg con OrdineSubitem
                 sNumProg = ElencoCompletoItemBindingSource.Item(i)("NumProg")
                 ' A sub-item number is appended, so NumProg 12 with OrdineSubitem 3 gives "12 -
@@ -782,7 +782,7 @@ Public Class FormReportDichiaratoPercepito
         ModuloOpenoffice.ColoreSfondoColorato = "&HFFCC00"
         ModuloOpenoffice.ImpostaLarghezzaColonna(3, 15000)
 
-        Dim ControllaCriterio As Boolean = True
+        Dim Presente As Boolean = True
         Dim i As Integer, k As Integer, RigaExcel As Integer = 0
         Dim sNumProg As String
         ModuloOpenoffice.ScriviCellaCentro(0, RigaExcel, "Num")
@@ -799,13 +799,13 @@ Public Class FormReportDichiaratoPercepito
         ElencoCompletoItemBindingSource.Filter = sFiltro
         '
         For i = 0 To ElencoCompletoItemBindingSource.Count - 1
-            ControllaCriterio = True
+            Presente = True
             For k = 0 To Linq.Enumerable.Count(StrumentiDaEliminare) - 1
                 If ElencoCompletoItemBindingSource.Item(i)("Strumento") = StrumentiDaEliminare(k) Then
-                    ControllaCriterio = False
+                    Presente = False
                 End If
             Next
-            If ControllaCriterio = True Then
+            If Presente = True Then
                 'Imposta NumProg con OrdineSubitem
                 sNumProg = ElencoCompletoItemBindingSource.Item(i)("NumProg")
                 If IsDBNull(ElencoCompletoItemBindingSource.Item(i)("OrdineSubitem")) = False Then sNumProg = sNumProg & " - " & ElencoCompletoItemBindingSource.Item(i)("OrdineSubitem")
