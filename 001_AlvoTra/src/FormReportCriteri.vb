@@ -148,17 +148,17 @@ Public Class FormReportCriteri
         'Questa procedura inserisce delle colonne temporanee in cui inserirò
         'punteggi delle varie righe non solo per come vengono compilati dagli utenti
         'ma per come io posso domani considerarli
-        Dim INdinsegn As Integer
+        Dim IndElencoItem As Integer
         Dim IndDatiElaborati As Integer
         If Me.ElencoCompletoItemBindingSource.Count < 1 Then Exit Sub
-        For INdinsegn = 0 To Me.ElencoCompletoItemBindingSource.Count - 1
-            Me.ElencoCompletoItemBindingSource.Position = INdinsegn
+        For IndElencoItem = 0 To Me.ElencoCompletoItemBindingSource.Count - 1
+            Me.ElencoCompletoItemBindingSource.Position = IndElencoItem
             ' Moving Position is what makes DatiElaboratiBindingSource, bound through the
             ' ElencoCompletoItem_DatiElaborati relation, list only the rows of this item. Without
             ' it every item would be summed over the same child rows.
-            Me.ElencoCompletoItemBindingSource(INdinsegn)("PunteggioTotaleRaggiuntoDep") = 0
-            Me.ElencoCompletoItemBindingSource(INdinsegn)("NumeroRisposteDep") = 0
-            Me.ElencoCompletoItemBindingSource(INdinsegn)("PunteggioRisposteDep") = 0
+            Me.ElencoCompletoItemBindingSource(IndElencoItem)("PunteggioTotaleRaggiuntoDep") = 0
+            Me.ElencoCompletoItemBindingSource(IndElencoItem)("NumeroRisposteDep") = 0
+            Me.ElencoCompletoItemBindingSource(IndElencoItem)("PunteggioRisposteDep") = 0
 
             'Questa scansione si può cambiare ovunque
             'viene messo un nuovo punteggio in Dati Elaborati
@@ -168,8 +168,8 @@ Public Class FormReportCriteri
                 If IsDBNull(Me.DatiElaboratiBindingSource(IndDatiElaborati)("NumeroRisposte")) Then Me.DatiElaboratiBindingSource(IndDatiElaborati)("NumeroRisposte") = 0
                 If Me.DatiElaboratiBindingSource(IndDatiElaborati)("NumeroRisposte") > 0 Then
                     If IsDBNull(Me.DatiElaboratiBindingSource(IndDatiElaborati)("MediaRisposte")) Then Me.DatiElaboratiBindingSource(IndDatiElaborati)("MediaRisposte") = 0
-                    Me.ElencoCompletoItemBindingSource(INdinsegn)("NumeroRisposteDep") = Me.ElencoCompletoItemBindingSource(INdinsegn)("NumeroRisposteDep") + Me.DatiElaboratiBindingSource(IndDatiElaborati)("NumeroRisposte")
-                    Me.ElencoCompletoItemBindingSource(INdinsegn)("PunteggioTotaleRaggiuntoDep") = Me.ElencoCompletoItemBindingSource(INdinsegn)("PunteggioTotaleRaggiuntoDep") + Me.DatiElaboratiBindingSource(IndDatiElaborati)("PunteggioRaggiunto")
+                    Me.ElencoCompletoItemBindingSource(IndElencoItem)("NumeroRisposteDep") = Me.ElencoCompletoItemBindingSource(IndElencoItem)("NumeroRisposteDep") + Me.DatiElaboratiBindingSource(IndDatiElaborati)("NumeroRisposte")
+                    Me.ElencoCompletoItemBindingSource(IndElencoItem)("PunteggioTotaleRaggiuntoDep") = Me.ElencoCompletoItemBindingSource(IndElencoItem)("PunteggioTotaleRaggiuntoDep") + Me.DatiElaboratiBindingSource(IndDatiElaborati)("PunteggioRaggiunto")
 
                 End If
             Next
@@ -179,15 +179,15 @@ Public Class FormReportCriteri
             My.Application.DoEvents()
         Next
 
-        For INdinsegn = 0 To Me.ElencoCompletoItemBindingSource.Count - 1
-            If Me.ElencoCompletoItemBindingSource(INdinsegn)("NumeroRisposteDep") = 0 Then
-                Me.ElencoCompletoItemBindingSource(INdinsegn)("PunteggioRisposteDep") = System.DBNull.Value
+        For IndElencoItem = 0 To Me.ElencoCompletoItemBindingSource.Count - 1
+            If Me.ElencoCompletoItemBindingSource(IndElencoItem)("NumeroRisposteDep") = 0 Then
+                Me.ElencoCompletoItemBindingSource(IndElencoItem)("PunteggioRisposteDep") = System.DBNull.Value
             Else
                 ' This is the average score per answer over the rows that are visible now. For
                 ' example, rows of (3 answers, 12 points) and (2 answers, 8 points) give 20 / 5 =
                 ' 4. An item with no answers gets DBNull, and ImpostaPunteggiTotali then leaves it
                 ' out of both the maximum and the score totals.
-                Me.ElencoCompletoItemBindingSource(INdinsegn)("PunteggioRisposteDep") = Me.ElencoCompletoItemBindingSource(INdinsegn)("PunteggioTotaleRaggiuntoDep") / Me.ElencoCompletoItemBindingSource(INdinsegn)("NumeroRisposteDep")
+                Me.ElencoCompletoItemBindingSource(IndElencoItem)("PunteggioRisposteDep") = Me.ElencoCompletoItemBindingSource(IndElencoItem)("PunteggioTotaleRaggiuntoDep") / Me.ElencoCompletoItemBindingSource(IndElencoItem)("NumeroRisposteDep")
             End If
         Next
     End Sub
@@ -198,15 +198,15 @@ Public Class FormReportCriteri
     ''' holds the totals. It fills the grids, then the charts.
     ''' </summary>
     Private Sub ImpostaPunteggiTotali()
-        Dim IndEfficacia As Integer
-        Dim Segue As Integer
+        Dim IndElencoItem As Integer
+        Dim IndStrumento As Integer
         Dim PunteggiMaxSommati(,) As Object
         Dim PunteggiMaxSommatiDep(,) As Object
         Dim PunteggiSommati(,) As Object
         Dim PunteggiSommatiDep(,) As Object
-        Dim EliminaPunteggio As Boolean
-        Dim ProssimaDimensione As Integer
-        Dim ProssimoFattoreQualita As Integer
+        Dim Presente As Boolean
+        Dim GruppoStrumento As Integer
+        Dim GruppoCriterio As Integer
         Dim Contatore As Integer
         Dim NumeroStrumentiDaEliminare As Integer = 0
         Dim Stato As CheckState
@@ -244,24 +244,24 @@ Public Class FormReportCriteri
             Next
         Next
 
-        EliminaPunteggio = True
+        Presente = True
         ' ReDim gives fresh, empty tables on every call, so totals from a previous filter or
         ' instrument selection never carry over.
         ReDim PunteggiMaxSommati(3, 3)
         ReDim PunteggiMaxSommatiDep(3, 3)
         ReDim PunteggiSommati(3, 3)
         ReDim PunteggiSommatiDep(3, 3)
-        For IndEfficacia = 0 To Me.ElencoCompletoItemBindingSource.Count - 1
-            EliminaPunteggio = True
-            ' EliminaPunteggio stays True only when the item's Strumento is not among the
+        For IndElencoItem = 0 To Me.ElencoCompletoItemBindingSource.Count - 1
+            Presente = True
+            ' Presente stays True only when the item's Strumento is not among the
             ' unchecked instruments, and only then does the item count.
-            For Segue = 0 To StrumentiDaEliminare.Count - 1
-                If Me.ElencoCompletoItemBindingSource(IndEfficacia)("Strumento") = StrumentiDaEliminare(Segue) Then EliminaPunteggio = False
+            For IndStrumento = 0 To StrumentiDaEliminare.Count - 1
+                If Me.ElencoCompletoItemBindingSource(IndElencoItem)("Strumento") = StrumentiDaEliminare(IndStrumento) Then Presente = False
             Next
 
-            If EliminaPunteggio Then
+            If Presente Then
                 ' Ambito D, O and C map to grid sub-rows 0, 1 and 2 of DataGridAmbiti.
-                Select Case Me.ElencoCompletoItemBindingSource(IndEfficacia)("Ambito").ToString.ToUpper
+                Select Case Me.ElencoCompletoItemBindingSource(IndElencoItem)("Ambito").ToString.ToUpper
                     Case "D"
                         Contatore = 0
                     Case "O"
@@ -273,58 +273,58 @@ Public Class FormReportCriteri
                 ' The six criterion codes fall into three pairs: ef/eq gives 0, ez/fz gives 1,
                 ' rl/sg gives 2. These are the same pairs the export filters in the
                 ' CellContentClick handlers use.
-                Select Case Me.ElencoCompletoItemBindingSource(IndEfficacia)("Criterio").ToString.ToLower
+                Select Case Me.ElencoCompletoItemBindingSource(IndElencoItem)("Criterio").ToString.ToLower
                     Case "ef"
-                        ProssimoFattoreQualita = 0
+                        GruppoCriterio = 0
                     Case "rl"
-                        ProssimoFattoreQualita = 2
+                        GruppoCriterio = 2
                     Case "ez"
-                        ProssimoFattoreQualita = 1
+                        GruppoCriterio = 1
                     Case "fz"
-                        ProssimoFattoreQualita = 1
+                        GruppoCriterio = 1
                     Case "sg"
-                        ProssimoFattoreQualita = 2
+                        GruppoCriterio = 2
                     Case "eq"
-                        ProssimoFattoreQualita = 0
+                        GruppoCriterio = 0
                 End Select
 
                 ' Instrument groups map to DataGridDichiaratoPercepito sub-rows 0, 1 and 2. The
                 ' export filter in DataGridDichiaratoPercepito_CellContentClick lists instruments
                 ' per sub-row, and the two must be kept matching.
-                Select Case Me.ElencoCompletoItemBindingSource(IndEfficacia)("Strumento").ToString
+                Select Case Me.ElencoCompletoItemBindingSource(IndElencoItem)("Strumento").ToString
                     Case "AD", "IDS", "IFS", "IDSGA"
-                        ProssimaDimensione = 0
+                        GruppoStrumento = 0
                     Case "FgS", "ISDis", "QAPC1", "QAPC2", "TAPC", "QGDis", "QG"
-                        ProssimaDimensione = 1
+                        GruppoStrumento = 1
                     Case "FgD", "QPSegr", "QDC", "QDSost", "QAE", "QCS"
-                        ProssimaDimensione = 2
+                        GruppoStrumento = 2
                 End Select
 
                 ' The maximum is added only for answered items, so the percentage compares the
                 ' score with the maximum reachable on the items that were answered.
-                If Not IsDBNull(Me.ElencoCompletoItemBindingSource(IndEfficacia)("PunteggioRisposteDep")) Then
+                If Not IsDBNull(Me.ElencoCompletoItemBindingSource(IndElencoItem)("PunteggioRisposteDep")) Then
                     ' Each item is added four times: to its cell, to its row total (column 3), to
                     ' its column total (row 3) and to the grand total (3,3). For example, an ef
                     ' item with Ambito O and PunteggioDomanda 4 adds 4 to (0,1), (0,3), (3,1) and
                     ' (3,3). Cells start as Nothing, and late-bound addition treats that as 0.
-                    PunteggiMaxSommati(ProssimoFattoreQualita, Contatore) = PunteggiMaxSommati(ProssimoFattoreQualita, Contatore) + Me.ElencoCompletoItemBindingSource(IndEfficacia)("PunteggioDomanda")
-                    PunteggiMaxSommatiDep(ProssimoFattoreQualita, Contatore) = PunteggiMaxSommatiDep(ProssimoFattoreQualita, Contatore) + Me.ElencoCompletoItemBindingSource(IndEfficacia)("PunteggioRisposteDep")
-                    PunteggiMaxSommati(ProssimoFattoreQualita, 3) = PunteggiMaxSommati(ProssimoFattoreQualita, 3) + Me.ElencoCompletoItemBindingSource(IndEfficacia)("PunteggioDomanda")
-                    PunteggiMaxSommatiDep(ProssimoFattoreQualita, 3) = PunteggiMaxSommatiDep(ProssimoFattoreQualita, 3) + Me.ElencoCompletoItemBindingSource(IndEfficacia)("PunteggioRisposteDep")
-                    PunteggiMaxSommati(3, Contatore) = PunteggiMaxSommati(3, Contatore) + Me.ElencoCompletoItemBindingSource(IndEfficacia)("PunteggioDomanda")
-                    PunteggiMaxSommatiDep(3, Contatore) = PunteggiMaxSommatiDep(3, Contatore) + Me.ElencoCompletoItemBindingSource(IndEfficacia)("PunteggioRisposteDep")
-                    PunteggiMaxSommati(3, 3) = PunteggiMaxSommati(3, 3) + Me.ElencoCompletoItemBindingSource(IndEfficacia)("PunteggioDomanda")
-                    PunteggiMaxSommatiDep(3, 3) = PunteggiMaxSommatiDep(3, 3) + Me.ElencoCompletoItemBindingSource(IndEfficacia)("PunteggioRisposteDep")
+                    PunteggiMaxSommati(GruppoCriterio, Contatore) = PunteggiMaxSommati(GruppoCriterio, Contatore) + Me.ElencoCompletoItemBindingSource(IndElencoItem)("PunteggioDomanda")
+                    PunteggiMaxSommatiDep(GruppoCriterio, Contatore) = PunteggiMaxSommatiDep(GruppoCriterio, Contatore) + Me.ElencoCompletoItemBindingSource(IndElencoItem)("PunteggioRisposteDep")
+                    PunteggiMaxSommati(GruppoCriterio, 3) = PunteggiMaxSommati(GruppoCriterio, 3) + Me.ElencoCompletoItemBindingSource(IndElencoItem)("PunteggioDomanda")
+                    PunteggiMaxSommatiDep(GruppoCriterio, 3) = PunteggiMaxSommatiDep(GruppoCriterio, 3) + Me.ElencoCompletoItemBindingSource(IndElencoItem)("PunteggioRisposteDep")
+                    PunteggiMaxSommati(3, Contatore) = PunteggiMaxSommati(3, Contatore) + Me.ElencoCompletoItemBindingSource(IndElencoItem)("PunteggioDomanda")
+                    PunteggiMaxSommatiDep(3, Contatore) = PunteggiMaxSommatiDep(3, Contatore) + Me.ElencoCompletoItemBindingSource(IndElencoItem)("PunteggioRisposteDep")
+                    PunteggiMaxSommati(3, 3) = PunteggiMaxSommati(3, 3) + Me.ElencoCompletoItemBindingSource(IndElencoItem)("PunteggioDomanda")
+                    PunteggiMaxSommatiDep(3, 3) = PunteggiMaxSommatiDep(3, 3) + Me.ElencoCompletoItemBindingSource(IndElencoItem)("PunteggioRisposteDep")
 
                     'Faccio la stessa cosa ma per dimensione
-                    PunteggiSommati(ProssimoFattoreQualita, ProssimaDimensione) = PunteggiSommati(ProssimoFattoreQualita, ProssimaDimensione) + Me.ElencoCompletoItemBindingSource(IndEfficacia)("PunteggioDomanda")
-                    PunteggiSommatiDep(ProssimoFattoreQualita, ProssimaDimensione) = PunteggiSommatiDep(ProssimoFattoreQualita, ProssimaDimensione) + Me.ElencoCompletoItemBindingSource(IndEfficacia)("PunteggioRisposteDep")
-                    PunteggiSommati(ProssimoFattoreQualita, 3) = PunteggiSommati(ProssimoFattoreQualita, 3) + Me.ElencoCompletoItemBindingSource(IndEfficacia)("PunteggioDomanda")
-                    PunteggiSommatiDep(ProssimoFattoreQualita, 3) = PunteggiSommatiDep(ProssimoFattoreQualita, 3) + Me.ElencoCompletoItemBindingSource(IndEfficacia)("PunteggioRisposteDep")
-                    PunteggiSommati(3, ProssimaDimensione) = PunteggiSommati(3, ProssimaDimensione) + Me.ElencoCompletoItemBindingSource(IndEfficacia)("PunteggioDomanda")
-                    PunteggiSommatiDep(3, ProssimaDimensione) = PunteggiSommatiDep(3, ProssimaDimensione) + Me.ElencoCompletoItemBindingSource(IndEfficacia)("PunteggioRisposteDep")
-                    PunteggiSommati(3, 3) = PunteggiSommati(3, 3) + Me.ElencoCompletoItemBindingSource(IndEfficacia)("PunteggioDomanda")
-                    PunteggiSommatiDep(3, 3) = PunteggiSommatiDep(3, 3) + Me.ElencoCompletoItemBindingSource(IndEfficacia)("PunteggioRisposteDep")
+                    PunteggiSommati(GruppoCriterio, GruppoStrumento) = PunteggiSommati(GruppoCriterio, GruppoStrumento) + Me.ElencoCompletoItemBindingSource(IndElencoItem)("PunteggioDomanda")
+                    PunteggiSommatiDep(GruppoCriterio, GruppoStrumento) = PunteggiSommatiDep(GruppoCriterio, GruppoStrumento) + Me.ElencoCompletoItemBindingSource(IndElencoItem)("PunteggioRisposteDep")
+                    PunteggiSommati(GruppoCriterio, 3) = PunteggiSommati(GruppoCriterio, 3) + Me.ElencoCompletoItemBindingSource(IndElencoItem)("PunteggioDomanda")
+                    PunteggiSommatiDep(GruppoCriterio, 3) = PunteggiSommatiDep(GruppoCriterio, 3) + Me.ElencoCompletoItemBindingSource(IndElencoItem)("PunteggioRisposteDep")
+                    PunteggiSommati(3, GruppoStrumento) = PunteggiSommati(3, GruppoStrumento) + Me.ElencoCompletoItemBindingSource(IndElencoItem)("PunteggioDomanda")
+                    PunteggiSommatiDep(3, GruppoStrumento) = PunteggiSommatiDep(3, GruppoStrumento) + Me.ElencoCompletoItemBindingSource(IndElencoItem)("PunteggioRisposteDep")
+                    PunteggiSommati(3, 3) = PunteggiSommati(3, 3) + Me.ElencoCompletoItemBindingSource(IndElencoItem)("PunteggioDomanda")
+                    PunteggiSommatiDep(3, 3) = PunteggiSommatiDep(3, 3) + Me.ElencoCompletoItemBindingSource(IndElencoItem)("PunteggioRisposteDep")
                 End If
             End If
         Next
@@ -631,7 +631,7 @@ Public Class FormReportCriteri
     Private Sub DataGridAmbiti_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridAmbiti.CellContentClick
         Dim FiltroSQL_Righe As String
         Dim FiltroSQL_Colonne As String
-        Dim Prima As Boolean
+        Dim Presente As Boolean
         Dim Riga As Integer
         Dim Stringa As String
         ' Only column 4, the button column, starts the export.
@@ -681,7 +681,7 @@ Public Class FormReportCriteri
         NuovoFoglioCalcolo()
         ColoreSfondoColorato = "&HFFCC00"
         ImpostaLarghezzaColonna(3, 15000)
-        Prima = True
+        Presente = True
         Riga = 0
         ' Row 0 holds the headers, and items start at row 1.
         ScriviCellaCentro(0, Riga, "Num")
@@ -701,13 +701,13 @@ Public Class FormReportCriteri
         For ind = 0 To Me.ElencoCompletoItemBindingSource.Count - 1
 
 
-            Prima = True
+            Presente = True
             ' Instruments are skipped according to StrumentiDaEliminare from the last
             ' recalculation, not the current state of the check list.
-            For seconda = 0 To Linq.Enumerable.Count(StrumentiDaEliminare) - 1
-                If Me.ElencoCompletoItemBindingSource(ind)("Strumento") = StrumentiDaEliminare(seconda) Then Prima = False
+            For IndStrumento = 0 To Linq.Enumerable.Count(StrumentiDaEliminare) - 1
+                If Me.ElencoCompletoItemBindingSource(ind)("Strumento") = StrumentiDaEliminare(IndStrumento) Then Presente = False
             Next
-            If Prima Then
+            If Presente Then
                 ' The number shows NumProg, plus " - OrdineSubitem" when that is not null. For
                 ' example, 12 and 3 give "12 - 3".
                 Stringa = Me.ElencoCompletoItemBindingSource(ind)("NumProg")
@@ -760,7 +760,7 @@ Public Class FormReportCriteri
     Private Sub DataGridDichiaratoPercepito_CellContentClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles DataGridDichiaratoPercepito.CellContentClick
         Dim FiltroSQL_Righe As String
         Dim FiltroSQL_Colonne As String
-        Dim Prima As Boolean
+        Dim Presente As Boolean
         Dim Riga As Integer
         Dim Stringa As String
         If e.ColumnIndex <> 4 Then Exit Sub
@@ -807,7 +807,7 @@ Public Class FormReportCriteri
         NuovoFoglioCalcolo()
         ColoreSfondoColorato = "&HFFCC00"
         ImpostaLarghezzaColonna(3, 15000)
-        Prima = True
+        Presente = True
         Riga = 0
         ScriviCellaCentro(0, Riga, "Num")
         ScriviCellaCentro(1, Riga, "Ambito")
@@ -823,11 +823,11 @@ Public Class FormReportCriteri
         For ind = 0 To Me.ElencoCompletoItemBindingSource.Count - 1
 
 
-            Prima = True
-            For seconda = 0 To Linq.Enumerable.Count(StrumentiDaEliminare) - 1
-                If Me.ElencoCompletoItemBindingSource(ind)("Strumento") = StrumentiDaEliminare(seconda) Then Prima = False
+            Presente = True
+            For IndStrumento = 0 To Linq.Enumerable.Count(StrumentiDaEliminare) - 1
+                If Me.ElencoCompletoItemBindingSource(ind)("Strumento") = StrumentiDaEliminare(IndStrumento) Then Presente = False
             Next
-            If Prima Then
+            If Presente Then
                 Stringa = Me.ElencoCompletoItemBindingSource(ind)("NumProg")
                 If Not IsDBNull(Me.ElencoCompletoItemBindingSource(ind)("OrdineSubitem")) Then Stringa = Stringa & " - " & Me.ElencoCompletoItemBindingSource(ind)("OrdineSubitem")
 
