@@ -130,7 +130,7 @@ Public Class FormReportQualitaDidattico
         Dim Strumentidaelaborare As Boolean = True
         Dim QualeAmbito As Integer = 0
         Dim QualeCriterio As Integer = 0
-        Dim QualeVariabile As Integer = 0
+        Dim QualeGruppoStrumenti As Integer = 0
 
         Dim nStrumentiDaEliminare As Integer = 0
         For I As Integer = 0 To CheckedListBoxStrumenti.Items.Count - 1
@@ -154,8 +154,8 @@ Public Class FormReportQualitaDidattico
         ' filter set at load keeps it below 10.
         Dim PunteggioTotale(100) As Double
         Dim PunteggioGiudizio(100) As Double
-        ' The second index is the instrument group from QualeVariabile (0, 1 or 2). Index 3 holds
-        ' the sum of all three groups.
+        ' The second index is the instrument group from QualeGruppoStrumenti (0, 1 or 2). Index 3
+        ' holds the sum of all three groups.
         Dim PunteggioDichiaratoPercepito(100, 3) As Double
         Dim PunteggioGiudizioDichiaratoPercepito(100, 3) As Double
 
@@ -192,15 +192,15 @@ Public Class FormReportQualitaDidattico
                         QualeCriterio = 0
                 End Select
 
-                ' An instrument that is not listed leaves QualeVariabile at the value from the
+                ' An instrument that is not listed leaves QualeGruppoStrumenti at the value from the
                 ' previous counted row, because it is not reset per row.
                 Select Case ElencoCompletoItemBindingSource.Item(row).Item("Strumento").ToString
                     Case Is = "AD", "IDS", "IFS", "IDSGA"
-                        QualeVariabile = 0
+                        QualeGruppoStrumenti = 0
                     Case Is = "FgS", "ISDis", "QAPC1", "QAPC2", "TAPC", "QGDis", "QG"
-                        QualeVariabile = 1
+                        QualeGruppoStrumenti = 1
                     Case Is = "FgD", "QPSegr", "QDC", "QDSost", "QAE", "QCS"
-                        QualeVariabile = 2
+                        QualeGruppoStrumenti = 2
 
                 End Select
 
@@ -216,8 +216,8 @@ Public Class FormReportQualitaDidattico
                         PunteggioGiudizio(FattoreQualita) = PunteggioGiudizio(FattoreQualita) + ElencoCompletoItemBindingSource.Item(row).Item("PunteggioRisposteDep")
 
                         'Punteggi per evidenziare dichiarato/percepito
-                        PunteggioDichiaratoPercepito(FattoreQualita, QualeVariabile) = PunteggioDichiaratoPercepito(FattoreQualita, QualeVariabile) + ElencoCompletoItemBindingSource.Item(row).Item("PunteggioDomanda")
-                        PunteggioGiudizioDichiaratoPercepito(FattoreQualita, QualeVariabile) = PunteggioGiudizioDichiaratoPercepito(FattoreQualita, QualeVariabile) + ElencoCompletoItemBindingSource.Item(row).Item("PunteggioRisposteDep")
+                        PunteggioDichiaratoPercepito(FattoreQualita, QualeGruppoStrumenti) = PunteggioDichiaratoPercepito(FattoreQualita, QualeGruppoStrumenti) + ElencoCompletoItemBindingSource.Item(row).Item("PunteggioDomanda")
+                        PunteggioGiudizioDichiaratoPercepito(FattoreQualita, QualeGruppoStrumenti) = PunteggioGiudizioDichiaratoPercepito(FattoreQualita, QualeGruppoStrumenti) + ElencoCompletoItemBindingSource.Item(row).Item("PunteggioRisposteDep")
 
                         'Punteggi totale
                         PunteggioDichiaratoPercepito(FattoreQualita, 3) = PunteggioDichiaratoPercepito(FattoreQualita, 3) + ElencoCompletoItemBindingSource.Item(row).Item("PunteggioDomanda")

@@ -156,14 +156,14 @@ Public Class FormReportQualitaOrganizzativo
 
         Dim TotalePuntDep(,) As Double, TotaleRispDep(,) As Double
         Dim PuntDep() As Double, RispDep() As Double
-        Dim NumFatt As Integer, IFatt As Integer, IStrum As Integer
-        Dim Ftmp As Integer, Rtmp As Integer  ' riga e fattore iniziali
+        Dim IndiceCriterio As Integer, IFatt As Integer, IStrum As Integer
+        Dim IndiceAmbito As Integer, GruppoStrumenti As Integer  ' ambito e gruppo di strumenti
         Dim SelState As CheckState
-        Dim Operation As String, FQual As String
+        Dim CodiceAmbito As String, Codice As String
 
-        Ftmp = 0
-        Rtmp = 0
-        NumFatt = 0
+        IndiceAmbito = 0
+        GruppoStrumenti = 0
+        IndiceCriterio = 0
 
         IStrum = 0
 
@@ -212,52 +212,52 @@ Public Class FormReportQualitaOrganizzativo
 
             If ControllaStrumento Then
 
-                Operation = ElencoCompletoItemBindingSource(I1).Item("Ambito").ToString.ToUpper
+                CodiceAmbito = ElencoCompletoItemBindingSource(I1).Item("Ambito").ToString.ToUpper
 
-                Select Case Operation
+                Select Case CodiceAmbito
 
                     Case "D"
-                        Ftmp = 0
+                        IndiceAmbito = 0
                     Case "O"
-                        Ftmp = 1
+                        IndiceAmbito = 1
                     Case "C"
-                        Ftmp = 2
+                        IndiceAmbito = 2
 
                 End Select
 
-                FQual = ElencoCompletoItemBindingSource(I1).Item("Criterio").ToString.ToLower
+                Codice = ElencoCompletoItemBindingSource(I1).Item("Criterio").ToString.ToLower
 
-                Select Case FQual
+                Select Case Codice
 
                     Case "ef"
-                        NumFatt = 0
+                        IndiceCriterio = 0
                     Case "rl"
-                        NumFatt = 2
+                        IndiceCriterio = 2
                     Case "ez"
-                        NumFatt = 1
+                        IndiceCriterio = 1
                     Case "fz"
-                        NumFatt = 1
+                        IndiceCriterio = 1
                     Case "sg"
-                        NumFatt = 2
+                        IndiceCriterio = 2
                     Case "eq"
-                        NumFatt = 0
+                        IndiceCriterio = 0
 
                 End Select
 
-                FQual = ElencoCompletoItemBindingSource(I1).Item("Strumento").ToString
+                Codice = ElencoCompletoItemBindingSource(I1).Item("Strumento").ToString
 
 
 
-                Select Case FQual
+                Select Case Codice
 
                     Case "AD", "IDS", "IFS", "IDSGA"
-                        Rtmp = 0
+                        GruppoStrumenti = 0
 
                     Case "FgS", "ISDis", "QAPC1", "QAPC2", "TAPC", "QGDis", "QG"
-                        Rtmp = 1
+                        GruppoStrumenti = 1
 
                     Case "FgD", "QPSegr", "QDC", "QDSost", "QAE", "QCS"
-                        Rtmp = 2
+                        GruppoStrumenti = 2
 
                 End Select
 
@@ -272,10 +272,10 @@ Public Class FormReportQualitaOrganizzativo
                         PuntDep(IFatt) = PuntDep(IFatt) + ElencoCompletoItemBindingSource(I1).Item("PunteggioDomanda")
                         RispDep(IFatt) = RispDep(IFatt) + ElencoCompletoItemBindingSource(I1).Item("PunteggioRisposteDep")
 
-                        TotalePuntDep(IFatt, Rtmp) = TotalePuntDep(IFatt, Rtmp) + ElencoCompletoItemBindingSource(I1).Item("PunteggioDomanda")
-                        ' Rtmp picks the group column: 0 feeds the Dichiarato cells, 1 Percepito
-                        ' utenti and 2 Percepito operatori. Column 3 collects all three.
-                        TotaleRispDep(IFatt, Rtmp) = TotaleRispDep(IFatt, Rtmp) + ElencoCompletoItemBindingSource(I1).Item("PunteggioRisposteDep")
+                        TotalePuntDep(IFatt, GruppoStrumenti) = TotalePuntDep(IFatt, GruppoStrumenti) + ElencoCompletoItemBindingSource(I1).Item("PunteggioDomanda")
+                        ' GruppoStrumenti picks the group column: 0 feeds the Dichiarato cells, 1
+                        ' Percepito utenti and 2 Percepito operatori. Column 3 collects all three.
+                        TotaleRispDep(IFatt, GruppoStrumenti) = TotaleRispDep(IFatt, GruppoStrumenti) + ElencoCompletoItemBindingSource(I1).Item("PunteggioRisposteDep")
 
                         TotalePuntDep(IFatt, 3) = TotalePuntDep(IFatt, 3) + ElencoCompletoItemBindingSource(I1).Item("PunteggioDomanda")
                         TotaleRispDep(IFatt, 3) = TotaleRispDep(IFatt, 3) + ElencoCompletoItemBindingSource(I1).Item("PunteggioRisposteDep")

@@ -149,7 +149,7 @@ Public Class FormReportQualitaTotale
         'Non restra che accumulare il punteggio di tutte le
         'domande che vertono sullo stesso fattore di qualità
 
-        Dim Fattore As Integer, FonteInformazioni As Integer, Stampe As Integer, CodiceStrumento As Integer
+        Dim IndiceAmbito As Integer, FonteInformazioni As Integer, IndiceCriterio As Integer, CodiceStrumento As Integer
         Dim EstraiDati As Boolean
         Dim CheckState As CheckState
         Dim G As Integer, F As Integer, FQ As Integer, CH As Integer, Num As Integer
@@ -207,19 +207,19 @@ Public Class FormReportQualitaTotale
                 'non è considerata destinatario
                 'recupero il codice del fattore di qualità e dello strumento
                 Select Case Me.ElencoCompletoItemBindingSource(i)("Ambito").ToString.ToUpper
-                    Case "D" : Fattore = 0
-                    Case "O" : Fattore = 1
-                    Case "C" : Fattore = 2
+                    Case "D" : IndiceAmbito = 0
+                    Case "O" : IndiceAmbito = 1
+                    Case "C" : IndiceAmbito = 2
                 End Select
 
                 'la colonna "Criterio" non dà i criteri correttamente in uno dei casi
                 Select Case Me.ElencoCompletoItemBindingSource(i)("Criterio").ToString.ToLower
-                    Case "ef" : Stampe = 0
-                    Case "rl" : Stampe = 2
-                    Case "ez" : Stampe = 1
-                    Case "fz" : Stampe = 1
-                    Case "sg" : Stampe = 2
-                    Case "eq" : Stampe = 0
+                    Case "ef" : IndiceCriterio = 0
+                    Case "rl" : IndiceCriterio = 2
+                    Case "ez" : IndiceCriterio = 1
+                    Case "fz" : IndiceCriterio = 1
+                    Case "sg" : IndiceCriterio = 2
+                    Case "eq" : IndiceCriterio = 0
                 End Select
 
                 Select Case Me.ElencoCompletoItemBindingSource(i)("Strumento").ToString
