@@ -244,15 +244,15 @@ Public Class FormDatiIstituto
         End If
     End Sub
     ''' <summary>
-    ''' NumeroTmp is a position in StrumentiBindingSource, not a tool code.
+    ''' PosizioneStrumento is a position in StrumentiBindingSource, not a tool code.
     ''' </summary>
-    Private Sub CompilaRecordIstituto(NumeroTmp As Integer)
+    Private Sub CompilaRecordIstituto(PosizioneStrumento As Integer)
         ' Compila il BindingSource "DestinatariBindingSource" partendo dal BindingSource "StrumentiBindingSource"
         DestinatariBindingSource.AddNew()
         DestinatariBindingSource.Position = DestinatariBindingSource.Count - 1 ' Mono's AddNew leaves Position where it was
         DestinatariBindingSource(DestinatariBindingSource.Position)("CodiceScuola") = 0
-        DestinatariBindingSource(DestinatariBindingSource.Position)("CodiceStrumento") = StrumentiBindingSource(NumeroTmp)("CodiceStrumento")
-        DestinatariBindingSource(DestinatariBindingSource.Position)("Strumento") = StrumentiBindingSource(NumeroTmp)("Strumento")
+        DestinatariBindingSource(DestinatariBindingSource.Position)("CodiceStrumento") = StrumentiBindingSource(PosizioneStrumento)("CodiceStrumento")
+        DestinatariBindingSource(DestinatariBindingSource.Position)("Strumento") = StrumentiBindingSource(PosizioneStrumento)("Strumento")
         DestinatariBindingSource(DestinatariBindingSource.Position)("Destinatari") = 0
         DestinatariBindingSource(DestinatariBindingSource.Position)("Compilati") = 0
         DestinatariBindingSource(DestinatariBindingSource.Position)("NonCompletati") = 0
@@ -447,15 +447,15 @@ Public Class FormDatiIstituto
             Next
         End If
     End Sub
-    Private Sub CompilaRecordScuole(NumeroTmp As Integer)
+    Private Sub CompilaRecordScuole(PosizioneStrumento As Integer)
         ' Compila il BindingSource "DestinatariBindingSource" partendo dal BindingSource "StrumentiBindingSource"
         DestinatariBindingSource.AddNew()
         DestinatariBindingSource.Position = DestinatariBindingSource.Count - 1 ' Mono's AddNew leaves Position where it was
         ' CodiceScuola equals the filter set in InserisciDatiScuoles caller, so the committed row
         ' stays in the filtered view.
         DestinatariBindingSource(DestinatariBindingSource.Position)("CodiceScuola") = ScuoleBindingSource(ScuoleBindingSource.Position)("ID")
-        DestinatariBindingSource(DestinatariBindingSource.Position)("CodiceStrumento") = StrumentiBindingSource(NumeroTmp)("CodiceStrumento")
-        DestinatariBindingSource(DestinatariBindingSource.Position)("Strumento") = StrumentiBindingSource(NumeroTmp)("Strumento")
+        DestinatariBindingSource(DestinatariBindingSource.Position)("CodiceStrumento") = StrumentiBindingSource(PosizioneStrumento)("CodiceStrumento")
+        DestinatariBindingSource(DestinatariBindingSource.Position)("Strumento") = StrumentiBindingSource(PosizioneStrumento)("Strumento")
         DestinatariBindingSource(DestinatariBindingSource.Position)("Destinatari") = 0
         DestinatariBindingSource(DestinatariBindingSource.Position)("Compilati") = 0
         DestinatariBindingSource(DestinatariBindingSource.Position)("NonCompletati") = 0

@@ -75,7 +75,7 @@ Public Class FormImportazioneFogliIndagine
     End Sub
 
     Private Sub ButtonApriFoglio_Click(sender As Object, e As EventArgs) Handles ButtonApriFoglio.Click
-        Dim DlgApriCSV As OpenFileDialog = New OpenFileDialog()
+        Dim DlgApriFoglio As OpenFileDialog = New OpenFileDialog()
 
         'Controlla se OpenOffice è installato e comunica le risorse di OO in ModuloOpenOffice
         ControllaPresenzaOpenOffice()
@@ -85,11 +85,11 @@ Public Class FormImportazioneFogliIndagine
             Exit Sub
         End If
 
-        DlgApriCSV.Multiselect = False
-        DlgApriCSV.Filter = "*.xls;*.xlsx;*.ods|*.xls;*.xlsx;*.ods"
+        DlgApriFoglio.Multiselect = False
+        DlgApriFoglio.Filter = "*.xls;*.xlsx;*.ods|*.xls;*.xlsx;*.ods"
 
-        If DlgApriCSV.ShowDialog() = DialogResult.OK Then
-            NomeFileXlsTmp = DlgApriCSV.FileName
+        If DlgApriFoglio.ShowDialog() = DialogResult.OK Then
+            NomeFileXlsTmp = DlgApriFoglio.FileName
             Try
                 ' A file that fails to open shows a message, hides the panel and ends. The form has not
                 ' been disabled yet at this point.
@@ -618,11 +618,11 @@ Public Class FormImportazioneFogliIndagine
         RisposteValide = 0
 
         For R = 4 To 300 Step 1
-            Dim Controlla0 As Integer = 0
+            Dim ControlloRisposte As Integer = 0
             'Controllo che la cella cui faccio riferimento sia presente sul foglio
             If ControllaSeCellaColorata(0, R) = True Then
                 If StringaCella(0, R).Trim.ToUpper = "X" Then
-                    Controlla0 += 1
+                    ControlloRisposte += 1
                     ParteInteraCella = StringaCella(3, R)
                     Celle0 = ParteInteraCella.Split("#")
                     RisposteQuestionari_NumeroDomanda(Controllo) = Celle0(0)
@@ -631,7 +631,7 @@ Public Class FormImportazioneFogliIndagine
                 If ControllaSeCellaColorata(0, R + 1) = True Then
                     R += 1
                     If StringaCella(0, R).Trim.ToUpper = "X" Then
-                        Controlla0 += 1
+                        ControlloRisposte += 1
                         ParteInteraCella = StringaCella(3, R)
                         Celle1 = ParteInteraCella.Split("#")
                         RisposteQuestionari_NumeroDomanda(Controllo) = Celle1(0)
@@ -642,7 +642,7 @@ Public Class FormImportazioneFogliIndagine
                 If ControllaSeCellaColorata(0, R + 1) = True Then
                     R += 1
                     If StringaCella(0, R).Trim.ToUpper = "X" Then
-                        Controlla0 += 1
+                        ControlloRisposte += 1
                         ParteInteraCella = StringaCella(3, R)
                         Celle2 = ParteInteraCella.Split("#")
                         RisposteQuestionari_NumeroDomanda(Controllo) = Celle2(0)
@@ -652,14 +652,14 @@ Public Class FormImportazioneFogliIndagine
                 If ControllaSeCellaColorata(0, R + 1) = True Then
                     R += 1
                     If StringaCella(0, R).Trim.ToUpper = "X" Then
-                        Controlla0 += 1
+                        ControlloRisposte += 1
                         ParteInteraCella = StringaCella(3, R)
                         Celle3 = ParteInteraCella.Split("#")
                         RisposteQuestionari_NumeroDomanda(Controllo) = Celle3(0)
                         ValoreRispostaQuestionario(Controllo) = CInt(Celle3(1))
                     End If
                 End If
-                If Controlla0 = 1 Then
+                If ControlloRisposte = 1 Then
                     RisposteValide += 1
                 Else
                     ParteInteraCella = StringaCella(3, R)
