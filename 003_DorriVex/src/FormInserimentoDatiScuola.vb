@@ -48,15 +48,7 @@ Public Class FormInserimentoDatiScuola
     ''' </summary>
     Private Sub RendiVisibiliPulsanti()
         If Me.ScuoleBindingSource.Position < 0 Then Return ' Mono raises PositionChanged at -1 while the form is built
-        Dim idPrg As Integer
-        Dim idPrg11 As Integer
-        Dim idPrg4 As Integer
-        Dim idPrg5 As Integer
-        Dim idPrg6 As Integer
-        Dim idPrg7 As Integer
-        Dim idPrg8 As Integer
-        Dim idPrg9 As Integer
-        Dim idPrg12 As Integer
+        Dim riga As Integer
 
         ' This assumes a current school exists. With an empty list, Position is -1 and Item
         ' throws. The student questionnaire is shown only for the two first-cycle levels. Primary
@@ -64,10 +56,10 @@ Public Class FormInserimentoDatiScuola
         If Me.ScuoleBindingSource.Item(Me.ScuoleBindingSource.Position).Item("LivelloScolastico") = "Scuola Primaria" Then
             Me.ButtonQuestionarioAlunniPrimoCiclo.Text = "Questionario Alunni Primo Ciclo Scuola Primaria"
             Me.ButtonQuestionarioAlunniPrimoCiclo.Visible = True
-            For idPrg11 = 0 To Me.DestinatariBindingSource.Count - 1
-                If Me.DestinatariBindingSource.Item(idPrg11).Item("CodiceStrumento") = "QAPC1" Then
+            For riga = 0 To Me.DestinatariBindingSource.Count - 1
+                If Me.DestinatariBindingSource.Item(riga).Item("CodiceStrumento") = "QAPC1" Then
 
-                    If Me.DestinatariBindingSource.Item(idPrg11).Item("Destinatari") > Me.DestinatariBindingSource.Item(idPrg11).Item("Compilati") Then
+                    If Me.DestinatariBindingSource.Item(riga).Item("Destinatari") > Me.DestinatariBindingSource.Item(riga).Item("Compilati") Then
                         Me.ButtonQuestionarioAlunniPrimoCiclo.Enabled = True
                     Else
                         Me.ButtonQuestionarioAlunniPrimoCiclo.Enabled = False
@@ -77,9 +69,9 @@ Public Class FormInserimentoDatiScuola
         ElseIf Me.ScuoleBindingSource.Item(Me.ScuoleBindingSource.Position).Item("LivelloScolastico") = "Scuola Secondaria di I^ grado" Then
             Me.ButtonQuestionarioAlunniPrimoCiclo.Text = "Questionario Alunni Primo Ciclo Scuola Secondaria"
             Me.ButtonQuestionarioAlunniPrimoCiclo.Visible = True
-            For idPrg12 = 0 To Me.DestinatariBindingSource.Count - 1
-                If Me.DestinatariBindingSource.Item(idPrg12).Item("CodiceStrumento") = "QAPC2" Then
-                    If Me.DestinatariBindingSource.Item(idPrg12).Item("Destinatari") > Me.DestinatariBindingSource.Item(idPrg12).Item("Compilati") Then
+            For riga = 0 To Me.DestinatariBindingSource.Count - 1
+                If Me.DestinatariBindingSource.Item(riga).Item("CodiceStrumento") = "QAPC2" Then
+                    If Me.DestinatariBindingSource.Item(riga).Item("Destinatari") > Me.DestinatariBindingSource.Item(riga).Item("Compilati") Then
                         Me.ButtonQuestionarioAlunniPrimoCiclo.Enabled = True
                     Else
                         Me.ButtonQuestionarioAlunniPrimoCiclo.Enabled = False
@@ -95,9 +87,9 @@ Public Class FormInserimentoDatiScuola
         ' The text grid is shown for the same two levels. Both levels check the single code TAPC.
         If Me.ScuoleBindingSource.Item(Me.ScuoleBindingSource.Position).Item("LivelloScolastico") = "Scuola Primaria" Then
             Me.ButtonGrigliaValutazioneTestoAlunniPrimoCiclo.Visible = True
-            For idPrg2 = 0 To Me.DestinatariBindingSource.Count - 1
-                If Me.DestinatariBindingSource.Item(idPrg2).Item("CodiceStrumento") = "TAPC" Then
-                    If Me.DestinatariBindingSource.Item(idPrg2).Item("Destinatari") > Me.DestinatariBindingSource.Item(idPrg2).Item("Compilati") Then
+            For riga = 0 To Me.DestinatariBindingSource.Count - 1
+                If Me.DestinatariBindingSource.Item(riga).Item("CodiceStrumento") = "TAPC" Then
+                    If Me.DestinatariBindingSource.Item(riga).Item("Destinatari") > Me.DestinatariBindingSource.Item(riga).Item("Compilati") Then
                         Me.ButtonGrigliaValutazioneTestoAlunniPrimoCiclo.Enabled = True
                     Else
                         Me.ButtonGrigliaValutazioneTestoAlunniPrimoCiclo.Enabled = False
@@ -106,9 +98,9 @@ Public Class FormInserimentoDatiScuola
             Next
         ElseIf Me.ScuoleBindingSource.Item(Me.ScuoleBindingSource.Position).Item("LivelloScolastico") = "Scuola Secondaria di I^ grado" Then
             Me.ButtonGrigliaValutazioneTestoAlunniPrimoCiclo.Visible = True
-            For idPrg = 0 To Me.DestinatariBindingSource.Count - 1
-                If Me.DestinatariBindingSource.Item(idPrg).Item("CodiceStrumento") = "TAPC" Then
-                    If Me.DestinatariBindingSource.Item(idPrg).Item("Destinatari") > Me.DestinatariBindingSource.Item(idPrg).Item("Compilati") Then
+            For riga = 0 To Me.DestinatariBindingSource.Count - 1
+                If Me.DestinatariBindingSource.Item(riga).Item("CodiceStrumento") = "TAPC" Then
+                    If Me.DestinatariBindingSource.Item(riga).Item("Destinatari") > Me.DestinatariBindingSource.Item(riga).Item("Compilati") Then
                         Me.ButtonGrigliaValutazioneTestoAlunniPrimoCiclo.Enabled = True
                     Else
                         Me.ButtonGrigliaValutazioneTestoAlunniPrimoCiclo.Enabled = False
@@ -122,9 +114,9 @@ Public Class FormInserimentoDatiScuola
 
         ' The remaining buttons are always visible, whatever the school level. Only their Enabled
         ' state depends on the current school's rows.
-        For idPrg2 = 0 To Me.DestinatariBindingSource.Count - 1
-            If Me.DestinatariBindingSource.Item(idPrg2).Item("CodiceStrumento") = "ISDis" Then
-                If Me.DestinatariBindingSource.Item(idPrg2).Item("Destinatari") > Me.DestinatariBindingSource.Item(idPrg2).Item("Compilati") Then
+        For riga = 0 To Me.DestinatariBindingSource.Count - 1
+            If Me.DestinatariBindingSource.Item(riga).Item("CodiceStrumento") = "ISDis" Then
+                If Me.DestinatariBindingSource.Item(riga).Item("Destinatari") > Me.DestinatariBindingSource.Item(riga).Item("Compilati") Then
                     Me.ButtonIntervistaStudentiDisabilit.Enabled = True
                 Else
                     Me.ButtonIntervistaStudentiDisabilit.Enabled = False
@@ -132,9 +124,9 @@ Public Class FormInserimentoDatiScuola
             End If
         Next
 
-        For idPrg4 = 0 To Me.DestinatariBindingSource.Count - 1
-            If Me.DestinatariBindingSource.Item(idPrg4).Item("CodiceStrumento") = "QGDis" Then
-                If Me.DestinatariBindingSource.Item(idPrg4).Item("Destinatari") > Me.DestinatariBindingSource.Item(idPrg4).Item("Compilati") Then
+        For riga = 0 To Me.DestinatariBindingSource.Count - 1
+            If Me.DestinatariBindingSource.Item(riga).Item("CodiceStrumento") = "QGDis" Then
+                If Me.DestinatariBindingSource.Item(riga).Item("Destinatari") > Me.DestinatariBindingSource.Item(riga).Item("Compilati") Then
                     Me.ButtonQuestionarioGenitoriAlunniDisabilit.Enabled = True
                 Else
                     Me.ButtonQuestionarioGenitoriAlunniDisabilit.Enabled = False
@@ -142,9 +134,9 @@ Public Class FormInserimentoDatiScuola
             End If
         Next
 
-        For idPrg5 = 0 To Me.DestinatariBindingSource.Count - 1
-            If Me.DestinatariBindingSource.Item(idPrg5).Item("CodiceStrumento") = "QG" Then
-                If Me.DestinatariBindingSource.Item(idPrg5).Item("Destinatari") > Me.DestinatariBindingSource.Item(idPrg5).Item("Compilati") Then
+        For riga = 0 To Me.DestinatariBindingSource.Count - 1
+            If Me.DestinatariBindingSource.Item(riga).Item("CodiceStrumento") = "QG" Then
+                If Me.DestinatariBindingSource.Item(riga).Item("Destinatari") > Me.DestinatariBindingSource.Item(riga).Item("Compilati") Then
                     Me.ButtonQuestionarioGenitori.Enabled = True
                 Else
                     Me.ButtonQuestionarioGenitori.Enabled = False
@@ -152,9 +144,9 @@ Public Class FormInserimentoDatiScuola
             End If
         Next
 
-        For idPrg6 = 0 To Me.DestinatariBindingSource.Count - 1
-            If Me.DestinatariBindingSource.Item(idPrg6).Item("CodiceStrumento") = "QAE" Then
-                If Me.DestinatariBindingSource.Item(idPrg6).Item("Destinatari") > Me.DestinatariBindingSource.Item(idPrg6).Item("Compilati") Then
+        For riga = 0 To Me.DestinatariBindingSource.Count - 1
+            If Me.DestinatariBindingSource.Item(riga).Item("CodiceStrumento") = "QAE" Then
+                If Me.DestinatariBindingSource.Item(riga).Item("Destinatari") > Me.DestinatariBindingSource.Item(riga).Item("Compilati") Then
                     Me.ButtonQuestionarioAssistentiEducatori.Enabled = True
                 Else
                     Me.ButtonQuestionarioAssistentiEducatori.Enabled = False
@@ -162,9 +154,9 @@ Public Class FormInserimentoDatiScuola
             End If
         Next
 
-        For idPrg7 = 0 To Me.DestinatariBindingSource.Count - 1
-            If Me.DestinatariBindingSource.Item(idPrg7).Item("CodiceStrumento") = "QCS" Then
-                If Me.DestinatariBindingSource.Item(idPrg7).Item("Destinatari") > Me.DestinatariBindingSource.Item(idPrg7).Item("Compilati") Then
+        For riga = 0 To Me.DestinatariBindingSource.Count - 1
+            If Me.DestinatariBindingSource.Item(riga).Item("CodiceStrumento") = "QCS" Then
+                If Me.DestinatariBindingSource.Item(riga).Item("Destinatari") > Me.DestinatariBindingSource.Item(riga).Item("Compilati") Then
                     Me.ButtonQuestionarioCollaboratoriScolastici.Enabled = True
                 Else
                     Me.ButtonQuestionarioCollaboratoriScolastici.Enabled = False
@@ -172,9 +164,9 @@ Public Class FormInserimentoDatiScuola
             End If
         Next
 
-        For idPrg8 = 0 To Me.DestinatariBindingSource.Count - 1
-            If Me.DestinatariBindingSource.Item(idPrg8).Item("CodiceStrumento") = "QDC" Then
-                If Me.DestinatariBindingSource.Item(idPrg8).Item("Destinatari") > Me.DestinatariBindingSource.Item(idPrg8).Item("Compilati") Then
+        For riga = 0 To Me.DestinatariBindingSource.Count - 1
+            If Me.DestinatariBindingSource.Item(riga).Item("CodiceStrumento") = "QDC" Then
+                If Me.DestinatariBindingSource.Item(riga).Item("Destinatari") > Me.DestinatariBindingSource.Item(riga).Item("Compilati") Then
                     Me.ButtonQuestionarioDocentiCurricolari.Enabled = True
                 Else
                     Me.ButtonQuestionarioDocentiCurricolari.Enabled = False
@@ -182,9 +174,9 @@ Public Class FormInserimentoDatiScuola
             End If
         Next
 
-        For idPrg9 = 0 To Me.DestinatariBindingSource.Count - 1
-            If Me.DestinatariBindingSource.Item(idPrg9).Item("CodiceStrumento") = "QDSost" Then
-                If Me.DestinatariBindingSource.Item(idPrg9).Item("Destinatari") > Me.DestinatariBindingSource.Item(idPrg9).Item("Compilati") Then
+        For riga = 0 To Me.DestinatariBindingSource.Count - 1
+            If Me.DestinatariBindingSource.Item(riga).Item("CodiceStrumento") = "QDSost" Then
+                If Me.DestinatariBindingSource.Item(riga).Item("Destinatari") > Me.DestinatariBindingSource.Item(riga).Item("Compilati") Then
                     Me.ButtonQuestionarioDocentiSostegno.Enabled = True
                 Else
                     Me.ButtonQuestionarioDocentiSostegno.Enabled = False
