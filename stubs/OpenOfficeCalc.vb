@@ -237,15 +237,15 @@ Public Class CalcFoglio
     End Function
 
     Public Sub Scrivi(ByVal percorso As String)
-        Dim Testo As New StringBuilder()
+        Dim Contenuto As New StringBuilder()
 
-        Testo.Append("# OpenOffice Calc stand-in: column <TAB> row <TAB> background RRGGBB or - <TAB> text (\r \n \t \\)" & vbLf)
+        Contenuto.Append("# OpenOffice Calc stand-in: column <TAB> row <TAB> background RRGGBB or - <TAB> text (\r \n \t \\)" & vbLf)
         For Each Posizione As Point In Posizioni()
             Dim Colore As Integer = Sfondo(Posizione)
-            Dim Valore As String = Me.Testo(Posizione).Replace("\", "\\").Replace(vbCr, "\r").Replace(vbLf, "\n").Replace(vbTab, "\t")
-            Testo.Append(NomeColonna(Posizione.X) & vbTab & (Posizione.Y + 1) & vbTab & IIf(Colore = -1, "-", Colore.ToString("X6")) & vbTab & Valore & vbLf)
+            Dim Valore As String = Testo(Posizione).Replace("\", "\\").Replace(vbCr, "\r").Replace(vbLf, "\n").Replace(vbTab, "\t")
+            Contenuto.Append(NomeColonna(Posizione.X) & vbTab & (Posizione.Y + 1) & vbTab & IIf(Colore = -1, "-", Colore.ToString("X6")) & vbTab & Valore & vbLf)
         Next
-        File.WriteAllText(percorso, Testo.ToString(), New UTF8Encoding(False))
+        File.WriteAllText(percorso, Contenuto.ToString(), New UTF8Encoding(False))
     End Sub
 
     Public Sub Leggi(ByVal percorso As String)
