@@ -167,9 +167,8 @@ Public Class FormRealizzaFogliIndagine
 
                 Riga += 1
                 For num As Int32 = 0 To 6
-                    ' The text converts back to a number. Column num+1 shows 6 - num: column 1
-                    ' gets 6 and column 7 gets 0.
-                    ScriviCellaCentro(num + 1, Riga, 6 - num.ToString)
+                    ' Column num+1 shows 6 - num: column 1 gets 6 and column 7 gets 0.
+                    ScriviCellaCentro(num + 1, Riga, 6 - num)
                     ImpostaAltezzaRiga(Riga, 1000)
                 Next
 
@@ -222,7 +221,7 @@ Public Class FormRealizzaFogliIndagine
 
                 Riga += 1
                 For num As Int32 = 0 To 6
-                    ScriviCellaCentro(num + 1, Riga, 6 - num.ToString)
+                    ScriviCellaCentro(num + 1, Riga, 6 - num)
                     ImpostaAltezzaRiga(Riga, 1000)
                 Next
 
@@ -284,7 +283,7 @@ Public Class FormRealizzaFogliIndagine
                 Riga += 1
                 For num As Int32 = 0 To 9
                     ' Column num+1 shows 9 - num: column 1 gets 9 and column 10 gets 0.
-                    ScriviCellaCentro(num + 1, Riga, 9 - num.ToString)
+                    ScriviCellaCentro(num + 1, Riga, 9 - num)
                     ImpostaAltezzaRiga(Riga, 1000)
                 Next
 
