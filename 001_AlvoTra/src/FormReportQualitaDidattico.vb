@@ -573,10 +573,8 @@ Public Class FormReportQualitaDidattico
     End Sub
 
     Private Sub GraficoToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles GraficoToolStripMenuItem.Click
-        Dim NomeTab As String = TabControl1.SelectedTab.Name
-
         ' The general tab saves its chart. Both other tabs save the declared/perceived chart.
-        Select Case NomeTab
+        Select Case TabControl1.SelectedTab.Name
             Case Is = "TabPageGenerale"
                 ZGC_Generale.SaveAsBitmap()
             Case Else

@@ -53,13 +53,10 @@ Public Class FormStrutturaVelrotia
     End Sub
 
     Private Sub StampaToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles StampaToolStripMenuItem.Click
-        Dim TabNameCorrente As String
-
         ' The export is chosen by the tab page's Name, not by its Text. Renaming a page in the
         ' designer means its case no longer matches, and Stampa does nothing for it.
-        TabNameCorrente = TabControl1.SelectedTab.Name
         ' TabPageStrumenti has no case, so Stampa on that tab does nothing.
-        Select Case TabNameCorrente
+        Select Case TabControl1.SelectedTab.Name
             Case "TabPageDatiCompleti"
                 StampaDatiCompleti()
 
@@ -161,12 +158,12 @@ Public Class FormStrutturaVelrotia
 
                 ' colonna per fattore di qualità
                 colonna = 2
-                TestoDaScrivereInCella = ElencoCompletoItemBindingSource.Item(counterRiga)("FattoreQualita").ToString & ""
+                TestoDaScrivereInCella = ElencoCompletoItemBindingSource.Item(counterRiga)("FattoreQualita").ToString
                 Call ScriviCellaCentro(colonna, riga, TestoDaScrivereInCella)
 
                 ' colonna per indicatore
                 colonna = 3
-                TestoDaScrivereInCella = ElencoCompletoItemBindingSource.Item(counterRiga)("FattoreQualita").ToString & ""
+                TestoDaScrivereInCella = ElencoCompletoItemBindingSource.Item(counterRiga)("FattoreQualita").ToString
                 ' This builds "FattoreQualita.Indicatore IndicatoreQualita". For example, 3, 2 and
                 ' "text" give "3.2 text". If the row has no related indicator, Item(0) throws and
                 ' the Catch skips the rest of the row.
@@ -181,11 +178,11 @@ Public Class FormStrutturaVelrotia
                 Call ScriviCellaCentro(colonna, riga, TestoDaScrivereInCella)
 
                 colonna = 6
-                TestoDaScrivereInCella = ElencoCompletoItemBindingSource.Item(counterRiga)("NumProg").ToString & ""
+                TestoDaScrivereInCella = ElencoCompletoItemBindingSource.Item(counterRiga)("NumProg").ToString
                 Call ScriviCellaCentro(colonna, riga, TestoDaScrivereInCella)
 
                 colonna = 7
-                TestoDaScrivereInCella = ElencoCompletoItemBindingSource.Item(counterRiga)("PunteggioMassimo").ToString & ""
+                TestoDaScrivereInCella = ElencoCompletoItemBindingSource.Item(counterRiga)("PunteggioMassimo").ToString
                 Call ScriviCellaCentro(colonna, riga, TestoDaScrivereInCella)
 
                 ' colonna per variabile operativa
@@ -295,7 +292,7 @@ Public Class FormStrutturaVelrotia
 
                 ' colonna per descrizione
                 colonna = 2
-                TestoDaScrivereInCella = AmbitiBindingSource.Item(counterRiga)("Descrizione").ToString & ""
+                TestoDaScrivereInCella = AmbitiBindingSource.Item(counterRiga)("Descrizione").ToString
                 Call ScriviCellaSinistra(colonna, riga, TestoDaScrivereInCella)
 
                 ' An area with no items writes only its own three cells, and the next area starts
@@ -320,7 +317,7 @@ Public Class FormStrutturaVelrotia
 
                     ' colonna per Num
                     colonna = 3
-                    TestoDaScrivereInCella = ElencoCompletoItemPerAmbitiBindingSource.Item(counterRiga2)("NumProg").ToString & ""
+                    TestoDaScrivereInCella = ElencoCompletoItemPerAmbitiBindingSource.Item(counterRiga2)("NumProg").ToString
                     Call ScriviCellaCentro(colonna, riga, TestoDaScrivereInCella)
 
                     ' colonna per strumento
@@ -432,7 +429,7 @@ Public Class FormStrutturaVelrotia
 
                     ' colonna per Num
                     colonna = 1
-                    TestoDaScrivereInCella = ElencoCompletoItemPerCriteriBindingSource.Item(counterRiga2)("NumProg").ToString & ""
+                    TestoDaScrivereInCella = ElencoCompletoItemPerCriteriBindingSource.Item(counterRiga2)("NumProg").ToString
                     Call ScriviCellaCentro(colonna, riga, TestoDaScrivereInCella)
 
                     ' colonna per strumento
@@ -533,7 +530,7 @@ Public Class FormStrutturaVelrotia
 
                 ' colonna per fattore di qualità
                 colonna = 0
-                TestoDaScrivereInCella = FattoriQualitaBindingSource.Item(counterRigaFattori)("ID").ToString & ""
+                TestoDaScrivereInCella = FattoriQualitaBindingSource.Item(counterRigaFattori)("ID").ToString
                 Call ScriviCellaCentro(colonna, riga, TestoDaScrivereInCella)
 
                 ' colonna per descrizione fattore di qualità

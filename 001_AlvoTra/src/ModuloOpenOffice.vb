@@ -25,23 +25,15 @@ Module ModuloOpenoffice
     End Sub
 
     Private Function NessunParametro() As Object
-        Dim ReturnValue As Object
         Dim args(-1) As Object
 
         ' A zero-length array, passed where the loader expects an empty sequence of property
         ' values.
-        ReturnValue = args
-        Return ReturnValue
+        Return args
     End Function
 
     Private Function CreateUnoService(ByVal serviceName As String) As Object
-        Dim ReturnValue As Object
-        Dim oObject As Object
-
-        oObject = OggServiceManager.createInstance(serviceName)
-
-        ReturnValue = oObject
-        Return ReturnValue
+        Return OggServiceManager.createInstance(serviceName)
     End Function
 
     Private Function ConvertToUrl(ByVal strFile As String) As String
@@ -56,7 +48,6 @@ Module ModuloOpenoffice
     End Function
 
     Private Function MakePropertyValue(ByVal cName As Object, ByVal uValue As Object) As Object
-        Dim ReturnValue As Object
         Dim oPropertyValue As Object
 
         OggServiceManager = CreateObject("com.sun.star.ServiceManager")
@@ -67,8 +58,7 @@ Module ModuloOpenoffice
 
         oPropertyValue.Name = cName
         oPropertyValue.Value = uValue
-        ReturnValue = oPropertyValue
-        Return ReturnValue
+        Return oPropertyValue
 
     End Function
 
