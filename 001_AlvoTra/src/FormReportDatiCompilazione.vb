@@ -119,13 +119,10 @@ Public Class FormReportDatiCompilazione
                 y = (DataGridDatiCompilazione(2, i).Value * 100) / DataGridDatiCompilazione(1, i).Value
             End If
 
-            Dim val As Double = y
-
-
             'e aggiungo il dato
 
             TestoAsseX(i) = DataGridDatiCompilazione(0, i).Value.ToString
-            PointPairList.Add(x, val)
+            PointPairList.Add(x, y)
         Next i
 
         With GraphPane
@@ -133,17 +130,17 @@ Public Class FormReportDatiCompilazione
             .Legend.FontSpec.Size = 7
         End With
 
-        Dim tmp As String
-        tmp = ""
+        Dim TitoloSerie As String
+        TitoloSerie = ""
         If RadioButtonIstituto.Checked Then
-            tmp = IstitutoBindingSource.Item(0)("TipologiaIstituto") & vbNewLine & IstitutoBindingSource.Item(0)("NomeIstituto")
+            TitoloSerie = IstitutoBindingSource.Item(0)("TipologiaIstituto") & vbNewLine & IstitutoBindingSource.Item(0)("NomeIstituto")
         Else
-            tmp = ScuoleBindingSource.Item(ScuoleBindingSource.Position)("LivelloScolastico") & vbNewLine & ScuoleBindingSource.Item(ScuoleBindingSource.Position)("NomeScuole")
+            TitoloSerie = ScuoleBindingSource.Item(ScuoleBindingSource.Position)("LivelloScolastico") & vbNewLine & ScuoleBindingSource.Item(ScuoleBindingSource.Position)("NomeScuole")
         End If
 
         ' Each call adds one more series to the same pane, so the comparison chart groups one bar
         ' per school for each questionnaire.
-        Dim Bar = GraphPane.AddBar(tmp, PointPairList, ColoreBarre)
+        Dim Bar = GraphPane.AddBar(TitoloSerie, PointPairList, ColoreBarre)
 
         GraphPane.Chart.Fill = New ZedGraph.Fill(Color.White, Color.LightGoldenrodYellow, 45.0F)
 
@@ -184,7 +181,7 @@ Public Class FormReportDatiCompilazione
     End Sub
 
     Private Sub AggiornaDatiCompilazione()
-        Dim tmp As String
+        Dim CodiceStrumento As String
 
         ' With no questionnaire rows there is nothing to total and the single chart is not
         ' rebuilt.
@@ -207,11 +204,11 @@ Public Class FormReportDatiCompilazione
         ' recipients give 50.
         For j As Integer = 0 To DestinatariBindingSource.Count - 1
             '   ciclo per strumento
-            tmp = DestinatariBindingSource.Item(j)("CodiceStrumento")
+            CodiceStrumento = DestinatariBindingSource.Item(j)("CodiceStrumento")
             For i As Integer = 0 To DataGridDatiCompilazione.Rows.Count - 1 'ciclo strumento datagrid
 
                 'aggiorno quando trovato lo strumento
-                If DataGridDatiCompilazione.Rows(i).Cells(0).Value = tmp Then
+                If DataGridDatiCompilazione.Rows(i).Cells(0).Value = CodiceStrumento Then
 
 
                     DataGridDatiCompilazione.Rows(i).Cells(1).Value = DataGridDatiCompilazione.Rows(i).Cells(1).Value + DestinatariBindingSource.Item(j)("Destinatari")
@@ -337,13 +334,10 @@ Public Class FormReportDatiCompilazione
                 y = (DataGridDatiCompilazione(2, i).Value * 100) / DataGridDatiCompilazione(1, i).Value
             End If
 
-            Dim val As Double = y
-
-
             'e aggiungo il dato
 
             TestoAsseX(i) = DataGridDatiCompilazione(0, i).Value.ToString
-            PointPairList.Add(x, val)
+            PointPairList.Add(x, y)
         Next i
 
         With GraphPane
@@ -351,15 +345,15 @@ Public Class FormReportDatiCompilazione
             .Legend.FontSpec.Size = 7
         End With
 
-        Dim tmp As String
-        tmp = ""
+        Dim TitoloSerie As String
+        TitoloSerie = ""
         If RadioButtonIstituto.Checked Then
-            tmp = IstitutoBindingSource.Item(0)("TipologiaIstituto") & vbNewLine & IstitutoBindingSource.Item(0)("NomeIstituto")
+            TitoloSerie = IstitutoBindingSource.Item(0)("TipologiaIstituto") & vbNewLine & IstitutoBindingSource.Item(0)("NomeIstituto")
         Else
-            tmp = ScuoleBindingSource.Item(ScuoleBindingSource.Position)("LivelloScolastico") & vbNewLine & ScuoleBindingSource.Item(ScuoleBindingSource.Position)("NomeScuole")
+            TitoloSerie = ScuoleBindingSource.Item(ScuoleBindingSource.Position)("LivelloScolastico") & vbNewLine & ScuoleBindingSource.Item(ScuoleBindingSource.Position)("NomeScuole")
         End If
 
-        Dim Bar = GraphPane.AddBar(tmp, PointPairList, Color.Blue)
+        Dim Bar = GraphPane.AddBar(TitoloSerie, PointPairList, Color.Blue)
 
         GraphPane.Chart.Fill = New ZedGraph.Fill(Color.White, Color.LightGoldenrodYellow, 45.0F)
 
@@ -387,10 +381,8 @@ Public Class FormReportDatiCompilazione
     Private Sub DatiToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles DatiToolStripMenuItem.Click
 
         'verifico qual'è il tab selezionato
-        Dim tmp As String
         ' Tabs are identified by Name, so renaming a tab page changes which branch runs.
-        tmp = TabControl1.SelectedTab.Name
-        Select Case tmp
+        Select Case TabControl1.SelectedTab.Name
             Case "TabPageDatiCompilazione"
                 Dim titolo As String
                 titolo = ""
@@ -409,9 +401,7 @@ Public Class FormReportDatiCompilazione
 
     Private Sub GraficoToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles GraficoToolStripMenuItem.Click
         'verifico qual'è il tab selezionato
-        Dim tmp As String
-        tmp = TabControl1.SelectedTab.Name
-        Select Case tmp
+        Select Case TabControl1.SelectedTab.Name
             Case "TabPageDatiCompilazione"
                 ZGC_PercentualePerScuola.SaveAsBitmap()
             Case "TabPageConfronto"
@@ -422,10 +412,7 @@ Public Class FormReportDatiCompilazione
     End Sub
 
     Private Sub StampaToolStripMenuItem_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles StampaToolStripMenuItem.Click
-        Dim tmp As String
-        tmp = TabControl1.SelectedTab.Name
-
-        If tmp = "TabPageDatiCompilazione" Then
+        If TabControl1.SelectedTab.Name = "TabPageDatiCompilazione" Then
             ' Dati prints only the data grid, so it is offered only on that tab.
             DatiToolStripMenuItem.Visible = True
         Else
