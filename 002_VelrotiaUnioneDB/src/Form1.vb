@@ -210,9 +210,9 @@ Public Class Form1
         For colonna = 0 To 10
             ' The comparison ignores case. Appending "" turns DBNull into an empty string, so NULL
             ' and empty text count as equal.
-            If (Me.IstitutoBindingSource(0)(colonna) & "").ToString.ToLower <> (ds.Tables("Istituto").Rows(0)(colonna) & "").ToString.ToLower Then
+            If (Me.IstitutoBindingSource(0)(colonna) & "").ToLower <> (ds.Tables("Istituto").Rows(0)(colonna) & "").ToLower Then
                 MsgBox("I due database non corrispondono allo stesso Istituto. I dati non verranno importati.", MsgBoxStyle.Critical, "Azione annullata")
-                MsgBox("Dati non congruenti:" & vbCrLf & (Me.IstitutoBindingSource(0)(colonna) & "").ToString.ToLower & "  -  " & (ds.Tables("Istituto").Rows(0)(colonna) & "").ToString.ToLower)
+                MsgBox("Dati non congruenti:" & vbCrLf & (Me.IstitutoBindingSource(0)(colonna) & "").ToLower & "  -  " & (ds.Tables("Istituto").Rows(0)(colonna) & "").ToLower)
                 Me.Enabled = True
                 Return
             End If
@@ -224,9 +224,9 @@ Public Class Form1
         End If
         For riga = 0 To ds.Tables("Scuole").Rows.Count - 1
             For colonna = 0 To 9
-                If (Me.ScuoleBindingSource(riga)(colonna) & "").ToString.ToLower <> (ds.Tables("Scuole").Rows(riga)(colonna) & "").ToString.ToLower Then
+                If (Me.ScuoleBindingSource(riga)(colonna) & "").ToLower <> (ds.Tables("Scuole").Rows(riga)(colonna) & "").ToLower Then
                     MsgBox("Nei due database non sono presenti le stesse scuole. I dati non verranno importati.", MsgBoxStyle.Critical, "Azione annullata")
-                    MsgBox("Dati non congruenti:" & vbCrLf & (Me.ScuoleBindingSource(riga)(colonna) & "").ToString.ToLower & "  -  " & (ds.Tables("Scuole").Rows(riga)(colonna) & "").ToString.ToLower)
+                    MsgBox("Dati non congruenti:" & vbCrLf & (Me.ScuoleBindingSource(riga)(colonna) & "").ToLower & "  -  " & (ds.Tables("Scuole").Rows(riga)(colonna) & "").ToLower)
                     Me.Enabled = True
                     Return
                 End If
@@ -341,7 +341,6 @@ Public Class Form1
         Next
         Me.DatiElaboratiBindingSource.EndEdit()
         ds.Clear()
-        dc.Close()
 
         Me.DatiElaboratiTableAdapter.Update(Me.VelrotiaDataSet.DatiElaborati)
 
