@@ -52,7 +52,7 @@ Public Class AlvoTraTests
         End Try
     End Function
 
-    ' Job 1: with no school and no compilation, the entries that need them are disabled.
+    ' With no school and no compilation, the entries that need them are disabled.
     <Fact>
     Public Sub StartDisablesWhatNeedsSchoolsOrCompilations()
         Using db As New Database()
@@ -66,7 +66,7 @@ Public Class AlvoTraTests
         End Using
     End Sub
 
-    ' Job 2: the institute's data, a school copied from it, a modified school's Annulla; closing
+    ' The institute's data, a school copied from it, a modified school's Annulla; closing
     ' saves and brings back FormAvvio with its entries enabled.
     <Fact>
     Public Sub IstitutoScuoleSavesInstituteAndSchools()
@@ -107,7 +107,7 @@ Public Class AlvoTraTests
         End Using
     End Sub
 
-    ' Job 3: the institute's and a school's instruments; a typed number is saved on close, a
+    ' The institute's and a school's instruments; a typed number is saved on close, a
     ' refused one left in its cell is dropped when another list is chosen.
     <Fact>
     Public Sub InserimentoDestinatariSavesTypedNumbers()
@@ -136,7 +136,7 @@ Public Class AlvoTraTests
         End Using
     End Sub
 
-    ' Job 4: the five tabs with their lists; an instrument's button opens its strumenti PDF.
+    ' The five tabs with their lists; an instrument's button opens its strumenti PDF.
     <Fact>
     Public Sub StrutturaShowsTheModelAndOpensAnInstrument()
         Using db As New Database()
@@ -158,7 +158,7 @@ Public Class AlvoTraTests
         End Using
     End Sub
 
-    ' Job 5: Istruzioni generali and the seven Istruzioni d'uso open their PDFs.
+    ' Istruzioni generali and the seven Istruzioni d'uso open their PDFs.
     <Fact>
     Public Sub IstruzioniOpenTheirDocuments()
         Using db As New Database()
@@ -176,7 +176,7 @@ Public Class AlvoTraTests
         End Using
     End Sub
 
-    ' Job 5: Istruzioni specifiche lists the instruments and opens each one's PDF.
+    ' Istruzioni specifiche lists the instruments and opens each one's PDF.
     <Fact>
     Public Sub IstruzioniSpecificheOpenEachInstrumentsDocument()
         Using db As New Database()
@@ -186,14 +186,14 @@ Public Class AlvoTraTests
             Dim codici = db.Rows("SELECT NomeDocumento FROM Strumenti ORDER BY Id").Rows.Cast(Of DataRow).Select(Function(r) r(0) & ".pdf").OrderBy(Function(n) n, StringComparer.Ordinal).ToArray()
             Assert.Equal(17, form.StrumentiDataGridView.RowCount)
 
-            Dim aperti = Aperture(17, Sub() Enumerable.Range(0, 17).ToList().ForEach(Sub(i) PremiCella(form.StrumentiDataGridView, 2, i)))
+            Dim aperti = Aperture(codici.Length, Sub() Enumerable.Range(0, codici.Length).ToList().ForEach(Sub(i) PremiCella(form.StrumentiDataGridView, 2, i)))
 
             Assert.Equal(codici, aperti.Select(AddressOf Path.GetFileName))
             Assert.All(aperti, Sub(a) Assert.True(File.Exists(a) AndAlso a.Contains("/istruzioni/istruzionistrumenti/"), a))
         End Using
     End Sub
 
-    ' Job 6: the Informazioni dialog hands its web and mail links to the desktop's opener.
+    ' The Informazioni dialog hands its web and mail links to the desktop's opener.
     <Fact>
     Public Sub InformazioniHandsOnItsLinks()
         Using db As New Database()
@@ -222,7 +222,7 @@ Public Class AlvoTraTests
         End Using
     End Sub
 
-    ' Job 7: Ricalcola recomputes the processed rows from the compilations and closes itself.
+    ' Ricalcola recomputes the processed rows from the compilations and closes itself.
     <Fact>
     Public Sub RicalcolaRecomputesTheProcessedRows()
         Using db As New Database()
@@ -243,7 +243,7 @@ Public Class AlvoTraTests
         End Using
     End Sub
 
-    ' Job 8: Esci closes every window of the program.
+    ' Esci closes every window of the program.
     <Fact>
     Public Sub EsciEndsTheProgram()
         Using db As New Database()

@@ -53,7 +53,7 @@ Public Class DorriVexTests
         Return String.Join(" ", db.Rows(sql).Rows(0).ItemArray)
     End Function
 
-    ' Job 1.
+    ' The start window's three entries; Esci ends the program.
     <Fact>
     Public Sub StartShowsItsEntriesAndEsciEnds()
         Using db As New Database()
@@ -67,7 +67,7 @@ Public Class DorriVexTests
         End Using
     End Sub
 
-    ' Job 2: Chiudi returns to FormAvvio; a button opens the entry form on its instrument.
+    ' Chiudi returns to FormAvvio; a button opens the entry form on its instrument.
     <Fact>
     Public Sub InstituteWindowOpensItsInstruments()
         Using db As New Database()
@@ -89,7 +89,7 @@ Public Class DorriVexTests
         End Using
     End Sub
 
-    ' Job 3: the schools listed, the level's QAPC code, the entry form for that school.
+    ' The schools listed, the level's QAPC code, the entry form for that school.
     <Fact>
     Public Sub SchoolWindowOpensTheSchoolsInstruments()
         Using db As New Database()
@@ -109,7 +109,7 @@ Public Class DorriVexTests
         End Using
     End Sub
 
-    ' Job 4: Next only after an answer, back to an earlier answer, Finish saves everything.
+    ' Next only after an answer, back to an earlier answer, Finish saves everything.
     <Fact>
     Public Sub QuestionnaireWithChoicesIsSaved()
         Using db As New Database(), utente As New Utente()
@@ -144,7 +144,7 @@ Public Class DorriVexTests
         End Using
     End Sub
 
-    ' Job 5: FgS shows the scores 0 to 6 that "elenco6" names and saves them the same way.
+    ' FgS shows the scores 0 to 6 that "elenco6" names and saves them the same way.
     <Fact>
     Public Sub NumericQuestionnaireIsSaved()
         Using db As New Database(), utente As New Utente()
@@ -170,7 +170,7 @@ Public Class DorriVexTests
         End Using
     End Sub
 
-    ' Job 6: closing after the first Next counts the questionnaire as not completed, nothing else.
+    ' Closing after the first Next counts the questionnaire as not completed, nothing else.
     <Fact>
     Public Sub AbandonedQuestionnaireCountsNotCompleted()
         Using db As New Database()
@@ -190,7 +190,7 @@ Public Class DorriVexTests
         End Using
     End Sub
 
-    ' Job 6: closing while still on the first question, answered or not, writes nothing.
+    ' Closing while still on the first question, answered or not, writes nothing.
     <Fact>
     Public Sub ClosingOnTheFirstQuestionWritesNothing()
         Using db As New Database()

@@ -229,8 +229,8 @@ Public Class ReportTests
         End Using
     End Sub
 
-    ' 4.4: the group exports list IDSGA with Dichiarato and QPSegr with Percezione operatori, as
-    ' the totals do; 4.1: after an export the totals still cover every item.
+    ' The group exports list IDSGA with Dichiarato and QPSegr with Percezione operatori, as
+    ' the totals do; after an export the totals still cover every item.
     <Fact>
     Public Sub GroupExportsMatchTheTotalsAndLeaveThemWhole()
         Using db = Indagine()
@@ -247,7 +247,7 @@ Public Class ReportTests
         End Using
     End Sub
 
-    ' 4.2: factor 18's button exports factor 18's items; 4.1: the form's range is put back.
+    ' Factor 18's button exports factor 18's items; the form's range is put back.
     <Fact>
     Public Sub CulturaleExportListsTheRowsFactor()
         Using db = Indagine()
@@ -262,7 +262,7 @@ Public Class ReportTests
         End Using
     End Sub
 
-    ' 4.3: the Totale block's culturale row exports the culturale items only; 4.5: an unanswered
+    ' The Totale block's culturale row exports the culturale items only; an unanswered
     ' item leaves its Punteggio empty and the export goes on.
     <Fact>
     Public Sub DichiaratoPercepitoExportsEachRowsItems()
@@ -278,7 +278,7 @@ Public Class ReportTests
         End Using
     End Sub
 
-    ' 4.6: the quality factors' Dichiarato / percepito chart shows its value labels; Chiudi brings
+    ' The quality factors' Dichiarato / percepito chart shows its value labels; Chiudi brings
     ' FormAvvio back.
     <Fact>
     Public Sub QualityChartsLabelTheirBars()
