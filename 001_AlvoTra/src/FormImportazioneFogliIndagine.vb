@@ -91,8 +91,8 @@ Public Class FormImportazioneFogliIndagine
         If DlgApriFoglio.ShowDialog() = DialogResult.OK Then
             NomeFileXlsTmp = DlgApriFoglio.FileName
             Try
-                ' A file that fails to open shows a message, hides the panel and ends. The form has not
-                ' been disabled yet at this point.
+                ' A file that fails to open shows a message, hides the panel and ends. The form has
+                ' not been disabled yet at this point.
                 ApriFoglioCalcolo(NomeFileXlsTmp)
             Catch ex As Exception
                 MessageBox.Show(Me, "Impossibile aprire il foglio selezionato: " & ex.Message, "Azione annullata")
