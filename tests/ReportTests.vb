@@ -316,8 +316,10 @@ Public Class ReportTests
         Directory.CreateDirectory(cartella)
         Dim prima = Directory.GetFiles(cartella)
         Using db = Indagine()
-            ' A name long enough that the title runs past a line, begun by a mark of this test's own.
-            Dim segno = Guid.NewGuid().ToString("N")
+            ' A name long enough that the title runs past a line, begun by a mark of this test's own:
+            ' digits only, since letters such as "ff" print as one glyph that pdftotext reads as a
+            ' space.
+            Dim segno = Date.Now.Ticks.ToString()
             db.Execute("UPDATE Istituto SET NomeIstituto = @p0", "IC " & segno & " con un nome lungo quanto l'archivio ne tiene, di Lampedusa")
             Apri(Function(a) a.DatiGeneraliToolStripMenuItem)
             Dim form = AlvoTra.My.MyProject.Forms.FormReportDatiGenerali
