@@ -107,6 +107,11 @@ Public Class ReportTests
             Assert.Equal({"4", "2", "50"}, Celle(form.DataGridAmbiti, 8, 1, 2, 3))
             Assert.Equal({0, 5, 10, 15}, Dorate(form.DataGridAmbiti))
             Assert.Equal({0, 5, 10, 15}, Dorate(form.DataGridDichiaratoPercepito))
+
+            ' An export of the organizzativo row leaves the totals whole.
+            PremiCella(form.DataGridAmbiti, 4, 7)
+            form.ButtonReimposta.PerformClick()
+            Assert.Equal({"8", "6", "75"}, Celle(form.DataGridAmbiti, 1, 1, 2, 3))
         End Using
     End Sub
 
@@ -189,6 +194,10 @@ Public Class ReportTests
             Assert.Equal({"1", "4", "3", "75"}, Celle(form.DataGridGenerale, 0, 0, 2, 3, 4))
             Assert.Equal({"10", "3", "3", "100"}, Celle(form.DataGridGenerale, 9, 0, 2, 3, 4))
             Assert.Equal({"18", "4", "2", "50"}, Celle(form.DataGridGenerale, 17, 0, 2, 3, 4))
+            ' An export of factor 1 leaves the totals whole.
+            PremiCella(form.DataGridGenerale, 5, 0)
+            form.ButtonReimposta.PerformClick()
+            Assert.Equal({"10", "3", "3", "100"}, Celle(form.DataGridGenerale, 9, 0, 2, 3, 4))
 
             form.RadioButtonScuole.PerformClick()
             form.ScuoleDataGridView.CurrentCell = form.ScuoleDataGridView.Rows(1).Cells(1)
@@ -262,8 +271,8 @@ Public Class ReportTests
         End Using
     End Sub
 
-    ' The Totale block's culturale row exports the culturale items only; an unanswered
-    ' item leaves its Punteggio empty and the export goes on.
+    ' The Totale block's culturale and rilevanza rows export their items only; an unanswered
+    ' item leaves its Punteggio empty and the export goes on; the totals stay whole.
     <Fact>
     Public Sub DichiaratoPercepitoExportsEachRowsItems()
         Using db = Indagine()
@@ -272,9 +281,15 @@ Public Class ReportTests
 
             PremiCella(form.DataGridAmbiti, 4, 18)
             Assert.Equal(Enumerable.Repeat("C", CInt(db.Scalar("SELECT COUNT(*) FROM ElencoCompletoItem WHERE Ambito = 'C'"))), Esportati(1))
+            form.ButtonReimposta.PerformClick()
+            Assert.Equal({"7", "6", "86"}, Celle(form.DataGridAmbiti, 4, 1, 2, 3))
             PremiCella(form.DataGridCriteri, 4, 16)
             Assert.Equal(db.Scalar("SELECT COUNT(*) FROM ElencoCompletoItem WHERE Criterio IN ('ef', 'eq')"), CLng(Esportati(0).Length))
             Assert.Equal({"3", "3"}, Esportati(6))
+            form.ButtonReimposta.PerformClick()
+            Assert.Equal({"7", "6", "86"}, Celle(form.DataGridAmbiti, 4, 1, 2, 3))
+            PremiCella(form.DataGridCriteri, 4, 18)
+            Assert.Equal(db.Scalar("SELECT COUNT(*) FROM ElencoCompletoItem WHERE Criterio IN ('rl', 'sg')"), CLng(Esportati(0).Length))
         End Using
     End Sub
 
